@@ -1,0 +1,51 @@
+Partial Class FrmCheckIn
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents TimerDrop As System.Windows.Forms.Timer
+    Friend WithEvents TimerDrop2 As System.Windows.Forms.Timer
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents LabelDebt As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents LabelPayed As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Labelroompro As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents LabelTpro As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Button_DEP As System.Windows.Forms.Button
+    Friend WithEvents Button_REG As System.Windows.Forms.Button
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents PanelCust As System.Windows.Forms.Panel
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents TCusID As System.Windows.Forms.TextBox
+    Friend WithEvents Tend As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Tstart As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Tnum As System.Windows.Forms.TextBox
+    Friend WithEvents TselectRoom As System.Windows.Forms.ComboBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Tnote As System.Windows.Forms.TextBox
+    Friend WithEvents Tdebt As System.Windows.Forms.TextBox
+    Friend WithEvents Tcash As System.Windows.Forms.TextBox
+    Friend WithEvents Tpay As System.Windows.Forms.TextBox
+    Friend WithEvents LabelButton7 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TbookNo As System.Windows.Forms.TextBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+End Class

@@ -1,0 +1,114 @@
+Partial Public Class FrmCheckIn
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    ''' <summary>
+    ''' Saves the customer typed on this form and returns its new code, built from the customer
+    ''' count plus one and padded to four digits, so 41 existing customers give CU0042.
+    ''' </summary>
+    Public Function SAVE_CUST() As String
+        SAVE_CUST = ""
+        ' The code comes from how many rows exist now, so this count must be read before the
+        ' insert below adds this customer.
+        Dim dsc = connect("SELECT  COUNT(code_cus) as code_cus FROM [customer]")
+        If dsc.Tables(0).Rows.Count = 0 Then
+            ' COUNT returns 0 on an empty table, which leads to CU0001 as well.
+            SAVE_CUST = "CU" & Format(1, "0000")
+        Else
+
+            ' The "0000" format only pads and never cuts, so a count of 9999 gives CU10000.
+            SAVE_CUST = "CU" & Format(dsc.Tables(0).Rows(0).Item("code_cus") + 1, "0000")
+        End If
+        ' This value is joined into the statement without quotes, so it goes in as a bare literal
+        ' and not as text.
+        Dim nwId = get_id("customer", "code_cus")
+        Dim Sql
+        ' Every form value goes through SqlQuote before it sits between single quotes, so an
+        ' apostrophe in a name does not end the string early. The date is today at midnight,
+        ' written as text in the current culture's format.
+        Sql = "INSERT INTO  [customer]  " & _
+                         "            ([code_cus] " & _
+                         "           ,[name_cus] " & _
+                         "           ,[name_cus2] " & _
+                         "           ,[type_cus] " & _
+                         "           ,[Email] " & _
+                         "           ,[IDC] " & _
+                         "           ,[road_c] " & _
+                         "           ,[soi_c] " & _
+                         "           ,[moo_c] " & _
+                         "           ,[tel_c] " & _
+                         "           ,[fax_c] " & _
+                         "           ,[tambon_c] " & _
+                         "           ,[amphore_c] " & _
+                         "           ,[province_c] " & _
+                         "           ,[code_post_c] " & _
+                         "           ,[tax_id_c] " & _
+                         "           ,[IDw] " & _
+                         "           ,[road_w] " & _
+                         "           ,[soi_w] " & _
+                         "           ,[moo_w] " & _
+                         "           ,[tel_w] " & _
+                         "           ,[fax_w] " & _
+                         "           ,[tambon_w] " & _
+                         "           ,[amphore_w] " & _
+                         "           ,[province_w] " & _
+                         "           ,[code_post_w] " & _
+                         "           ,[tax_in_w] " & _
+                         "           ,[country_w] " & _
+                         "           ,[adddate] " & _
+                         "           ,[main_type] " & _
+                         "           ,[perfix] " & _
+                         "           ,[sex] " & _
+                         "           ,[idcard] " & _
+                         "           ,[country] " & _
+                         "           ) " & _
+                         "     VALUES " & _
+                         "           ( " & nwId & _
+                         "           ,'" & SAVE_CUST & "' " & _
+                         "           ,'" & SqlQuote(TcusName.Text) & "' " & _
+                         "           ,'" & SqlQuote(TCusName2.Text) & "' " & _
+                         "           ,'" & SqlQuote(TCusType.Text) & "' " & _
+                         "           ,'" & SqlQuote(TCusEmail.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_no.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_moo.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_soi.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_road.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_tambon.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_ampore.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_province.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_code.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_tel.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tc_fax.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_no.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_moo.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_soi.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_road.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_tambon.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_ampore.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_privince.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_code.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_tel.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tw_fax.Text) & "' " & _
+                         "           ,'" & Date.Now.Date & "' " & _
+                         "           ,'" & SqlQuote(TCusTypeMain.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tcusperfix.Text) & "' " & _
+                         "           ,'" & SqlQuote(TcusSex.Text) & "' " & _
+                         "           ,'" & SqlQuote(TcusCardID.Text) & "' " & _
+                         "           ,'" & SqlQuote(Tcontry.Text) & "' " & _
+                         "           ,'" & SqlQuote(TwTax.Text) & "' " & _
+                         "           ) "
+        ' SAVE_CUST still holds the code built above, and that code is what the caller gets back.
+        connect(Sql)
+
+
+    End Function
+
+    ''' <summary>
+    ''' Doubles each single quote so the value can sit inside a quoted SQL string: O'Neil becomes
+    ''' O''Neil.
+    ''' </summary>
+    Private Shared Function SqlQuote(ByVal value As String) As String
+        Return Replace(value, "'", "''")
+    End Function
+
+End Class
