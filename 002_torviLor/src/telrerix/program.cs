@@ -159,7 +159,7 @@ namespace telrerix
                             
                             break;
                         case "read":
-                            
+                            LoadKeyA();
                             Console.Write(renveto_InfCardFn.detect_card());
                             break;
                         case "checkoutroom":
@@ -170,6 +170,7 @@ namespace telrerix
                             Console.Write(renveto_InfCardFn.GetAllRoomConfig());
                             break;
                         case "erase":
+                            LoadKeyA();
                             Console.Write(renveto_InfCardFn.ClearCard());
                             break;
                         case "version":

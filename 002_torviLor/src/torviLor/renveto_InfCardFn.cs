@@ -16,7 +16,7 @@ namespace torviLor
         /// <returns>key for check in server.</returns>
         public static string gen_AgentKey(string sitename, string agentname)
         {
-            return EncDec.Encrypt(string.Format("{0}:{1}", sitename, agentname), "<agent-key-password>");
+            return EncDec.Encrypt(string.Format("{0}:{1}", sitename, agentname), "AGENT_KEY_PLACEHOLDER");
         }
 
         /// <summary>
@@ -214,7 +214,7 @@ namespace torviLor
                 data.Add("RoomStatus", "inused");
                 data.Add("CheckInTime", checkIn);
                 data.Add("CheckOutTime", checkOut);
-                Database.UpdateData("Room", data, int.Parse(roomID));
+                Database.UpdateData("room", data, int.Parse(roomID));
             }
             
             bool result = write_room_card(roomcardindex, cardCount, floorNo, buildingNo, checkIn, checkOut, "0", out hexStr);
@@ -302,7 +302,7 @@ namespace torviLor
             dev.SetKeyA(GlobalData.fake_write_page_04, Utility.HexStringToByteArray(GlobalData.KeyA));
             dev.SetKeyA(GlobalData.fake_write_page_15, Utility.HexStringToByteArray(GlobalData.KeyA));
             if ((dev.InitialPage(GlobalData.start_write_page) |
-                 dev.SetKeyA(1, Utility.HexStringToByteArray(GlobalData.KeyA)) |
+                 dev.SetKeyA(GlobalData.start_write_page, Utility.HexStringToByteArray(GlobalData.KeyA)) |
                  dev.WritePageBlock(GlobalData.start_write_page, 0, room_data.HexValue())) != 0)
             {
                 return false;

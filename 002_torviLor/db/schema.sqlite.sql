@@ -1,0 +1,20 @@
+-- torviLor / telrerix schema for SQLite (file roommgr.db in $HOME/RoomMGR/Default).
+CREATE TABLE scf_main (ID INTEGER PRIMARY KEY, DataVersion INTEGER NOT NULL);
+CREATE TABLE renveto_config (ID INTEGER PRIMARY KEY, SiteName TEXT NOT NULL DEFAULT '',
+  Password TEXT NOT NULL DEFAULT '', SystemOption INTEGER NOT NULL DEFAULT 0,
+  RoomOption INTEGER NOT NULL DEFAULT 0, StartWritePage INTEGER NOT NULL DEFAULT 1,
+  FunctionPart1 INTEGER NOT NULL DEFAULT 0, ExpireMonth INTEGER NOT NULL DEFAULT 0);
+CREATE TABLE renveto_building (ID INTEGER PRIMARY KEY, BuildingNO INTEGER NOT NULL, BuildingName TEXT);
+CREATE TABLE renveto_floor (ID INTEGER PRIMARY KEY, BuildingID INTEGER NOT NULL, FloorNO INTEGER NOT NULL, BackgroundPic BLOB);
+CREATE TABLE room (ID INTEGER PRIMARY KEY, RoomNO TEXT NOT NULL, RoomName TEXT,
+  RoomStatus TEXT NOT NULL DEFAULT 'idle', RoomGroup INTEGER, CheckInTime DATETIME, CheckOutTime DATETIME,
+  FloorID INTEGER NOT NULL, RoomCardIndex INTEGER NOT NULL, CardCount INTEGER);
+CREATE TABLE renveto_card (ID INTEGER PRIMARY KEY, CardIndex INTEGER NOT NULL, CardType TEXT NOT NULL,
+  CreateDateTime DATETIME NOT NULL, CardCount INTEGER, CardStatus BOOLEAN NOT NULL, RoomID INTEGER);
+CREATE TABLE renveto_logCard (ID INTEGER PRIMARY KEY, CardID INTEGER NOT NULL, DateTimeOperate DATETIME NOT NULL,
+  UsernameOperate TEXT, Operate TEXT, HolderCard TEXT, StartDateTime DATETIME, StopDateTime DATETIME,
+  RejectID INTEGER, CardHexData TEXT, Data1 TEXT, Data2 TEXT, Data3 TEXT, Data4 TEXT, Data5 TEXT,
+  Data6 TEXT, Data7 TEXT, Note TEXT);
+CREATE TABLE chkin_log (ID INTEGER PRIMARY KEY, CheckInDateTime DATETIME, CheckOutDateTime DATETIME,
+  RoomNO TEXT, FloorNO INTEGER, BuildingNO INTEGER, CustomerName TEXT, Price REAL, cus_document TEXT,
+  RoomGroupNO INTEGER, InvoiceID TEXT, ReceiptID TEXT, CheckOutBy TEXT);
