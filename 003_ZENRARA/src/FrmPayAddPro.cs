@@ -51,6 +51,15 @@ namespace ZENRARA
             }
         }
 
+        /// <summary>
+        /// Totals again so the totals match the grid. Of the totals FrmCheckIn's sum() shows, this
+        /// form holds only the deposit balance.
+        /// </summary>
+        public void sum()
+        {
+            Refresh_Dep_auto_total();
+        }
+
         private void ComboBox1_SelectedIndexChanged(object sender, EventArgs e)
         {
             // Index 0 and 1 set nights and hours; any other index, including -1 for no selection,
