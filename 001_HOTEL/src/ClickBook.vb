@@ -24,8 +24,8 @@ Public Class ClickBook
         If MessageBox.Show("ั้คุณต้องการยกเลิกใบจอง ใช่หรือไม่ !!", "ยกเลิกใบจอง", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then Exit Sub
         If RoomArr.Count = 0 Then
             Dim _MASTER_DATA_CHECK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomNo & "'")
-            connect("delete from CHECK_MASTER_DATA where ROOMNO='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID"))
-            Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID"))
+            connect("delete from CHECK_MASTER_DATA where ROOMNO='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
+            Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
             If _LOG_DATA.Tables(0).Rows.Count <> 0 Then
                 connect("delete FROM LOG_DATA WHERE RECONCILE_TEXT= '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
                 connect("INSERT INTO LOG_DATA( RECONCILE_TEXT,  RECONCILE_CD) VALUES ('" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
@@ -34,9 +34,9 @@ Public Class ClickBook
         Else
             For J As Integer = 0 To RoomArr.Count - 1
                 Dim _MASTER_DATA_CHECKK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomArr(J) & "'")
-                connect("delete from CHECK_MASTER_DATA where ROOMNO='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID"))
+                connect("delete from CHECK_MASTER_DATA where ROOMNO='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID") & "'")
                 connect("delete from DATA_CONN where CONN_DATA=" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID"))
-                Dim _LOG_DATAA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID"))
+                Dim _LOG_DATAA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID") & "'")
                 If _LOG_DATAA.Tables(0).Rows.Count <> 0 Then
                     connect("delete FROM LOG_DATA WHERE RECONCILE_TEXT= '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
                     connect("INSERT INTO LOG_DATA( RECONCILE_TEXT,  RECONCILE_CD) VALUES ('" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
@@ -55,7 +55,7 @@ Public Class ClickBook
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         checkin_mode = ""
         Dim _MASTER_DATA_CHECK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomNo & "'")
-        Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID"))
+        Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
         With frmMain1
             .ButtonItem10_Click(Nothing, Nothing, _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD"), "")
         End With
@@ -65,7 +65,7 @@ Public Class ClickBook
     Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4.Click
         If RoomArr.Count = 0 Then
             Dim _MASTER_DATA_CHECK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomNo & "'")
-            Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID"))
+            Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
             Dim _DATA_CONNN As DataSet = connect("select * from DATA_CONN where CONN_TYPE='3' and CONN_DATA='" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
             If _DATA_CONNN.Tables(0).Rows(0)("CONN_CD") = 1 Then
                 Dim frm As New FrmAddBook
@@ -78,7 +78,7 @@ Public Class ClickBook
             End If
         Else
             Dim _MASTER_DATA_CHECK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomArr(0) & "'")
-            Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID"))
+            Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
             Dim _DATA_CONNN As DataSet = connect("select * from DATA_CONN where CONN_TYPE='3' and CONN_DATA='" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
             If _DATA_CONNN.Tables(0).Rows(0)("CONN_CD") = 1 Then
                 Dim frm As New FrmAddBook

@@ -487,7 +487,7 @@ Partial Public Class Datalocal
         Public Event TableShiftCashRowDeleted As TableShiftCashRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddTableShiftCashRow(ByVal row As TableShiftCashRow)
+        Public Overloads Sub AddTableShiftCashRow(ByVal row As TableShiftCashRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -5,30 +5,6 @@ Partial Public Class Datalocal
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnเลขที่ As Global.System.Data.DataColumn
-        
-        Private columnวันที่ As Global.System.Data.DataColumn
-        
-        Private columnรหัสลูกค้า As Global.System.Data.DataColumn
-        
-        Private columnชื่อ As Global.System.Data.DataColumn
-        
-        Private columnที่อยู่ As Global.System.Data.DataColumn
-        
-        Private columnพนักงานขาย As Global.System.Data.DataColumn
-        
-        Private columnที่ As Global.System.Data.DataColumn
-        
-        Private columnรหัสสินค้า As Global.System.Data.DataColumn
-        
-        Private columnขนาดบรรจุ As Global.System.Data.DataColumn
-        
-        Private columnราคาต่อหน่วย As Global.System.Data.DataColumn
-        
-        Private columnจำนวนเงิน As Global.System.Data.DataColumn
-        
-        Private columnราคาตัวหนังสือ As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             MyBase.New

@@ -393,5 +393,202 @@ Partial Public Class Datalocal
 
     End Class
 
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")> _
+    Partial Public Class ReportFolio1_2DataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+
+        Private columnสินค้า As Global.System.Data.DataColumn
+
+        Private columnจำนวน As Global.System.Data.DataColumn
+
+        Private columnราคา As Global.System.Data.DataColumn
+
+        Private columnราคารวม As Global.System.Data.DataColumn
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "ReportFolio1_2"
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New()
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property สินค้าColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnสินค้า
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property จำนวนColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnจำนวน
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property ราคาColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnราคา
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property ราคารวมColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnราคารวม
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.ComponentModel.Browsable(False)> _
+         Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As ReportFolio1_2Row
+            Get
+                Return CType(Me.Rows(index), ReportFolio1_2Row)
+            End Get
+        End Property
+
+        Public Event ReportFolio1_2RowChanging As ReportFolio1_2RowChangeEventHandler
+
+        Public Event ReportFolio1_2RowChanged As ReportFolio1_2RowChangeEventHandler
+
+        Public Event ReportFolio1_2RowDeleting As ReportFolio1_2RowChangeEventHandler
+
+        Public Event ReportFolio1_2RowDeleted As ReportFolio1_2RowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overloads Sub AddReportFolio1_2Row(ByVal row As ReportFolio1_2Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overloads Function AddReportFolio1_2Row(ByVal สินค้า As String, ByVal จำนวน As String, ByVal ราคา As String, ByVal ราคารวม As String) As ReportFolio1_2Row
+            Dim rowReportFolio1_2Row As ReportFolio1_2Row = CType(Me.NewRow, ReportFolio1_2Row)
+            Dim columnValuesArray() As Object = New Object() {สินค้า, จำนวน, ราคา, ราคารวม}
+            rowReportFolio1_2Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowReportFolio1_2Row)
+            Return rowReportFolio1_2Row
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ReportFolio1_2DataTable = CType(MyBase.Clone, ReportFolio1_2DataTable)
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ReportFolio1_2DataTable
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Friend Sub InitVars()
+            Me.columnสินค้า = MyBase.Columns("สินค้า")
+            Me.columnจำนวน = MyBase.Columns("จำนวน")
+            Me.columnราคา = MyBase.Columns("ราคา")
+            Me.columnราคารวม = MyBase.Columns("ราคารวม")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Private Sub InitClass()
+            Me.columnสินค้า = New Global.System.Data.DataColumn("สินค้า", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnสินค้า)
+            Me.columnจำนวน = New Global.System.Data.DataColumn("จำนวน", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnจำนวน)
+            Me.columnราคา = New Global.System.Data.DataColumn("ราคา", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnราคา)
+            Me.columnราคารวม = New Global.System.Data.DataColumn("ราคารวม", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnราคารวม)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Function NewReportFolio1_2Row() As ReportFolio1_2Row
+            Return CType(Me.NewRow, ReportFolio1_2Row)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ReportFolio1_2Row(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ReportFolio1_2Row)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ReportFolio1_2RowChanged(Me, New ReportFolio1_2RowChangeEvent(CType(e.Row, ReportFolio1_2Row), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ReportFolio1_2RowChanging(Me, New ReportFolio1_2RowChangeEvent(CType(e.Row, ReportFolio1_2Row), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ReportFolio1_2RowDeleted(Me, New ReportFolio1_2RowChangeEvent(CType(e.Row, ReportFolio1_2Row), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ReportFolio1_2RowDeleting(Me, New ReportFolio1_2RowChangeEvent(CType(e.Row, ReportFolio1_2Row), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Sub RemoveReportFolio1_2Row(ByVal row As ReportFolio1_2Row)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
 
 End Class

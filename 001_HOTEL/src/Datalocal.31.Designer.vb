@@ -13,7 +13,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportShift.บัตรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(27244), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(27244), e)
                 End Try
             End Get
             Set
@@ -27,7 +27,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportShift.จ่ายล่างหน้าColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(27370), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(27370), e)
                 End Try
             End Get
             Set
@@ -41,7 +41,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportShift.คืนเงินColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(27512), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(27512), e)
                 End Try
             End Get
             Set
@@ -55,7 +55,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportShift.พนักงานColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(27644), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(27644), e)
                 End Try
             End Get
             Set
@@ -226,7 +226,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportCupon.กรุ๊บColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(27776), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(27776), e)
                 End Try
             End Get
             Set
@@ -240,7 +240,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportCupon.เลขที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(27904), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(27904), e)
                 End Try
             End Get
             Set
@@ -254,7 +254,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportCupon.วันที่ทำColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28034), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28034), e)
                 End Try
             End Get
             Set
@@ -268,7 +268,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportCupon.วันที่ใช้งานColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28168), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28168), e)
                 End Try
             End Get
             Set
@@ -282,7 +282,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportCupon.ห้องColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28310), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28310), e)
                 End Try
             End Get
             Set
@@ -296,7 +296,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportCupon.ชื่อColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28436), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28436), e)
                 End Try
             End Get
             Set
@@ -387,7 +387,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.หัวColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28562), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28562), e)
                 End Try
             End Get
             Set
@@ -401,7 +401,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28692), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28692), e)
                 End Try
             End Get
             Set
@@ -415,7 +415,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.เลขที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28822), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28822), e)
                 End Try
             End Get
             Set
@@ -429,7 +429,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.วันที่จ่ายColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(28958), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(28958), e)
                 End Try
             End Get
             Set
@@ -443,7 +443,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ลงทะเบียนColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(29102), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29102), e)
                 End Try
             End Get
             Set
@@ -457,7 +457,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.เบอร์ห้องColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(ProtectedStrings.StringTable.GetString(29244), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29244), e)
                 End Try
             End Get
             Set

@@ -4,8 +4,223 @@ Option Explicit On
 Partial Public Class Datalocal
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Serializable(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"), _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")> _
     Partial Public Class Bill_HDataTable
         Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+
+        Private columnCompany_name As Global.System.Data.DataColumn
+
+        Private columnCompany_address As Global.System.Data.DataColumn
+
+        Private columnCompany_TaxID As Global.System.Data.DataColumn
+
+        Private columnCompany_Tel As Global.System.Data.DataColumn
+
+        Private columnCompany_Fax As Global.System.Data.DataColumn
+
+        Private columnCopany_Logo As Global.System.Data.DataColumn
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "Bill_H"
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New()
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property Company_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_name
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property Company_addressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_address
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property Company_TaxIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_TaxID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property Company_TelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_Tel
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property Company_FaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany_Fax
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public ReadOnly Property Copany_LogoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCopany_Logo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.ComponentModel.Browsable(False)> _
+         Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Bill_HRow
+            Get
+                Return CType(Me.Rows(index), Bill_HRow)
+            End Get
+        End Property
+
+        Public Event Bill_HRowChanging As Bill_HRowChangeEventHandler
+
+        Public Event Bill_HRowChanged As Bill_HRowChangeEventHandler
+
+        Public Event Bill_HRowDeleting As Bill_HRowChangeEventHandler
+
+        Public Event Bill_HRowDeleted As Bill_HRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overloads Sub AddBill_HRow(ByVal row As Bill_HRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overloads Function AddBill_HRow(ByVal Company_name As String, ByVal Company_address As String, ByVal Company_TaxID As String, ByVal Company_Tel As String, ByVal Company_Fax As String, ByVal Copany_Logo As Byte()) As Bill_HRow
+            Dim rowBill_HRow As Bill_HRow = CType(Me.NewRow, Bill_HRow)
+            Dim columnValuesArray() As Object = New Object() {Company_name, Company_address, Company_TaxID, Company_Tel, Company_Fax, Copany_Logo}
+            rowBill_HRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowBill_HRow)
+            Return rowBill_HRow
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Bill_HDataTable = CType(MyBase.Clone, Bill_HDataTable)
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Bill_HDataTable
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Friend Sub InitVars()
+            Me.columnCompany_name = MyBase.Columns("Company_name")
+            Me.columnCompany_address = MyBase.Columns("Company_address")
+            Me.columnCompany_TaxID = MyBase.Columns("Company_TaxID")
+            Me.columnCompany_Tel = MyBase.Columns("Company_Tel")
+            Me.columnCompany_Fax = MyBase.Columns("Company_Fax")
+            Me.columnCopany_Logo = MyBase.Columns("Copany_Logo")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Private Sub InitClass()
+            Me.columnCompany_name = New Global.System.Data.DataColumn("Company_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompany_name)
+            Me.columnCompany_address = New Global.System.Data.DataColumn("Company_address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompany_address)
+            Me.columnCompany_TaxID = New Global.System.Data.DataColumn("Company_TaxID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompany_TaxID)
+            Me.columnCompany_Tel = New Global.System.Data.DataColumn("Company_Tel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompany_Tel)
+            Me.columnCompany_Fax = New Global.System.Data.DataColumn("Company_Fax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompany_Fax)
+            Me.columnCopany_Logo = New Global.System.Data.DataColumn("Copany_Logo", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCopany_Logo)
+            Me.columnCompany_name.AllowDBNull = False
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Function NewBill_HRow() As Bill_HRow
+            Return CType(Me.NewRow, Bill_HRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Bill_HRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Bill_HRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Bill_HRowChanged(Me, New Bill_HRowChangeEvent(CType(e.Row, Bill_HRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Bill_HRowChanging(Me, New Bill_HRowChangeEvent(CType(e.Row, Bill_HRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Bill_HRowDeleted(Me, New Bill_HRowChangeEvent(CType(e.Row, Bill_HRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Bill_HRowDeleting(Me, New Bill_HRowChangeEvent(CType(e.Row, Bill_HRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Sub RemoveBill_HRow(ByVal row As Bill_HRow)
+            Me.Rows.Remove(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType

@@ -6,23 +6,23 @@ Partial Public Class Datalocal
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me.columnกรุ๊ป = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(4516), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnกรุ๊ป = New Global.System.Data.DataColumn(HiddenString.GetString(4516), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnกรุ๊ป)
-            Me.columnวันที่ = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(4530), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnวันที่ = New Global.System.Data.DataColumn(HiddenString.GetString(4530), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnวันที่)
-            Me.columnเลขที่ = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(4546), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnเลขที่ = New Global.System.Data.DataColumn(HiddenString.GetString(4546), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnเลขที่)
-            Me.columnห้อง = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(5724), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnห้อง = New Global.System.Data.DataColumn(HiddenString.GetString(5724), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnห้อง)
-            Me.columnชื่อ = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(4584), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnชื่อ = New Global.System.Data.DataColumn(HiddenString.GetString(4584), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnชื่อ)
-            Me.columnจำนวนเงิน = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(4698), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnจำนวนเงิน = New Global.System.Data.DataColumn(HiddenString.GetString(4698), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnจำนวนเงิน)
-            Me.columnตัวอักษร = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(6008), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnตัวอักษร = New Global.System.Data.DataColumn(HiddenString.GetString(6008), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnตัวอักษร)
-            Me.columnห้อง.Caption = Global.HOTEL.StringTable.Decoder.GetString(4562)
-            Me.columnจำนวนเงิน.Caption = Global.HOTEL.StringTable.Decoder.GetString(4596)
-            Me.columnตัวอักษร.Caption = Global.HOTEL.StringTable.Decoder.GetString(4614)
+            Me.columnห้อง.Caption = HiddenString.GetString(4562)
+            Me.columnจำนวนเงิน.Caption = HiddenString.GetString(4596)
+            Me.columnตัวอักษร.Caption = HiddenString.GetString(4614)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -83,23 +83,23 @@ Partial Public Class Datalocal
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As Datalocal = New Datalocal()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = Global.HOTEL.StringTable.Decoder.GetString(4976)
+            any1.Namespace = HiddenString.GetString(4976)
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any1)
             Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = Global.HOTEL.StringTable.Decoder.GetString(5044)
+            any2.Namespace = HiddenString.GetString(5044)
             any2.MinOccurs = New Decimal(1)
             any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = Global.HOTEL.StringTable.Decoder.GetString(5130)
+            attribute1.Name = HiddenString.GetString(5130)
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = Global.HOTEL.StringTable.Decoder.GetString(5152)
-            attribute2.FixedValue = Global.HOTEL.StringTable.Decoder.GetString(6028)
+            attribute2.Name = HiddenString.GetString(5152)
+            attribute2.FixedValue = HiddenString.GetString(6028)
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
@@ -164,7 +164,7 @@ Partial Public Class Datalocal
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = Global.HOTEL.StringTable.Decoder.GetString(3922)
+            Me.TableName = HiddenString.GetString(3922)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -277,21 +277,21 @@ Partial Public Class Datalocal
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
-            Me.columnThemeColor = MyBase.Columns(Global.HOTEL.StringTable.Decoder.GetString(6068))
-            Me.columnServerIP = MyBase.Columns(Global.HOTEL.StringTable.Decoder.GetString(6092))
-            Me.columnServerPassword = MyBase.Columns(Global.HOTEL.StringTable.Decoder.GetString(6112))
-            Me.columnStore_camera = MyBase.Columns(Global.HOTEL.StringTable.Decoder.GetString(6144))
+            Me.columnThemeColor = MyBase.Columns(HiddenString.GetString(6068))
+            Me.columnServerIP = MyBase.Columns(HiddenString.GetString(6092))
+            Me.columnServerPassword = MyBase.Columns(HiddenString.GetString(6112))
+            Me.columnStore_camera = MyBase.Columns(HiddenString.GetString(6144))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me.columnThemeColor = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(6068), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnThemeColor = New Global.System.Data.DataColumn(HiddenString.GetString(6068), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnThemeColor)
-            Me.columnServerIP = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(6092), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnServerIP = New Global.System.Data.DataColumn(HiddenString.GetString(6092), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnServerIP)
-            Me.columnServerPassword = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(6112), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnServerPassword = New Global.System.Data.DataColumn(HiddenString.GetString(6112), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnServerPassword)
-            Me.columnStore_camera = New Global.System.Data.DataColumn(Global.HOTEL.StringTable.Decoder.GetString(6144), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnStore_camera = New Global.System.Data.DataColumn(HiddenString.GetString(6144), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStore_camera)
         End Sub
         

@@ -1,7 +1,7 @@
 Partial Public Class FrmBookMain2
     Inherits DevComponents.DotNetBar.Office2007Form
 
-    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
         If ListView1.SelectedItems.Count = 0 Then
             MessageBox.Show("กรุณาเลือกรายการท่ีต้องการ")
             Exit Sub
@@ -32,14 +32,14 @@ Partial Public Class FrmBookMain2
 
     End Sub
 
-    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
         Dim FM As New FrmAddBook2
         ' ShowDialog blocks until the form closes, so the list refresh below sees its changes.
         FM.ShowDialog()
         Search()
     End Sub
 
-    Private Sub ButtonItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem2.Click
         If ListView1.SelectedItems.Count = 0 Then
             MessageBox.Show("กรุณาเลือกรายการท่ีต้องการ")
             Exit Sub
@@ -59,7 +59,7 @@ Partial Public Class FrmBookMain2
 
     End Sub
 
-    Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
         If ListView1.SelectedItems.Count = 0 Then
             MessageBox.Show("กรุณาเลือกรายการท่ีต้องการ")
             Exit Sub

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmBookMain2
     Inherits DevComponents.DotNetBar.Office2007Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -867,4 +883,93 @@ Partial Class FrmBookMain2
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents RequiredFieldValidator8 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator5 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator7 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator4 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator6 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator3 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator4 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator5 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator2 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator3 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator10 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator9 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator12 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator7 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator11 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator6 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator13 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator9 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator1 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator8 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator14 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator21 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator15 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator26 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator18 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator22 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator1 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator24 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator17 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator23 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator14 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator25 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator16 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator15 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator17 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator11 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator16 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator10 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator2 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator18 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator12 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator19 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents CustomValidator13 As DevComponents.DotNetBar.Validator.CustomValidator
+    Friend WithEvents RequiredFieldValidator20 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents ExpandablePanel2 As DevComponents.DotNetBar.ExpandablePanel
+    Friend WithEvents ItemPanel2 As DevComponents.DotNetBar.ItemPanel
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonCancel As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader23 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader30 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader24 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader26 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader27 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader17 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Tเลขที่ As System.Windows.Forms.TextBox
 End Class

@@ -12,36 +12,36 @@ Partial Public Class FrmBookMain2
     Friend WithEvents ButtonItem4 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ColumnHeader25 As System.Windows.Forms.ColumnHeader
 
-    Private Sub TimeMaxzimize_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TimeMaxzimize_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimeMaxzimize.Tick
         Me.TimeMaxzimize.Enabled = False
         Me.WindowState = FormWindowState.Normal
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub FrmSaleMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.DateTimePicker1.Value = System.DateTime.Now.Month & Global.Obfuscation.StringDecoder.Decode(150344) & System.DateTime.Now.Year
-        Me.DateTimePicker2.Value = System.DateTime.Now.Month & Global.Obfuscation.StringDecoder.Decode(71240) & System.DateTime.DaysInMonth(System.DateTime.Now.Year, System.DateTime.Now.Month) & Global.Obfuscation.StringDecoder.Decode(71240) & System.DateTime.Now.Year
+    Private Sub FrmSaleMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DateTimePicker1.Value = System.DateTime.Now.Month & HiddenString.Decode(150344) & System.DateTime.Now.Year
+        Me.DateTimePicker2.Value = System.DateTime.Now.Month & HiddenString.Decode(71240) & System.DateTime.DaysInMonth(System.DateTime.Now.Year, System.DateTime.Now.Month) & HiddenString.Decode(71240) & System.DateTime.Now.Year
 
         Me.TimeMaxzimize.Enabled = True
     End Sub
 
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         Search()
     End Sub
     Sub Search()
         Cursor = Cursors.WaitCursor
 
-        Dim str As Object = Global.Obfuscation.StringDecoder.Decode(268056)
+        Dim str As Object = HiddenString.Decode(268056)
         If Tเลขที่.Text <> "" Then
-            str = str & Global.Obfuscation.StringDecoder.Decode(241200) & Replace(Tเลขที่.Text, "'", "''") & Global.Obfuscation.StringDecoder.Decode(156372)
+            str = str & HiddenString.Decode(241200) & Replace(Tเลขที่.Text, "'", "''") & HiddenString.Decode(156372)
         End If
         If Tcustname.Text <> "" Then
-            str = str & Global.Obfuscation.StringDecoder.Decode(266956) & Replace(Tcustname.Text, "'", "''") & Global.Obfuscation.StringDecoder.Decode(267016) & Replace(Tcustname.Text, "'", "''") & Global.Obfuscation.StringDecoder.Decode(242956)
+            str = str & HiddenString.Decode(266956) & Replace(Tcustname.Text, "'", "''") & HiddenString.Decode(267016) & Replace(Tcustname.Text, "'", "''") & HiddenString.Decode(242956)
         End If
         If checkbox1.Checked Then
-            str = str & Global.Obfuscation.StringDecoder.Decode(267078) & DateTimePicker1.Value.Date & Global.Obfuscation.StringDecoder.Decode(75532) & DateTimePicker2.Value.Date & Global.Obfuscation.StringDecoder.Decode(252032)
+            str = str & HiddenString.Decode(267078) & DateTimePicker1.Value.Date & HiddenString.Decode(75532) & DateTimePicker2.Value.Date & HiddenString.Decode(252032)
         End If
-        str = str & Global.Obfuscation.StringDecoder.Decode(267132)
+        str = str & HiddenString.Decode(267132)
 
         ListView1.Items.Clear()
         Dim ds As DataSet = connect(str)
@@ -50,65 +50,65 @@ Partial Public Class FrmBookMain2
         For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
             Dim x As Integer = ListView1.Items.Count
             ListView1.Items.Add(ds.Tables(0).Rows.Count - i)
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241468)))
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(148030)).ToString & Global.Obfuscation.StringDecoder.Decode(56836) & ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(148062)).ToString)
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(148112)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241446)), Global.Obfuscation.StringDecoder.Decode(74584)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241606)), Global.Obfuscation.StringDecoder.Decode(267180)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(148236)), Global.Obfuscation.StringDecoder.Decode(59020)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(267216)), Global.Obfuscation.StringDecoder.Decode(59020)))
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241486)))
-            If ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241486)).ToString = Global.Obfuscation.StringDecoder.Decode(57118) Then
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241468)))
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(148030)).ToString & HiddenString.Decode(56836) & ds.Tables(0).Rows(i).Item(HiddenString.Decode(148062)).ToString)
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(148112)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241446)), HiddenString.Decode(74584)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241606)), HiddenString.Decode(267180)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(148236)), HiddenString.Decode(59020)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(267216)), HiddenString.Decode(59020)))
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)))
+            If ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)).ToString = HiddenString.Decode(57118) Then
                 ListView1.Items(x).ForeColor = Color.White
                 ListView1.Items(x).BackColor = Color.Red
-            ElseIf ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241486)).ToString = Global.Obfuscation.StringDecoder.Decode(57822) Then
+            ElseIf ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)).ToString = HiddenString.Decode(57822) Then
                 ListView1.Items(x).BackColor = Color.LightGreen
             End If
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(267248)).ToString)
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(268154)).ToString)
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(267248)).ToString)
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(268154)).ToString)
 
-            If ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(241486)).ToString <> Global.Obfuscation.StringDecoder.Decode(57118) And ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(148236)) <> ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(267216)) Then
+            If ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)).ToString <> HiddenString.Decode(57118) And ds.Tables(0).Rows(i).Item(HiddenString.Decode(148236)) <> ds.Tables(0).Rows(i).Item(HiddenString.Decode(267216)) Then
                 ListView1.Items(x).ForeColor = Color.Blue
             End If
         Next
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub checkbox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub checkbox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkbox1.CheckedChanged
         DateTimePicker1.Enabled = checkbox1.Checked
         DateTimePicker2.Enabled = checkbox1.Checked
     End Sub
 
-    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
         If ListView1.SelectedItems.Count <> 0 Then
             ListView2.Items.Clear()
             ListView3.Items.Clear()
-            Dim ds As DataSet = connect(Global.Obfuscation.StringDecoder.Decode(182340) & ListView1.SelectedItems(0).SubItems(1).Text & Global.Obfuscation.StringDecoder.Decode(58600))
-            Dim ds2 As DataSet = connect(Global.Obfuscation.StringDecoder.Decode(268186) & ListView1.SelectedItems(0).SubItems(1).Text & Global.Obfuscation.StringDecoder.Decode(58600))
+            Dim ds As DataSet = connect(HiddenString.Decode(182340) & ListView1.SelectedItems(0).SubItems(1).Text & HiddenString.Decode(58600))
+            Dim ds2 As DataSet = connect(HiddenString.Decode(268186) & ListView1.SelectedItems(0).SubItems(1).Text & HiddenString.Decode(58600))
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 With ListView2
                     Dim n As Integer = .Items.Count
-                    .Items.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(59198)))
+                    .Items.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(59198)))
                     .Items(n).SubItems.Add(i + 1)
-                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(259194)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(259226)), Global.Obfuscation.StringDecoder.Decode(240152)))
-                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(230686)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(230458)), Global.Obfuscation.StringDecoder.Decode(59020)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(259256)), Global.Obfuscation.StringDecoder.Decode(59020)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(253426)), Global.Obfuscation.StringDecoder.Decode(150674)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(253460)), Global.Obfuscation.StringDecoder.Decode(150674)))
+                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(259194)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(259226)), HiddenString.Decode(240152)))
+                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(230686)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(230458)), HiddenString.Decode(59020)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(259256)), HiddenString.Decode(59020)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(253426)), HiddenString.Decode(150674)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(253460)), HiddenString.Decode(150674)))
                 End With
             Next
             For i As Integer = 0 To ds2.Tables(0).Rows.Count - 1
                 With ListView3
                     Dim n As Integer = .Items.Count
-                    .Items.Add(ds2.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(59198)))
+                    .Items.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(59198)))
                     .Items(n).SubItems.Add(i + 1)
-                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(264674)))
-                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(230824)))
-                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(230792)))
-                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(230806)), Global.Obfuscation.StringDecoder.Decode(59020)))
-                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(Global.Obfuscation.StringDecoder.Decode(264706)), Global.Obfuscation.StringDecoder.Decode(59020)))
+                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(264674)))
+                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(230824)))
+                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(230792)))
+                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(230806)), HiddenString.Decode(59020)))
+                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(264706)), HiddenString.Decode(59020)))
                 End With
             Next
         End If

@@ -196,7 +196,7 @@ Partial Public Class FrmCheckIn
                                 Dim time2day As DateTime = time2.Date
 
                                 Dim substrx As Integer = 4
-                                real_byday = CInt(DateDiff(substrx, time1day, time2day))
+                                real_byday = CInt(DateDiff(DateInterval.Day, time1day, time2day))
                                 If CDate(time1.Date) = CDate(time2.Date) Then
                                     real_byday = 1
                                 Else

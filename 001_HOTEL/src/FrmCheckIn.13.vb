@@ -252,7 +252,7 @@ Partial Public Class FrmCheckIn
         End If
     End Sub
 
-    Private Sub NEXKEY(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tw.KeyDown, Tw_code.KeyDown, Tw_privince.KeyDown, Tw_tambon.KeyDown, Tw_ampore.KeyDown, Tw_road.KeyDown, Tw_fax.KeyDown, TwTax.KeyDown, Tw_no.KeyDown, Tw_moo.KeyDown, Tw_tel.KeyDown, Tw_soi.KeyDown
+    Private Sub NEXKEY(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tw.KeyDown, Tw_code.KeyDown, Tw_privince.KeyDown, Tw_tambon.KeyDown, Tw_ampore.KeyDown, Tw_road.KeyDown, Tw_fax.KeyDown, TwTax.KeyDown, Tw_no.KeyDown, Tw_moo.KeyDown, Tw_soi.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             ' Focus follows the form's tab order, so reordering tabs changes where Enter goes.

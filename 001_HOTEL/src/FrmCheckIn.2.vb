@@ -62,7 +62,7 @@ Partial Public Class FrmCheckIn
         TimerDrop2.Enabled = True
     End Sub
 
-    Private Sub ComboBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tw_tel.KeyDown
         If e.KeyData = Keys.Enter Then
             Tw_tel.DroppedDown = False
             Dim d As Boolean = False

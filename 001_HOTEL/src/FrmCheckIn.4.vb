@@ -141,13 +141,13 @@ Partial Public Class FrmCheckIn
     End Function
 
 
-    Private Sub FrmCheckIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmCheckIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Undoes the mode and the CodeErr flag that were set for this form.
         checkin_mode = ""
         CodeErr = False
     End Sub
 
-    Private Sub FrmCheckIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmCheckIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WORK_ID = 0
         CodeErr = True
         Button7.Enabled = True

@@ -17,18 +17,18 @@ Partial Public Class FrmCheckIn
             ' 01:30 becomes 130. A start up to CHK_IN_Before counts as early check-in and checks
             ' out at CHK_Out the same day; a later start checks out the next day.
             If Format(Tstart.Value, "HHmm") >= 0000 And Format(Tstart.Value, "HHmm") <= CHK_IN_Before Then
-                Tend.Value = Tstart.Value.Date & " " & Format(CHK_Out, "HHmm") & ":00"
+                Tend.Value = Tstart.Value.Date & " " & Format(CHK_Out, "00:00") & ":00"
             Else
-                Tend.Value = Tstart.Value.AddDays(1).Date & " " & Format(CHK_Out, "HHmm") & ":00"
+                Tend.Value = Tstart.Value.AddDays(1).Date & " " & Format(CHK_Out, "00:00") & ":00"
             End If
         End If
 
         ' An end before the start is reset with the same early check-in rule as an equal end.
         If Tend.Value < Tstart.Value Then
             If Format(Tstart.Value, "HHmm") >= 0000 And Format(Tstart.Value, "HHmm") <= CHK_IN_Before Then
-                Tend.Value = Tstart.Value.Date & " " & Format(CHK_Out, "HHmm") & ":00"
+                Tend.Value = Tstart.Value.Date & " " & Format(CHK_Out, "00:00") & ":00"
             Else
-                Tend.Value = Tstart.Value.AddDays(1).Date & " " & Format(CHK_Out, "HHmm") & ":00"
+                Tend.Value = Tstart.Value.AddDays(1).Date & " " & Format(CHK_Out, "00:00") & ":00"
             End If
         End If
 
@@ -49,7 +49,7 @@ Partial Public Class FrmCheckIn
     ''' With SearchROOM empty, the room search dialog is shown. Otherwise that one room is added
     ''' without the dialog.
     ''' </summary>
-    Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal SearchROOM As String = "")
+    Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs, Optional ByVal SearchROOM As String = "") Handles Button3.Click
         If TdocNum.Text = "" Then
             Clear(False)
             TdocNum.Text = GET_DOC()

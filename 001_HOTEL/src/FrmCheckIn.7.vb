@@ -200,19 +200,19 @@ Partial Public Class FrmCheckIn
             End If
         Next
 
-        LabelTroom.Text = Format(RoomTotal, "#,###,###,###")
-        LabelTpro.Text = Format(profTotal, "#,###,###,###")
-        Labelroompro.Text = Format(RoomTotal + profTotal, "#,###,###,###")
-        LabelPayed.Text = Format(payed, "#,###,###,###")
-        LabelDebt.Text = Format(Debt, "#,###,###,###")
-        Tมัดจำ.Text = Format(moneyDpt, "#,###,###,###")
+        LabelTroom.Text = Format(RoomTotal, "#,###,###,##0")
+        LabelTpro.Text = Format(profTotal, "#,###,###,##0")
+        Labelroompro.Text = Format(RoomTotal + profTotal, "#,###,###,##0")
+        LabelPayed.Text = Format(payed, "#,###,###,##0")
+        LabelDebt.Text = Format(Debt, "#,###,###,##0")
+        Tมัดจำ.Text = Format(moneyDpt, "#,###,###,##0")
 
         ' The grand total includes deposits as well as rooms and extras.
-        Troomมัดจำ.Text = Format(moneyDpt + RoomTotal + profTotal, "#,###,###,###")
+        Troomมัดจำ.Text = Format(moneyDpt + RoomTotal + profTotal, "#,###,###,##0")
 
-        Tpay.Text = Format(cash, "#,###,###,###")
+        Tpay.Text = Format(cash, "#,###,###,##0")
         ' Change is cash received minus the amount in Tdebt.
-        Tcash.Text = Format(cash - CDec(Tdebt.Text), "#,###,###,###")
+        Tcash.Text = Format(cash - CDec(Tdebt.Text), "#,###,###,##0")
 
         Refresh_Dep_auto_total()
 

@@ -228,7 +228,7 @@ Partial Public Class FrmCheckIn_EditOnly
 
         End If
     End Sub
-    Private Sub NEXKEY(sender As Object, e As KeyEventArgs) Handles Tw_ampore.KeyDown, Tw_tambon.KeyDown, Tw_tel.KeyDown, Tw_code.KeyDown, Tw_road.KeyDown, Tw_privince.KeyDown, Tw.KeyDown, Tw_soi.KeyDown, Tw_moo.KeyDown, Tw_no.KeyDown, Tw_fax.KeyDown, TwTax.KeyDown
+    Private Sub NEXKEY(sender As Object, e As KeyEventArgs) Handles Tw_ampore.KeyDown, Tw_tambon.KeyDown, Tw_code.KeyDown, Tw_road.KeyDown, Tw_privince.KeyDown, Tw.KeyDown, Tw_soi.KeyDown, Tw_moo.KeyDown, Tw_no.KeyDown, Tw_fax.KeyDown, TwTax.KeyDown
         ' Compares KeyCode, so Enter with modifiers still advances; TAB follows the form's tab
         ' order.
         If e.KeyCode = Keys.Enter Then

@@ -60,7 +60,7 @@ Partial Public Class FrmCheckIn_EditOnly
     Private Sub ComboBox4_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tw_tel.GotFocus
         TimerDrop2.Enabled = True
     End Sub
-    Private Sub ComboBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tw_tel.KeyDown
         ' This applies the same add rules as the home phone list, to the work numbers.
         If e.KeyData = Keys.Enter Then
             Tw_tel.DroppedDown = False

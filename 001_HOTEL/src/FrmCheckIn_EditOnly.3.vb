@@ -136,11 +136,11 @@ Partial Public Class FrmCheckIn_EditOnly
         End If
     End Function
 
-    Private Sub FrmCheckIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmCheckIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         checkin_mode = ""
         CodeErr = False
     End Sub
-    Private Sub FrmCheckIn_Load(sender As Object, e As EventArgs)
+    Private Sub FrmCheckIn_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' CodeErr stays True while this form is open and is reset to False on closing.
         CodeErr = True
         Button7.Enabled = True

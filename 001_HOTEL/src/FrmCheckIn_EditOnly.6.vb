@@ -4,8 +4,8 @@ Partial Public Class FrmCheckIn_EditOnly
 
     ''' <summary>
     ''' Recomputes every total from both grids, so it must run again after any row is removed or
-    ''' Tdebt changes. Totals are shown in "#,###" format, so fractions are rounded to whole units
-    ''' and a zero total shows as blank.
+    ''' Tdebt changes. Totals are shown in "#,##0" format, so fractions are rounded to whole units
+    ''' and a zero total shows as 0.
     ''' </summary>
     Sub sum()
 
@@ -42,16 +42,16 @@ Partial Public Class FrmCheckIn_EditOnly
                 TTcash += CDec(Grid2.Item(j1, 11))
             End If
         Next
-        LabelTroom.Text = Format(Troom, "#,###")
-        LabelTpro.Text = Format(Tpro, "#,###")
-        Labelroompro.Text = Format(Troom + Tpro, "#,###")
-        LabelPayed.Text = Format(Tpayed, "#,###")
-        LabelDebt.Text = Format(TTdebt, "#,###")
-        Tมัดจำ.Text = Format(TCW_MD, "#,###")
-        Troomมัดจำ.Text = Format(TCW_MD + Troom + Tpro, "#,###")
+        LabelTroom.Text = Format(Troom, "#,##0")
+        LabelTpro.Text = Format(Tpro, "#,##0")
+        Labelroompro.Text = Format(Troom + Tpro, "#,##0")
+        LabelPayed.Text = Format(Tpayed, "#,##0")
+        LabelDebt.Text = Format(TTdebt, "#,##0")
+        Tมัดจำ.Text = Format(TCW_MD, "#,##0")
+        Troomมัดจำ.Text = Format(TCW_MD + Troom + Tpro, "#,##0")
         ' Cash due is the cash from both grids minus Tdebt, e.g. 5,000 cash and Tdebt 1,200 shows
         ' 3,800.
-        Tcash.Text = Format(TTcash - CDec(Me.Tdebt.Text), "#,###")
+        Tcash.Text = Format(TTcash - CDec(Me.Tdebt.Text), "#,##0")
 
 
     End Sub
@@ -110,13 +110,6 @@ Partial Public Class FrmCheckIn_EditOnly
     Private Sub Tdebt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tdebt.LostFocus
         sum()
     End Sub
-    ''' <summary>
-    ''' Doubles single quotes so the text fits inside a quoted SQL literal, e.g. O'Neil becomes
-    ''' O''Neil.
-    ''' </summary>
-    Private Function SqlText(ByVal value As String) As String
-        Return Replace(value, "'", "''")
-    End Function
     ''' <summary>
     ''' Inserts a customer in the "ลูกค้าทั่วไป" group and returns its code. On an empty table that
     ''' code is C00-00001.

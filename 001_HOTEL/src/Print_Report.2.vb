@@ -34,9 +34,9 @@ Partial Module Print_Report
             Exit Sub
         End If
         ' When pageall contains "|", the tax invoice kinds and the short cash bill are handed to
-        ' Print_สำคัญรับ_HHOTEL.
+        ' Print_สำคัญรับ_HHOTEL2.
         If (Receipt_Report = "ใบกำกับภาษี" Or Receipt_Report = "ใบแจ้งหนี้/ใบกำกับภาษี" Or Receipt_Report = "บิลเงินสดย่อ") And datas.Tables(0).Rows(0).Item("pageall").ToString.IndexOf("|") <> -1 Then
-            Print_สำคัญรับ_HHOTEL(id, preview)
+            Print_สำคัญรับ_HHOTEL2(id, preview)
             Exit Sub
         End If
 

@@ -38,7 +38,7 @@ Partial Module Print_Report
 
         ' Only the first row's member_shared_name is checked.
         If (POS_Report = "bill-58" Or POS_Report = "bill-82" Or POS_Report = "bill-80") And ds.Tables(0).Rows(0)("member_shared_name").ToString.IndexOf("Obtara") <> -1 Then
-            Print_สำคัญรับ_HHOTEL(id, preview)
+            Print_สำคัญรับ_HHOTEL2(id, preview)
             Exit Sub
         End If
 

@@ -1,6 +1,6 @@
 Imports System.IO
 
-Module Print_Report
+Partial Module Print_Report
 
 
     Public Sub Print_Reg3(ByVal id As String, ByVal preview As Boolean)

@@ -5,7 +5,7 @@ Imports System.IO
 Partial Module Print_Report
 
     Sub Print_สำคัญรับ_WELLERIO(ByVal id As String, ByVal preview As Boolean)
-        ' The argument is overwritten here, so the hand-off to Print_สำคัญรับ_WELLERIO2 always
+        ' The argument is overwritten here, so the hand-off to Print_สำคัญรับ_HHOTEL2 always
         ' passes True, and preview versus print below is decided by Receipt_preview instead.
         preview = True
         Dim t_then As Decimal = 0
@@ -32,7 +32,7 @@ Partial Module Print_Report
         ' When the receipt has neither invoice lines nor credit-note lines, the alternate layout
         ' prints it instead of this one.
         If ds4.Tables(0).Rows.Count = 0 And ds5.Tables(0).Rows.Count = 0 Then
-            Print_สำคัญรับ_WELLERIO2(id, preview)
+            Print_สำคัญรับ_HHOTEL2(id, preview)
         Else
             Dim ds7 As DataSet = connect("SELECT * FROM tbprefix_company ")
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Windows.Forms
-Module Print_Report
+Partial Module Print_Report
     Public PrintSet As New PrintDialog
     Public Function ShowPrinter() As Boolean
         ' SysNative reaches the real System32 when a 32-bit process runs on 64-bit Windows.

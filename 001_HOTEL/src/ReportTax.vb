@@ -15,7 +15,7 @@ Public Class ReportTax
 
         ' The range runs from the first to the last day of the picked month; for February 2024 the
         ' upper bound is 02/29/2024.
-        From1 = "SELECT * FROM Bill,Invoice WHERE Bill_No = Inv_SaleNo AND Inv_Date BETWEEN #" & Format(DateTimePicker6.Value.Date, "MM/01/yyyy") & "# AND #" & Format(DateTimePicker6.Value.Date, "MM/" & CStr(Date.DaysInMonth(DateTimePicker6.Value.Date.Year, DateTimePicker6.Value.Date.Month)) & "/yyyy") & "#"
+        From1 = "SELECT * FROM Bill,Invoice WHERE Bill_No = Inv_SaleNo AND Inv_Date BETWEEN '" & Format(DateTimePicker6.Value.Date, "MM/01/yyyy") & "' AND '" & Format(DateTimePicker6.Value.Date, "MM/" & CStr(Date.DaysInMonth(DateTimePicker6.Value.Date.Year, DateTimePicker6.Value.Date.Month)) & "/yyyy") & "'"
         From1 = From1 & " ORDER BY Inv_No"
 
         Dim Data As DataSet = connect(From1)

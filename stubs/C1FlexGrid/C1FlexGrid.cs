@@ -27,6 +27,8 @@ namespace C1.Win.C1FlexGrid
         internal Column(C1FlexGrid grid, int width) { this.grid = grid; this.width = width; }
         public string Caption { get => caption; set { caption = value; grid.Invalidate(); } }
         public int Width { get => width; set { width = value; grid.Invalidate(); } }
+        /// <summary>When set, values assigned to the column's cells are converted to this type.</summary>
+        public Type DataType { get; set; }
     }
 
     public class ColumnCollection
@@ -117,6 +119,15 @@ namespace C1.Win.C1FlexGrid
             set
             {
                 if (row == 0) { Cols[col].Caption = value?.ToString(); return; }
+                // A typed column converts the value: "" empties the cell, and a value that does not
+                // convert leaves the cell as it was (C1's GridError case).
+                var type = Cols[col].DataType;
+                if (type != null && value != null && !type.IsInstanceOfType(value))
+                {
+                    if (value is string s && s.Length == 0) value = null;
+                    else try { value = Convert.ChangeType(value, type, System.Globalization.CultureInfo.CurrentCulture); }
+                        catch (Exception) { return; }
+                }
                 var cells = Rows.List[row];
                 if (cells == null || cells.Length < Cols.Count) Array.Resize(ref cells, Math.Max(Cols.Count, col + 1));
                 cells[col] = value;
