@@ -178,7 +178,8 @@ Public Class FrmAddReg
             Ato.Text = dt.Tables(0).Rows(0)("TTO")
             Acardno.Text = dt.Tables(0).Rows(0)("TCARDNO")
             Aroom.Text = dt.Tables(0).Rows(0)("TROOM")
-            Adate.Text = dt.Tables(0).Rows(0)("TDATE")
+            ' Set as a value: Mono's DateTimePicker.Text parses only its own display format.
+            Adate.Value = dt.Tables(0).Rows(0)("TDATE")
             Ano.Text = dt.Tables(0).Rows(0)("TREFNO")
             Tref.Text = dt.Tables(0).Rows(0)("Tref")
             Me.Text = "Update : Registration"

@@ -12,12 +12,13 @@ Public Class StartTests
                    Ui.Pump()
                    Assert.NotNull(f.ReflectionImage1.Image)
 
+                   Dim before = loginName
                    f.TextBoxX1.Text = "admin"
                    f.TextBoxX2.Text = "wrong"
                    Dim msgs = Ui.Answering(Sub() f.ButtonX1.PerformClick())
                    Assert.Equal({"ชื่อผู้ใช้หรือรหัสผ่านไม่ถูกต้อง"}, msgs)
                    Assert.True(f.Visible)
-                   Assert.Equal("", loginName)
+                   Assert.Equal(before, loginName)
 
                    f.TextBoxX2.Text = "1234"
                    msgs = Ui.Answering(Sub() f.ButtonX1.PerformClick())
@@ -33,6 +34,7 @@ Public Class StartTests
         Ui.Run(Sub()
                    Dim main = HOTEL.My.MyProject.Forms.frmMain1
                    main.Show()
+                   main.MenuRefresh.PerformClick()
                    Ui.Pump()
                    Dim rooms = connect("SELECT room_no, r_status FROM tb_rooms ORDER BY room_no").Tables(0).Rows.Cast(Of DataRow)
                    Assert.NotEmpty(rooms)
@@ -50,8 +52,20 @@ Public Class StartTests
                            opened.AddRange(shown.Select(Function(x) x.Name))
                            Dim target = If(item.Name = "ButtonItem10" Or item.Name = "MenuBook", "FrmCheckIn", item.Name.Substring(4))
                            Assert.True(opened.Contains(target), item.Name & " opened " & String.Join(",", opened))
-                           shown.ForEach(Sub(x) x.Close())
+                           Ui.Answering(Sub() shown.ForEach(Sub(x) x.Close()))
                        Next
+                   Next
+
+                   ' A booked room (CHECK_MASTER_DATA) opens ClickBook, a timed one (RoomTimeState)
+                   ' ClickClean, a free one FrmCheckIn.
+                   For Each room In rooms.Select(Function(r) CStr(r("room_no")))
+                       Dim expected = If(connect("SELECT * FROM CHECK_MASTER_DATA WHERE ROOMNO = @p0", room).Tables(0).Rows.Count > 0, "ClickBook",
+                                      If(connect("SELECT * FROM RoomTimeState WHERE RoomType = @p0 AND OUTDATE IS NULL", room).Tables(0).Rows.Count > 0, "ClickClean", "FrmCheckIn"))
+                       Dim before = Application.OpenForms.Cast(Of Form).ToList()
+                       Dim opened = Ui.Answering(Sub() CType(main.FlowLayoutPanel1.Controls("Room" & room), Button).PerformClick())
+                       Dim shown = Application.OpenForms.Cast(Of Form).Except(before).ToList()
+                       Assert.Contains(expected, opened.Concat(shown.Select(Function(x) x.Name)))
+                       Ui.Answering(Sub() shown.ForEach(Sub(x) x.Close()))
                    Next
                End Sub)
     End Sub

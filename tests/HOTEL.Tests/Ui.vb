@@ -8,6 +8,7 @@ Imports System.Threading
 Public Module Ui
     Private ReadOnly work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private uiThread As Thread
+    Private ReadOnly unhandled As New List(Of String)
 
     Public Sub Run(ByVal body As Action)
         SyncLock work
@@ -15,6 +16,8 @@ Public Module Ui
                 uiThread = New Thread(Sub()
                                           Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
                                           Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
+                                          ' Stands for the exception dialog: Mono would end the program instead.
+                                          AddHandler Application.ThreadException, Sub(s, e) unhandled.Add("unhandled: " & e.Exception.Message)
                                           For Each a In work.GetConsumingEnumerable()
                                               a()
                                           Next
@@ -49,6 +52,7 @@ Public Module Ui
     ''' <summary>
     ''' Runs the action; every modal window it opens (message box or dialog) is closed as soon as it
     ''' shows. Returns their texts: the message of a message box, else the window's Name.
+    ''' Exceptions the program leaves unhandled are listed too, as unhandled: message.
     ''' </summary>
     Public Function Answering(ByVal action As Action) As List(Of String)
         Dim seen As New List(Of String)
@@ -61,10 +65,12 @@ Public Module Ui
                                        End If
                                    Next
                                End Sub
+            unhandled.Clear()
             t.Start()
             action()
             Pump()
         End Using
+        seen.AddRange(unhandled)
         Return seen
     End Function
 
