@@ -57,7 +57,7 @@ Public Class BookingTests
     Public Sub ClickBook_CancelsTheRoomsBooking()
         Ui.Run(Sub()
                    connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='BK-0000001'")
-                   Dim f = HOTEL.My.MyProject.Forms.ClickBook
+                   Dim f As New HOTEL.ClickBook
                    f.RoomNo = "102"
                    Dim seen = Modal(Sub() f.ShowDialog(), Steps("ClickBook", Sub(w) f.ButtonX3.PerformClick()))
                    Assert.Equal({"ClickBook", "ั้คุณต้องการยกเลิกใบจอง ใช่หรือไม่ !!"}, seen.Take(2))
@@ -68,10 +68,26 @@ Public Class BookingTests
                End Sub)
     End Sub
 
+    ' The check-in form looks the code up in its own bookings (book_room, numbered), which the
+    ' room map's booking codes are not among: it says so and starts blank.
+    <Fact>
+    Public Sub ClickBook_HandsTheBookingToTheCheckIn()
+        Ui.Run(Sub()
+                   Dim f As New HOTEL.ClickBook
+                   f.RoomNo = "102"
+                   Dim before = Application.OpenForms.Cast(Of Form).ToList()
+                   Assert.Equal({"ClickBook", "หมายเลขจอง BK-0000001"}, Modal(Sub() f.ShowDialog(), Steps("ClickBook", Sub(w) f.ButtonX2.PerformClick())))
+                   Dim checkIn As HOTEL.FrmCheckIn = Application.OpenForms.Cast(Of Form).Except(before).Single()
+                   Assert.Equal("CheckIn", checkin_mode)
+                   Assert.False(f.Visible)
+                   checkIn.Close()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub ClickBook_OpensTheBookingEntryOfItsType()
         Ui.Run(Sub()
-                   Dim f = HOTEL.My.MyProject.Forms.ClickBook
+                   Dim f As New HOTEL.ClickBook
                    f.RoomNo = "102"
                    Dim entry As HOTEL.FrmAddBook = Nothing
                    Dim answers = Steps("ClickBook", Sub(w) f.ButtonX4.PerformClick())
@@ -90,7 +106,7 @@ Public Class BookingTests
     Public Sub ClickClean_ChargesTheHourlyPackage_AndSwitchesThePowerOff()
         Ui.Run(Sub()
                    connect("UPDATE [RoomTimeState] SET [Type]='', [RcvMoney]=0, [Remark1]=''")
-                   Dim f = HOTEL.My.MyProject.Forms.ClickClean
+                   Dim f As New HOTEL.ClickClean
                    f.RoomNo = "101"
                    Assert.Equal({"ClickClean"}, Modal(Sub() f.ShowDialog(), Steps("ClickClean", Sub(w)
                                                                                                     f.RichTextBox1.Text = "late"
@@ -112,7 +128,7 @@ Public Class BookingTests
         Ui.Run(Sub()
                    connect("UPDATE [FREE_RoomState] SET [RcvMoney]=0")
                    connect("UPDATE [RoomTimeState] SET [Remark1]=''")
-                   Dim f = HOTEL.My.MyProject.Forms.ClickClean
+                   Dim f As New HOTEL.ClickClean
                    f.RoomNo = "101"
                    Modal(Sub() f.ShowDialog(), Steps("ClickClean", Sub(w)
                                                                        f.RichTextBox1.Text = "leak"
@@ -129,7 +145,7 @@ Public Class BookingTests
     Public Sub ClickClean_SwitchesThePowerOnAndOff_WhenManualPowerIsAllowed()
         Ui.Run(Sub()
                    connect("DELETE FROM [RoomPower] WHERE [RoomNo]='201'")
-                   Dim f = HOTEL.My.MyProject.Forms.ClickClean
+                   Dim f As New HOTEL.ClickClean
                    Dim states As New List(Of String)
                    Dim look = Sub() states.Add(f.ButtonX14.Enabled & "/" & f.ButtonX15.Enabled)
                    f.RoomNo = "201"
@@ -147,6 +163,7 @@ Public Class BookingTests
 
                    MANUAL_POWER = False
                    Try
+                       f = New HOTEL.ClickClean
                        f.RoomNo = "201"
                        Modal(Sub() f.ShowDialog(), Steps("ClickClean", Sub(w)
                                                                            look()
@@ -163,7 +180,7 @@ Public Class BookingTests
     <Fact>
     Public Sub ClickClean_ChangesTheMonitoring()
         Ui.Run(Sub()
-                   Dim f = HOTEL.My.MyProject.Forms.ClickClean
+                   Dim f As New HOTEL.ClickClean
                    f.RoomNo = "101"
                    Modal(Sub() f.ShowDialog(), Steps("ClickClean", Sub(w) f.ButtonX2.PerformClick()))
                    Assert.True(f.ISOK)
@@ -202,7 +219,7 @@ Public Class BookingTests
     <Fact>
     Public Sub ClickClean_InHousekeepingMode_ReportsTheRepairUnderTheMembersCard()
         Ui.Run(Sub()
-                   Dim f = HOTEL.My.MyProject.Forms.ClickClean
+                   Dim f As New HOTEL.ClickClean
                    Dim card = "X9"
                    Dim answers = Steps("ClickClean", Sub(w)
                                                          f.ButtonX6.PerformClick()
