@@ -56,7 +56,7 @@ Public Class frmTimeTable
             FlowLayoutPanel1.Controls.Add(m)
         Next
         Dim db, db2 As DataSet
-        db = connect("SELECT id_hall FROM hAlls  ORDER BY id_hall")
+        db = connect("SELECT id_hall, [date] FROM hAlls  ORDER BY id_hall")
         db2 = connect("SELECT title FROM hAlls  ORDER BY id_hall")
         Dim p As Object
         For j As Integer = 0 To db2.Tables(0).Rows.Count - 1
