@@ -1,35 +1,20 @@
+' FrmBookRooms' booking search: FormSearchCust's list over __booking. SelectNO is the booking
+' document number (__booking.doc_num) picked, "" when closed without a pick.
 Public Class FormSearchBooking
-    Public SelectNO = ""
+    Inherits FormSearchCust
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Me.Close()
+    Public Sub New()
+        Me.Name = "FormSearchBooking"
+        Me.Text = "ค้นหาใบจอง"
+        Me.Label8.Text = "เลขที่/ชื่อ"
+        Me.ListView1.Columns.Clear()
+        Me.ListView1.Columns.Add("เลขที่ใบจอง", 120)
+        Me.ListView1.Columns.Add("ชื่อลูกค้า", 250)
+        Me.ListView1.Columns.Add("ยอดรวม", 100)
+        Me.ListView1.Columns.Add("สถานะ", 100)
     End Sub
 
-    Private Sub FormSearchBooking_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Cleared so that closing without a double-click leaves SelectNO empty.
-        SelectNO = ""
-        Search()
-    End Sub
-
-    Sub Search()
-        Dim L As DataSet = connect("SELECT [doc_num],[cusName],[total],[status] FROM [__booking] WHERE [doc_num] LIKE @p0 OR [cusName] LIKE @p0 ORDER BY [doc_num] DESC", "%" & TextBox1.Text & "%")
-        ListView1.Items.Clear()
-        For i As Integer = 0 To L.Tables(0).Rows.Count - 1
-            ListView1.Items.Add(L.Tables(0).Rows(i).Item(0).ToString)
-            For c As Integer = 1 To L.Tables(0).Columns.Count - 1
-                ListView1.Items(i).SubItems.Add(L.Tables(0).Rows(i).Item(c).ToString)
-            Next
-        Next
-    End Sub
-
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Search()
-    End Sub
-
-    Private Sub ListView1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
-        If ListView1.SelectedItems.Count = 0 Then Exit Sub
-        ' The first column is the booking document number (__booking.doc_num); the caller reads SelectNO after the dialog closes.
-        SelectNO = ListView1.SelectedItems(0).Text
-        Me.Close()
-    End Sub
+    Protected Overrides Function Find(ByVal pattern As String) As DataSet
+        Return connect("SELECT [doc_num],[cusName],[total],[status] FROM [__booking] WHERE [doc_num] LIKE @p0 OR [cusName] LIKE @p0 ORDER BY [doc_num] DESC", pattern)
+    End Function
 End Class

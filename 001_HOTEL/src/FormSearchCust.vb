@@ -12,7 +12,7 @@ Public Class FormSearchCust
     End Sub
 
     Sub Search()
-        Dim L As DataSet = connect("SELECT [cusID],[name],[tel],[typeprice] FROM [TABLE_CUSTOMER] WHERE [cusID] LIKE @p0 OR [name] LIKE @p0 ORDER BY [cusID]", "%" & TextBox1.Text & "%")
+        Dim L As DataSet = Find("%" & TextBox1.Text & "%")
         ListView1.Items.Clear()
         For i As Integer = 0 To L.Tables(0).Rows.Count - 1
             ListView1.Items.Add(L.Tables(0).Rows(i).Item(0).ToString)
@@ -22,13 +22,19 @@ Public Class FormSearchCust
         Next
     End Sub
 
+    ' The rows listed for the typed pattern, first column the code picked. FormSearchRooms and
+    ' FormSearchBooking are this list over another table.
+    Protected Overridable Function Find(ByVal pattern As String) As DataSet
+        Return connect("SELECT [cusID],[name],[tel],[typeprice] FROM [TABLE_CUSTOMER] WHERE [cusID] LIKE @p0 OR [name] LIKE @p0 ORDER BY [cusID]", pattern)
+    End Function
+
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Search()
     End Sub
 
     Private Sub ListView1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
         If ListView1.SelectedItems.Count = 0 Then Exit Sub
-        ' The first column is the customer code (TABLE_CUSTOMER.cusID); the caller reads SelectNO after the dialog closes.
+        ' The first column is the code (here TABLE_CUSTOMER.cusID); the caller reads SelectNO after the dialog closes.
         SelectNO = ListView1.SelectedItems(0).Text
         Me.Close()
     End Sub

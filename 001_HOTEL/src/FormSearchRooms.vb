@@ -1,35 +1,20 @@
+' FrmBookRooms' room search: FormSearchCust's list over _rooms_master. SelectNO is the room number
+' (_rooms_master.No) picked, "" when closed without a pick.
 Public Class FormSearchRooms
-    Public SelectNO = ""
+    Inherits FormSearchCust
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Me.Close()
+    Public Sub New()
+        Me.Name = "FormSearchRooms"
+        Me.Text = "ค้นหาห้องพัก"
+        Me.Label8.Text = "ห้อง"
+        Me.ListView1.Columns.Clear()
+        Me.ListView1.Columns.Add("เลขที่ห้อง", 100)
+        Me.ListView1.Columns.Add("ราคา A", 90)
+        Me.ListView1.Columns.Add("ราคา B", 90)
+        Me.ListView1.Columns.Add("ราคาปกติ", 90)
     End Sub
 
-    Private Sub FormSearchRooms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Cleared so that closing without a double-click leaves SelectNO empty.
-        SelectNO = ""
-        Search()
-    End Sub
-
-    Sub Search()
-        Dim L As DataSet = connect("SELECT [No],[Aprice],[Bprice],[nomalPrice] FROM [_rooms_master] WHERE [No] LIKE @p0 ORDER BY [No]", "%" & TextBox1.Text & "%")
-        ListView1.Items.Clear()
-        For i As Integer = 0 To L.Tables(0).Rows.Count - 1
-            ListView1.Items.Add(L.Tables(0).Rows(i).Item(0).ToString)
-            For c As Integer = 1 To L.Tables(0).Columns.Count - 1
-                ListView1.Items(i).SubItems.Add(L.Tables(0).Rows(i).Item(c).ToString)
-            Next
-        Next
-    End Sub
-
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Search()
-    End Sub
-
-    Private Sub ListView1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
-        If ListView1.SelectedItems.Count = 0 Then Exit Sub
-        ' The first column is the room number (_rooms_master.No); the caller reads SelectNO after the dialog closes.
-        SelectNO = ListView1.SelectedItems(0).Text
-        Me.Close()
-    End Sub
+    Protected Overrides Function Find(ByVal pattern As String) As DataSet
+        Return connect("SELECT [No],[Aprice],[Bprice],[nomalPrice] FROM [_rooms_master] WHERE [No] LIKE @p0 ORDER BY [No]", pattern)
+    End Function
 End Class
