@@ -7,71 +7,71 @@ Partial Public Class Datalocal
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
-            If (Not (ds.Tables(HiddenString.Decode(3830))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportBillCashDataTable(ds.Tables(HiddenString.Decode(3830))))
+            If (Not (ds.Tables(HiddenString.GetString(3830))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportBillCashDataTable(ds.Tables(HiddenString.GetString(3830))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3862))) Is Nothing) Then
-                MyBase.Tables.Add(New Bill_HDataTable(ds.Tables(HiddenString.Decode(3862))))
+            If (Not (ds.Tables(HiddenString.GetString(3862))) Is Nothing) Then
+                MyBase.Tables.Add(New Bill_HDataTable(ds.Tables(HiddenString.GetString(3862))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3878))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportRegDataTable(ds.Tables(HiddenString.Decode(3878))))
+            If (Not (ds.Tables(HiddenString.GetString(3878))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportRegDataTable(ds.Tables(HiddenString.GetString(3878))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3900))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportDepDataTable(ds.Tables(HiddenString.Decode(3900))))
+            If (Not (ds.Tables(HiddenString.GetString(3900))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportDepDataTable(ds.Tables(HiddenString.GetString(3900))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3922))) Is Nothing) Then
-                MyBase.Tables.Add(New ConfigDataTable(ds.Tables(HiddenString.Decode(3922))))
+            If (Not (ds.Tables(HiddenString.GetString(3922))) Is Nothing) Then
+                MyBase.Tables.Add(New ConfigDataTable(ds.Tables(HiddenString.GetString(3922))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3938))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportPicDataTable(ds.Tables(HiddenString.Decode(3938))))
+            If (Not (ds.Tables(HiddenString.GetString(3938))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportPicDataTable(ds.Tables(HiddenString.GetString(3938))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3960))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportDaysDataTable(ds.Tables(HiddenString.Decode(3960))))
+            If (Not (ds.Tables(HiddenString.GetString(3960))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportDaysDataTable(ds.Tables(HiddenString.GetString(3960))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(3984))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportCustINDataTable(ds.Tables(HiddenString.Decode(3984))))
+            If (Not (ds.Tables(HiddenString.GetString(3984))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportCustINDataTable(ds.Tables(HiddenString.GetString(3984))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4012))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportVatDataTable(ds.Tables(HiddenString.Decode(4012))))
+            If (Not (ds.Tables(HiddenString.GetString(4012))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportVatDataTable(ds.Tables(HiddenString.GetString(4012))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4034))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportShiftDataTable(ds.Tables(HiddenString.Decode(4034))))
+            If (Not (ds.Tables(HiddenString.GetString(4034))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportShiftDataTable(ds.Tables(HiddenString.GetString(4034))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4060))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportCuponDataTable(ds.Tables(HiddenString.Decode(4060))))
+            If (Not (ds.Tables(HiddenString.GetString(4060))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportCuponDataTable(ds.Tables(HiddenString.GetString(4060))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4086))) Is Nothing) Then
-                MyBase.Tables.Add(New TableShiftCashDataTable(ds.Tables(HiddenString.Decode(4086))))
+            If (Not (ds.Tables(HiddenString.GetString(4086))) Is Nothing) Then
+                MyBase.Tables.Add(New TableShiftCashDataTable(ds.Tables(HiddenString.GetString(4086))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4118))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportBillCreditDataTable(ds.Tables(HiddenString.Decode(4118))))
+            If (Not (ds.Tables(HiddenString.GetString(4118))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportBillCreditDataTable(ds.Tables(HiddenString.GetString(4118))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4154))) Is Nothing) Then
-                MyBase.Tables.Add(New Report_Room_allDataTable(ds.Tables(HiddenString.Decode(4154))))
+            If (Not (ds.Tables(HiddenString.GetString(4154))) Is Nothing) Then
+                MyBase.Tables.Add(New Report_Room_allDataTable(ds.Tables(HiddenString.GetString(4154))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4188))) Is Nothing) Then
-                MyBase.Tables.Add(New Report_Debt_INVDataTable(ds.Tables(HiddenString.Decode(4188))))
+            If (Not (ds.Tables(HiddenString.GetString(4188))) Is Nothing) Then
+                MyBase.Tables.Add(New Report_Debt_INVDataTable(ds.Tables(HiddenString.GetString(4188))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4222))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportFolio1DataTable(ds.Tables(HiddenString.Decode(4222))))
+            If (Not (ds.Tables(HiddenString.GetString(4222))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportFolio1DataTable(ds.Tables(HiddenString.GetString(4222))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4250))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportFolio1_2DataTable(ds.Tables(HiddenString.Decode(4250))))
+            If (Not (ds.Tables(HiddenString.GetString(4250))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportFolio1_2DataTable(ds.Tables(HiddenString.GetString(4250))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4282))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportFolio2DataTable(ds.Tables(HiddenString.Decode(4282))))
+            If (Not (ds.Tables(HiddenString.GetString(4282))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportFolio2DataTable(ds.Tables(HiddenString.GetString(4282))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4310))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportSaleDataTable(ds.Tables(HiddenString.Decode(4310))))
+            If (Not (ds.Tables(HiddenString.GetString(4310))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportSaleDataTable(ds.Tables(HiddenString.GetString(4310))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4334))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportBookingDataTable(ds.Tables(HiddenString.Decode(4334))))
+            If (Not (ds.Tables(HiddenString.GetString(4334))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportBookingDataTable(ds.Tables(HiddenString.GetString(4334))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4364))) Is Nothing) Then
-                MyBase.Tables.Add(New ReportBookingINVDataTable(ds.Tables(HiddenString.Decode(4364))))
+            If (Not (ds.Tables(HiddenString.GetString(4364))) Is Nothing) Then
+                MyBase.Tables.Add(New ReportBookingINVDataTable(ds.Tables(HiddenString.GetString(4364))))
             End If
-            If (Not (ds.Tables(HiddenString.Decode(4400))) Is Nothing) Then
-                MyBase.Tables.Add(New Report_รร_4DataTable(ds.Tables(HiddenString.Decode(4400))))
+            If (Not (ds.Tables(HiddenString.GetString(4400))) Is Nothing) Then
+                MyBase.Tables.Add(New Report_รร_4DataTable(ds.Tables(HiddenString.GetString(4400))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -102,133 +102,133 @@ Partial Public Class Datalocal
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.tableReportBillCash = CType(MyBase.Tables(HiddenString.Decode(3830)),ReportBillCashDataTable)
+        Me.tableReportBillCash = CType(MyBase.Tables(HiddenString.GetString(3830)),ReportBillCashDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportBillCash) Is Nothing) Then
                 Me.tableReportBillCash.InitVars
             End If
         End If
-        Me.tableBill_H = CType(MyBase.Tables(HiddenString.Decode(3862)),Bill_HDataTable)
+        Me.tableBill_H = CType(MyBase.Tables(HiddenString.GetString(3862)),Bill_HDataTable)
         If (initTable = true) Then
             If (Not (Me.tableBill_H) Is Nothing) Then
                 Me.tableBill_H.InitVars
             End If
         End If
-        Me.tableReportReg = CType(MyBase.Tables(HiddenString.Decode(3878)),ReportRegDataTable)
+        Me.tableReportReg = CType(MyBase.Tables(HiddenString.GetString(3878)),ReportRegDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportReg) Is Nothing) Then
                 Me.tableReportReg.InitVars
             End If
         End If
-        Me.tableReportDep = CType(MyBase.Tables(HiddenString.Decode(3900)),ReportDepDataTable)
+        Me.tableReportDep = CType(MyBase.Tables(HiddenString.GetString(3900)),ReportDepDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportDep) Is Nothing) Then
                 Me.tableReportDep.InitVars
             End If
         End If
-        Me.tableConfig = CType(MyBase.Tables(HiddenString.Decode(3922)),ConfigDataTable)
+        Me.tableConfig = CType(MyBase.Tables(HiddenString.GetString(3922)),ConfigDataTable)
         If (initTable = true) Then
             If (Not (Me.tableConfig) Is Nothing) Then
                 Me.tableConfig.InitVars
             End If
         End If
-        Me.tableReportPic = CType(MyBase.Tables(HiddenString.Decode(3938)),ReportPicDataTable)
+        Me.tableReportPic = CType(MyBase.Tables(HiddenString.GetString(3938)),ReportPicDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportPic) Is Nothing) Then
                 Me.tableReportPic.InitVars
             End If
         End If
-        Me.tableReportDays = CType(MyBase.Tables(HiddenString.Decode(3960)),ReportDaysDataTable)
+        Me.tableReportDays = CType(MyBase.Tables(HiddenString.GetString(3960)),ReportDaysDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportDays) Is Nothing) Then
                 Me.tableReportDays.InitVars
             End If
         End If
-        Me.tableReportCustIN = CType(MyBase.Tables(HiddenString.Decode(3984)),ReportCustINDataTable)
+        Me.tableReportCustIN = CType(MyBase.Tables(HiddenString.GetString(3984)),ReportCustINDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportCustIN) Is Nothing) Then
                 Me.tableReportCustIN.InitVars
             End If
         End If
-        Me.tableReportVat = CType(MyBase.Tables(HiddenString.Decode(4012)),ReportVatDataTable)
+        Me.tableReportVat = CType(MyBase.Tables(HiddenString.GetString(4012)),ReportVatDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportVat) Is Nothing) Then
                 Me.tableReportVat.InitVars
             End If
         End If
-        Me.tableReportShift = CType(MyBase.Tables(HiddenString.Decode(4034)),ReportShiftDataTable)
+        Me.tableReportShift = CType(MyBase.Tables(HiddenString.GetString(4034)),ReportShiftDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportShift) Is Nothing) Then
                 Me.tableReportShift.InitVars
             End If
         End If
-        Me.tableReportCupon = CType(MyBase.Tables(HiddenString.Decode(4060)),ReportCuponDataTable)
+        Me.tableReportCupon = CType(MyBase.Tables(HiddenString.GetString(4060)),ReportCuponDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportCupon) Is Nothing) Then
                 Me.tableReportCupon.InitVars
             End If
         End If
-        Me.tableTableShiftCash = CType(MyBase.Tables(HiddenString.Decode(4086)),TableShiftCashDataTable)
+        Me.tableTableShiftCash = CType(MyBase.Tables(HiddenString.GetString(4086)),TableShiftCashDataTable)
         If (initTable = true) Then
             If (Not (Me.tableTableShiftCash) Is Nothing) Then
                 Me.tableTableShiftCash.InitVars
             End If
         End If
-        Me.tableReportBillCredit = CType(MyBase.Tables(HiddenString.Decode(4118)),ReportBillCreditDataTable)
+        Me.tableReportBillCredit = CType(MyBase.Tables(HiddenString.GetString(4118)),ReportBillCreditDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportBillCredit) Is Nothing) Then
                 Me.tableReportBillCredit.InitVars
             End If
         End If
-        Me.tableReport_Room_all = CType(MyBase.Tables(HiddenString.Decode(4154)),Report_Room_allDataTable)
+        Me.tableReport_Room_all = CType(MyBase.Tables(HiddenString.GetString(4154)),Report_Room_allDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReport_Room_all) Is Nothing) Then
                 Me.tableReport_Room_all.InitVars
             End If
         End If
-        Me.tableReport_Debt_INV = CType(MyBase.Tables(HiddenString.Decode(4188)),Report_Debt_INVDataTable)
+        Me.tableReport_Debt_INV = CType(MyBase.Tables(HiddenString.GetString(4188)),Report_Debt_INVDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReport_Debt_INV) Is Nothing) Then
                 Me.tableReport_Debt_INV.InitVars
             End If
         End If
-        Me.tableReportFolio1 = CType(MyBase.Tables(HiddenString.Decode(4222)),ReportFolio1DataTable)
+        Me.tableReportFolio1 = CType(MyBase.Tables(HiddenString.GetString(4222)),ReportFolio1DataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportFolio1) Is Nothing) Then
                 Me.tableReportFolio1.InitVars
             End If
         End If
-        Me.tableReportFolio1_2 = CType(MyBase.Tables(HiddenString.Decode(4250)),ReportFolio1_2DataTable)
+        Me.tableReportFolio1_2 = CType(MyBase.Tables(HiddenString.GetString(4250)),ReportFolio1_2DataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportFolio1_2) Is Nothing) Then
                 Me.tableReportFolio1_2.InitVars
             End If
         End If
-        Me.tableReportFolio2 = CType(MyBase.Tables(HiddenString.Decode(4282)),ReportFolio2DataTable)
+        Me.tableReportFolio2 = CType(MyBase.Tables(HiddenString.GetString(4282)),ReportFolio2DataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportFolio2) Is Nothing) Then
                 Me.tableReportFolio2.InitVars
             End If
         End If
-        Me.tableReportSale = CType(MyBase.Tables(HiddenString.Decode(4310)),ReportSaleDataTable)
+        Me.tableReportSale = CType(MyBase.Tables(HiddenString.GetString(4310)),ReportSaleDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportSale) Is Nothing) Then
                 Me.tableReportSale.InitVars
             End If
         End If
-        Me.tableReportBooking = CType(MyBase.Tables(HiddenString.Decode(4334)),ReportBookingDataTable)
+        Me.tableReportBooking = CType(MyBase.Tables(HiddenString.GetString(4334)),ReportBookingDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportBooking) Is Nothing) Then
                 Me.tableReportBooking.InitVars
             End If
         End If
-        Me.tableReportBookingINV = CType(MyBase.Tables(HiddenString.Decode(4364)),ReportBookingINVDataTable)
+        Me.tableReportBookingINV = CType(MyBase.Tables(HiddenString.GetString(4364)),ReportBookingINVDataTable)
         If (initTable = true) Then
             If (Not (Me.tableReportBookingINV) Is Nothing) Then
                 Me.tableReportBookingINV.InitVars
             End If
         End If
-        Me.tableReport_รร_4 = CType(MyBase.Tables(HiddenString.Decode(4400)),Report_รร_4DataTable)
+        Me.tableReport_รร_4 = CType(MyBase.Tables(HiddenString.GetString(4400)),Report_รร_4DataTable)
         If (initTable = true) Then
             If (Not (Me.tableReport_รร_4) Is Nothing) Then
                 Me.tableReport_รร_4.InitVars
@@ -238,9 +238,9 @@ Partial Public Class Datalocal
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
-        Me.DataSetName = HiddenString.Decode(4426)
+        Me.DataSetName = HiddenString.GetString(4426)
         Me.Prefix = ""
-        Me.Namespace = HiddenString.Decode(4448)
+        Me.Namespace = HiddenString.GetString(4448)
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableReportBillCash = New ReportBillCashDataTable()

@@ -10,7 +10,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ชื่อลูกค้าColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(29386), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29386), e)
                 End Try
             End Get
             Set
@@ -24,7 +24,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.วันที่เข้าColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(29530), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29530), e)
                 End Try
             End Get
             Set
@@ -38,7 +38,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.เรทColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(29674), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29674), e)
                 End Try
             End Get
             Set
@@ -52,7 +52,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ราคาห้องColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(29804), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29804), e)
                 End Try
             End Get
             Set
@@ -66,7 +66,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ราคาสินค้าColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(29944), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(29944), e)
                 End Try
             End Get
             Set
@@ -80,7 +80,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.เงินสดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30088), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30088), e)
                 End Try
             End Get
             Set
@@ -94,7 +94,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.บัตรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30224), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30224), e)
                 End Try
             End Get
             Set
@@ -108,7 +108,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.พนักงานColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30356), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30356), e)
                 End Try
             End Get
             Set
@@ -122,7 +122,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.สรุปColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30494), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30494), e)
                 End Try
             End Get
             Set
@@ -136,7 +136,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.หนี้Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30626), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30626), e)
                 End Try
             End Get
             Set
@@ -150,7 +150,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.รวมจ่ายหนี้Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30758), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30758), e)
                 End Try
             End Get
             Set
@@ -164,7 +164,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.รวมสดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(30904), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(30904), e)
                 End Try
             End Get
             Set
@@ -178,7 +178,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.รวมบัตรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31038), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31038), e)
                 End Try
             End Get
             Set
@@ -192,7 +192,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ฟรีColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31176), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31176), e)
                 End Try
             End Get
             Set
@@ -206,7 +206,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ฟรีทั้งหมดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31306), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31306), e)
                 End Try
             End Get
             Set
@@ -220,7 +220,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.รับมัดจำColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31450), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31450), e)
                 End Try
             End Get
             Set
@@ -234,7 +234,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.คืนมัดจำColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31590), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31590), e)
                 End Try
             End Get
             Set
@@ -248,7 +248,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.รวมเงินที่ต้องส่งColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31730), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31730), e)
                 End Try
             End Get
             Set
@@ -262,7 +262,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.ลิ้นชักColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(31888), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(31888), e)
                 End Try
             End Get
             Set
@@ -276,7 +276,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.โอนเงินColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(32026), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(32026), e)
                 End Try
             End Get
             Set
@@ -290,7 +290,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.โอนเงินทั้งหมดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(32164), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(32164), e)
                 End Try
             End Get
             Set
@@ -304,7 +304,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.รวมเงินทั้งหมดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(32316), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(32316), e)
                 End Try
             End Get
             Set
@@ -318,7 +318,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.สาขาColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(32468), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(32468), e)
                 End Try
             End Get
             Set
@@ -332,7 +332,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.เว็บColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(32600), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(32600), e)
                 End Try
             End Get
             Set
@@ -346,7 +346,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableTableShiftCash.เว็ปทั้งหมดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetText(32732), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(32732), e)
                 End Try
             End Get
             Set

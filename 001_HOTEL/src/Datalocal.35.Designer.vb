@@ -13,7 +13,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.หมายเหลขห้องColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(36538), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(36538), e)
                 End Try
             End Get
             Set
@@ -27,7 +27,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ชื่อColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(36688), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(36688), e)
                 End Try
             End Get
             Set
@@ -41,7 +41,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ที่อยู่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(36822), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(36822), e)
                 End Try
             End Get
             Set
@@ -55,7 +55,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.โทรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(36962), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(36962), e)
                 End Try
             End Get
             Set
@@ -69,7 +69,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37094), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37094), e)
                 End Try
             End Get
             Set
@@ -83,7 +83,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.รายการColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37226), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37226), e)
                 End Try
             End Get
             Set
@@ -97,7 +97,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.จำนวนColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37364), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37364), e)
                 End Try
             End Get
             Set
@@ -111,7 +111,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.หน่วยColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37500), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37500), e)
                 End Try
             End Get
             Set
@@ -125,7 +125,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ราคาColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37636), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37636), e)
                 End Try
             End Get
             Set
@@ -139,7 +139,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ราคารวมColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37770), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37770), e)
                 End Try
             End Get
             Set
@@ -153,7 +153,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ชำระแล้วColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(37910), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(37910), e)
                 End Try
             End Get
             Set
@@ -167,7 +167,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ค้างชำระColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38052), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38052), e)
                 End Try
             End Get
             Set
@@ -181,7 +181,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.รวมค้างชำระColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38194), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38194), e)
                 End Try
             End Get
             Set
@@ -195,7 +195,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.รวมราคาทั้งหมดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38342), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38342), e)
                 End Try
             End Get
             Set
@@ -209,7 +209,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.รวมชำระแล้วColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38496), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38496), e)
                 End Try
             End Get
             Set
@@ -223,7 +223,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.หมายเหตุColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38644), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38644), e)
                 End Try
             End Get
             Set
@@ -237,7 +237,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.เงินอักษรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38786), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38786), e)
                 End Try
             End Get
             Set
@@ -251,7 +251,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.วันออกColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(38930), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(38930), e)
                 End Try
             End Get
             Set
@@ -265,7 +265,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ภาษีperColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(39068), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(39068), e)
                 End Try
             End Get
             Set
@@ -279,7 +279,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ราคาภาษีColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(39208), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(39208), e)
                 End Try
             End Get
             Set
@@ -293,7 +293,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.ราคาก่อนภาษีColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(39350), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(39350), e)
                 End Try
             End Get
             Set
@@ -307,7 +307,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.จ่ายครั้งนี้Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(39500), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(39500), e)
                 End Try
             End Get
             Set
@@ -321,7 +321,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_Debt_INV.รวมจ่ายครั้งนี้Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(39650), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(39650), e)
                 End Try
             End Get
             Set

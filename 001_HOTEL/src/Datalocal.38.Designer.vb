@@ -10,7 +10,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportFolio2.ราคาก่อนvatColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(44516), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(44516), e)
                 End Try
             End Get
             Set
@@ -24,7 +24,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportFolio2.ตัวอักษรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(44658), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(44658), e)
                 End Try
             End Get
             Set
@@ -224,7 +224,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.ลำดับColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(44794), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(44794), e)
                 End Try
             End Get
             Set
@@ -238,7 +238,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.รหัสColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(44920), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(44920), e)
                 End Try
             End Get
             Set
@@ -252,7 +252,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.NameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45044), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45044), e)
                 End Try
             End Get
             Set
@@ -266,7 +266,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.numColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45168), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45168), e)
                 End Try
             End Get
             Set
@@ -280,7 +280,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.ราคาColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45290), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45290), e)
                 End Try
             End Get
             Set
@@ -294,7 +294,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.ราคารวมColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45414), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45414), e)
                 End Try
             End Get
             Set
@@ -308,7 +308,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.รวมจำนวนColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45544), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45544), e)
                 End Try
             End Get
             Set
@@ -322,7 +322,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.รวมราคาทั้งหมดColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45676), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45676), e)
                 End Try
             End Get
             Set
@@ -336,7 +336,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.หัวColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45820), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45820), e)
                 End Try
             End Get
             Set
@@ -350,7 +350,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.ชื่อลูกค้าColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(45942), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(45942), e)
                 End Try
             End Get
             Set
@@ -364,7 +364,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.ราคาทุนColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(46078), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(46078), e)
                 End Try
             End Get
             Set
@@ -378,7 +378,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.ราคาทุนคูณColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(46208), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(46208), e)
                 End Try
             End Get
             Set
@@ -392,7 +392,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.กำไรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(46344), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(46344), e)
                 End Try
             End Get
             Set
@@ -406,7 +406,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.รวมทุนColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(46468), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(46468), e)
                 End Try
             End Get
             Set
@@ -420,7 +420,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.รวมกำไรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(46596), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(46596), e)
                 End Try
             End Get
             Set
@@ -434,7 +434,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReportSale.เลขที่บิลColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.Decode(46726), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(46726), e)
                 End Try
             End Get
             Set

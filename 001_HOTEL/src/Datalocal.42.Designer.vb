@@ -56,7 +56,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.ชื่อรรColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(53814), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(53814), e)
                 End Try
             End Get
             Set
@@ -70,7 +70,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.วันที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(53944), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(53944), e)
                 End Try
             End Get
             Set
@@ -84,7 +84,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.ลำดับColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54074), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54074), e)
                 End Try
             End Get
             Set
@@ -98,7 +98,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.วันที่เข้าพักColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54202), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54202), e)
                 End Try
             End Get
             Set
@@ -112,7 +112,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.ห้องพักเลขที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54346), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54346), e)
                 End Try
             End Get
             Set
@@ -126,7 +126,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.ชื่อสกุลColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54490), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54490), e)
                 End Try
             End Get
             Set
@@ -140,7 +140,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.สัญชาติColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54624), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54624), e)
                 End Try
             End Get
             Set
@@ -154,7 +154,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.เลขประจำตัวColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54756), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54756), e)
                 End Try
             End Get
             Set
@@ -168,7 +168,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.ที่อยู่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(54896), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(54896), e)
                 End Try
             End Get
             Set
@@ -182,7 +182,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.อาชีพColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(55028), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(55028), e)
                 End Try
             End Get
             Set
@@ -196,7 +196,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.มาจากColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(55156), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(55156), e)
                 End Try
             End Get
             Set
@@ -210,7 +210,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.จะไปที่Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(55284), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(55284), e)
                 End Try
             End Get
             Set
@@ -224,7 +224,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.วันที่ออกColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(55416), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(55416), e)
                 End Try
             End Get
             Set
@@ -238,7 +238,7 @@ Partial Public Class Datalocal
                 Try 
                     Return CType(Me(Me.tableReport_รร_4.หมายเหตุColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetVarMsg(55552), e)
+                    Throw New Global.System.Data.StrongTypingException(HiddenString.GetString(55552), e)
                 End Try
             End Get
             Set

@@ -19,8 +19,8 @@ Partial Public Class FrmBookMain2
     End Sub
 
     Private Sub FrmSaleMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.DateTimePicker1.Value = System.DateTime.Now.Month & HiddenString.Decode(150344) & System.DateTime.Now.Year
-        Me.DateTimePicker2.Value = System.DateTime.Now.Month & HiddenString.Decode(71240) & System.DateTime.DaysInMonth(System.DateTime.Now.Year, System.DateTime.Now.Month) & HiddenString.Decode(71240) & System.DateTime.Now.Year
+        Me.DateTimePicker1.Value = System.DateTime.Now.Month & HiddenString.GetString(150344) & System.DateTime.Now.Year
+        Me.DateTimePicker2.Value = System.DateTime.Now.Month & HiddenString.GetString(71240) & System.DateTime.DaysInMonth(System.DateTime.Now.Year, System.DateTime.Now.Month) & HiddenString.GetString(71240) & System.DateTime.Now.Year
 
         Me.TimeMaxzimize.Enabled = True
     End Sub
@@ -31,17 +31,17 @@ Partial Public Class FrmBookMain2
     Sub Search()
         Cursor = Cursors.WaitCursor
 
-        Dim str As Object = HiddenString.Decode(268056)
+        Dim str As Object = HiddenString.GetString(268056)
         If Tเลขที่.Text <> "" Then
-            str = str & HiddenString.Decode(241200) & Replace(Tเลขที่.Text, "'", "''") & HiddenString.Decode(156372)
+            str = str & HiddenString.GetString(241200) & Replace(Tเลขที่.Text, "'", "''") & HiddenString.GetString(156372)
         End If
         If Tcustname.Text <> "" Then
-            str = str & HiddenString.Decode(266956) & Replace(Tcustname.Text, "'", "''") & HiddenString.Decode(267016) & Replace(Tcustname.Text, "'", "''") & HiddenString.Decode(242956)
+            str = str & HiddenString.GetString(266956) & Replace(Tcustname.Text, "'", "''") & HiddenString.GetString(267016) & Replace(Tcustname.Text, "'", "''") & HiddenString.GetString(242956)
         End If
         If checkbox1.Checked Then
-            str = str & HiddenString.Decode(267078) & DateTimePicker1.Value.Date & HiddenString.Decode(75532) & DateTimePicker2.Value.Date & HiddenString.Decode(252032)
+            str = str & HiddenString.GetString(267078) & DateTimePicker1.Value.Date & HiddenString.GetString(75532) & DateTimePicker2.Value.Date & HiddenString.GetString(252032)
         End If
-        str = str & HiddenString.Decode(267132)
+        str = str & HiddenString.GetString(267132)
 
         ListView1.Items.Clear()
         Dim ds As DataSet = connect(str)
@@ -50,24 +50,24 @@ Partial Public Class FrmBookMain2
         For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
             Dim x As Integer = ListView1.Items.Count
             ListView1.Items.Add(ds.Tables(0).Rows.Count - i)
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241468)))
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(148030)).ToString & HiddenString.Decode(56836) & ds.Tables(0).Rows(i).Item(HiddenString.Decode(148062)).ToString)
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(148112)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241446)), HiddenString.Decode(74584)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241606)), HiddenString.Decode(267180)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(148236)), HiddenString.Decode(59020)))
-            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(267216)), HiddenString.Decode(59020)))
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)))
-            If ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)).ToString = HiddenString.Decode(57118) Then
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(241468)))
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(148030)).ToString & HiddenString.GetString(56836) & ds.Tables(0).Rows(i).Item(HiddenString.GetString(148062)).ToString)
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(148112)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(241446)), HiddenString.GetString(74584)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(241606)), HiddenString.GetString(267180)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(148236)), HiddenString.GetString(59020)))
+            ListView1.Items(x).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(267216)), HiddenString.GetString(59020)))
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(241486)))
+            If ds.Tables(0).Rows(i).Item(HiddenString.GetString(241486)).ToString = HiddenString.GetString(57118) Then
                 ListView1.Items(x).ForeColor = Color.White
                 ListView1.Items(x).BackColor = Color.Red
-            ElseIf ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)).ToString = HiddenString.Decode(57822) Then
+            ElseIf ds.Tables(0).Rows(i).Item(HiddenString.GetString(241486)).ToString = HiddenString.GetString(57822) Then
                 ListView1.Items(x).BackColor = Color.LightGreen
             End If
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(267248)).ToString)
-            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(268154)).ToString)
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(267248)).ToString)
+            ListView1.Items(x).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(268154)).ToString)
 
-            If ds.Tables(0).Rows(i).Item(HiddenString.Decode(241486)).ToString <> HiddenString.Decode(57118) And ds.Tables(0).Rows(i).Item(HiddenString.Decode(148236)) <> ds.Tables(0).Rows(i).Item(HiddenString.Decode(267216)) Then
+            If ds.Tables(0).Rows(i).Item(HiddenString.GetString(241486)).ToString <> HiddenString.GetString(57118) And ds.Tables(0).Rows(i).Item(HiddenString.GetString(148236)) <> ds.Tables(0).Rows(i).Item(HiddenString.GetString(267216)) Then
                 ListView1.Items(x).ForeColor = Color.Blue
             End If
         Next
@@ -83,32 +83,32 @@ Partial Public Class FrmBookMain2
         If ListView1.SelectedItems.Count <> 0 Then
             ListView2.Items.Clear()
             ListView3.Items.Clear()
-            Dim ds As DataSet = connect(HiddenString.Decode(182340) & ListView1.SelectedItems(0).SubItems(1).Text & HiddenString.Decode(58600))
-            Dim ds2 As DataSet = connect(HiddenString.Decode(268186) & ListView1.SelectedItems(0).SubItems(1).Text & HiddenString.Decode(58600))
+            Dim ds As DataSet = connect(HiddenString.GetString(182340) & ListView1.SelectedItems(0).SubItems(1).Text & HiddenString.GetString(58600))
+            Dim ds2 As DataSet = connect(HiddenString.GetString(268186) & ListView1.SelectedItems(0).SubItems(1).Text & HiddenString.GetString(58600))
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 With ListView2
                     Dim n As Integer = .Items.Count
-                    .Items.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(59198)))
+                    .Items.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(59198)))
                     .Items(n).SubItems.Add(i + 1)
-                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(259194)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(259226)), HiddenString.Decode(240152)))
-                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.Decode(230686)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(230458)), HiddenString.Decode(59020)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(259256)), HiddenString.Decode(59020)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(253426)), HiddenString.Decode(150674)))
-                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.Decode(253460)), HiddenString.Decode(150674)))
+                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(259194)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(259226)), HiddenString.GetString(240152)))
+                    .Items(n).SubItems.Add(ds.Tables(0).Rows(i).Item(HiddenString.GetString(230686)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(230458)), HiddenString.GetString(59020)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(259256)), HiddenString.GetString(59020)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(253426)), HiddenString.GetString(150674)))
+                    .Items(n).SubItems.Add(Format(ds.Tables(0).Rows(i).Item(HiddenString.GetString(253460)), HiddenString.GetString(150674)))
                 End With
             Next
             For i As Integer = 0 To ds2.Tables(0).Rows.Count - 1
                 With ListView3
                     Dim n As Integer = .Items.Count
-                    .Items.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(59198)))
+                    .Items.Add(ds2.Tables(0).Rows(i).Item(HiddenString.GetString(59198)))
                     .Items(n).SubItems.Add(i + 1)
-                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(264674)))
-                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(230824)))
-                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(230792)))
-                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(230806)), HiddenString.Decode(59020)))
-                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(HiddenString.Decode(264706)), HiddenString.Decode(59020)))
+                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.GetString(264674)))
+                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.GetString(230824)))
+                    .Items(n).SubItems.Add(ds2.Tables(0).Rows(i).Item(HiddenString.GetString(230792)))
+                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(HiddenString.GetString(230806)), HiddenString.GetString(59020)))
+                    .Items(n).SubItems.Add(Format(ds2.Tables(0).Rows(i).Item(HiddenString.GetString(264706)), HiddenString.GetString(59020)))
                 End With
             Next
         End If

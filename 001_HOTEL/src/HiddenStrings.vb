@@ -1,23 +1,8 @@
 ' Stand-in for the string decoders that the code called under 13 names (its callers now call it).
-' The hidden strings stay hidden: every name returns the same placeholder made from its key.
+' The hidden strings stay hidden: it returns a placeholder made from the key.
 Public Class HiddenString
     Public Shared Function GetString(ByVal key As Integer) As String
         Return "{hidden " & key & "}"
-    End Function
-    Public Shared Function Decode(ByVal key As Integer) As String
-        Return GetString(key)
-    End Function
-    Public Shared Function Lookup(ByVal key As Integer) As String
-        Return GetString(key)
-    End Function
-    Public Shared Function Decrypt(ByVal key As Integer) As String
-        Return GetString(key)
-    End Function
-    Public Shared Function GetText(ByVal key As Integer) As String
-        Return GetString(key)
-    End Function
-    Public Shared Function GetVarMsg(ByVal key As Integer) As String
-        Return GetString(key)
     End Function
 End Class
 
