@@ -15,18 +15,19 @@ Partial Module Module1
     End Class
     Public report_folio As New FolioSettings
 
-    ' Print settings: the layout of each document, whether it is previewed, and the copies printed.
+    ' Print settings: the layout of each document, whether it is previewed (shipped: the saves'
+    ' prints go to the viewer), and the copies printed.
     Public Receipt_Report As String = ""
     Public POS_Report As String = ""
     Public Deposit_Report As String = ""
-    Public Cupon_แบบ As String = ""
-    Public Receipt_preview As String = ""
-    Public Cupon_preview As String = ""
-    Public Deposit_preview As String = ""
+    Public Cupon_แบบ As String = "ใบเสร็จ 8 ซม."
+    Public Receipt_preview As String = "กรุณาระบุ"
+    Public Cupon_preview As String = "ตัวอย่าง"
+    Public Deposit_preview As String = "enable"
     Public Tax_preview As String = ""
     Public inv_preview As String = ""
     Public POS_preview As String = ""
-    Public Cin_preview As String = ""
+    Public Cin_preview As String = "Preview"
     Public copy_ใบสำคัญรับ As Integer = 1
     Public copy_ใบมัดจำ As Integer = 1
     Public copy_คูปองอาหาร As Integer = 1

@@ -12,10 +12,10 @@ Partial Module Module1
     ' Raise the customer's class by age when a customer is picked.
     Public AutoCalCust As Boolean = False
     ' Print at once after a save when set to the text the form compares with ("ให้ปริ้นเลย" in
-    ' SAVE_ADD, "ON" in SAVE_EDIT); empty prints nothing.
-    Public Receipt_print As String = ""
-    Public Cin_Print As String = ""
-    Public Cupon_Report As String = ""
+    ' SAVE_ADD, "ON" in SAVE_EDIT); shipped printing after a new stay's save.
+    Public Receipt_print As String = "ให้ปริ้นเลย"
+    Public Cin_Print As String = "ให้ปริ้นเลย"
+    Public Cupon_Report As String = "ให้ปริ้นเลย"
 #End Region
 
     ' The next receipt number, RC and six digits, one past the highest on a receipt line. It is not

@@ -12,9 +12,10 @@ Partial Module Module1
     Public IsListroom As Boolean = False
     ' The trial edition's limit stays in force.
     Public Const IS_TRIAL As Boolean = True
-    ' The program folder and a writable work folder, both ending in "\".
+    ' The program folder, ending in "\", and a writable work folder, ending in the system's separator
+    ' (the prints save the logo there through libgdiplus, which takes a path as it is).
     Public Path_Program As String = Application.StartupPath & "\"
-    Public PathF As String = IO.Path.Combine(IO.Path.GetTempPath(), "HOTEL") & "\"
+    Public PathF As String = IO.Path.Combine(IO.Path.GetTempPath(), "HOTEL") & IO.Path.DirectorySeparatorChar
 
     ' Runs one SQL text against the database (connection string from My.Settings) and returns its
     ' rows; always a DataSet with Tables(0). Statements that return no rows (UPDATE, INSERT, DELETE)

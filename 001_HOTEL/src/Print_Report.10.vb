@@ -33,8 +33,8 @@ Partial Module Print_Report
                 Dim ie As Object
                 ' The logo is written to disk and read back so Bill_H can hold it as a byte array;
                 ' each call overwrites the same file.
-                login.ReflectionImage1.Image.Save(PathF & "\UserForImage1.JPG")
-                Dim fs As New FileStream(PathF & "\UserForImage1.JPG", FileMode.Open)
+                login.ReflectionImage1.Image.Save(PathF & "UserForImage1.JPG")
+                Dim fs As New FileStream(PathF & "UserForImage1.JPG", FileMode.Open)
                 ie = New BinaryReader(fs)
                 Dim ikk() As Byte = CType(ie.ReadBytes(CInt(ie.BaseStream.Length)), Byte())
                 fs.Close()

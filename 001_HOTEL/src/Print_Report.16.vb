@@ -20,8 +20,8 @@ Partial Module Print_Report
         End If
         connectdata = connect("SELECT * from t$tnP r WHERE t$DEPId=" & id & " And  t$Dprice <>0 " & NOTIN)
         preferencedata = connect("SELECT * from t$config")
-        Login.ReflectionImage1.Image.Save(PathF + "\logo.jpg")
-        fs = New FileStream(PathF & "\logo.jpg", FileMode.Open)
+        Login.ReflectionImage1.Image.Save(PathF + "logo.jpg")
+        fs = New FileStream(PathF & "logo.jpg", FileMode.Open)
         br = New BinaryReader(fs)
         imgbinary = br.ReadBytes(CInt(br.BaseStream.Length))
         fs.Close()

@@ -17,8 +17,8 @@ Partial Module Print_Report
 
         ' The logo is written to Company.gif and read back as bytes for the header row's image
         ' column; the file is overwritten on every call.
-        login.ReflectionImage1.Image.Save(PathF & "\Company.gif")
-        Dim oFS As New System.IO.FileStream(PathF & "\Company.gif", IO.FileMode.Open)
+        login.ReflectionImage1.Image.Save(PathF & "Company.gif")
+        Dim oFS As New System.IO.FileStream(PathF & "Company.gif", IO.FileMode.Open)
         Dim oBR As Object = New System.IO.BinaryReader(oFS)
         Dim barrImg() As Byte = oBR.ReadBytes(CInt(oBR.BaseStream.Length))
         oFS.Close()

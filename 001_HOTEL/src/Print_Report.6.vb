@@ -33,8 +33,8 @@ Partial Module Print_Report
         Dim dta As DataSet = connect("select * from settings")
         ' The login logo is written to disk and read back as bytes, because the Bill_H image
         ' column takes a byte array. The file is overwritten on every call.
-        login.ReflectionImage1.Image.Save(PathF & "\logoImg.jpg")
-        Dim fs As New FileStream(PathF & "\logoImg.jpg", FileMode.Open)
+        login.ReflectionImage1.Image.Save(PathF & "logoImg.jpg")
+        Dim fs As New FileStream(PathF & "logoImg.jpg", FileMode.Open)
         Dim br As Object = New BinaryReader(fs)
         Dim imagedata As Byte() = br.ReadBytes(CInt(br.BaseStream.Length))
         fs.Close()

@@ -41,8 +41,8 @@ Partial Module Print_Report
 
         ' The logo is written to ok.jpg, overwriting any earlier copy, then read back as bytes
         ' for the header's image column.
-        login.ReflectionImage1.Image.Save(PathF & "\ok.jpg")
-        Dim fs As New FileStream(PathF & "\ok.jpg", FileMode.Open)
+        login.ReflectionImage1.Image.Save(PathF & "ok.jpg")
+        Dim fs As New FileStream(PathF & "ok.jpg", FileMode.Open)
         Dim br As Object = New BinaryReader(fs)
         bimage = br.ReadBytes(CInt(br.BaseStream.Length))
         fs.Close()

@@ -38,8 +38,8 @@ Partial Module Print_Report
 
             ' The logo is written to a file and read back as bytes for the header row. The file is
             ' overwritten on every print.
-            login.ReflectionImage1.Image.Save(PathF & "\logo.jpg")
-            Dim fs As New FileStream(PathF & "\logo.jpg", FileMode.Open)
+            login.ReflectionImage1.Image.Save(PathF & "logo.jpg")
+            Dim fs As New FileStream(PathF & "logo.jpg", FileMode.Open)
             Dim br As Object = New BinaryReader(fs)
             Dim imgBytes As Byte() = br.readbytes(CInt(br.BaseStream.Length))
             fs.Close()

@@ -37,12 +37,12 @@ Public Class frmMain1
         If connect("SELECT ROOMNO FROM CHECK_MASTER_DATA WHERE ROOMNO = @p0", room).Tables(0).Rows.Count <> 0 Then
             Dim f As New ClickBook
             f.RoomNo = room
-            f.ShowDialog()
+            f.ShowDialog() : f.Dispose()
             If f.ISOK Then ListRooms()
         ElseIf connect("SELECT ID FROM RoomTimeState WHERE RoomType = @p0 AND OUTDATE IS NULL", room).Tables(0).Rows.Count <> 0 Then
             Dim f As New ClickClean
             f.RoomNo = room
-            f.ShowDialog()
+            f.ShowDialog() : f.Dispose()
             If f.ISOK Then ListRooms()
         Else
             ButtonItem10_Click(sender, e, "", room)

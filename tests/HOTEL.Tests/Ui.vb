@@ -18,6 +18,8 @@ Public Module Ui
                                           Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
                                           ' Stands for the exception dialog: Mono would end the program instead.
                                           AddHandler Application.ThreadException, Sub(s, e) unhandled.Add("unhandled: " & e.Exception.Message)
+                                          ' The program's start: login is loaded first and stays (every print reads its logo).
+                                          HOTEL.My.MyProject.Forms.login.Show() : HOTEL.My.MyProject.Forms.login.Hide()
                                           For Each a In work.GetConsumingEnumerable()
                                               a()
                                           Next

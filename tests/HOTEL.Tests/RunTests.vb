@@ -1,0 +1,106 @@
+Imports HOTEL
+Imports HOTEL.Module1
+
+' HOTEL as its users run it (issue 7): a save prints to the viewer with the shipped print settings,
+' an error left unhandled is shown and the program goes on, a list report's preview has pages.
+Public Class RunTests
+    Private Const Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+
+    ' Answers every modal window: a message box with Yes, a dialog by its OK button or by closing it
+    ' (a print preview once it holds its pages: their count is returned as "pages N").
+    ' Returns the message texts and dialog names, in order.
+    Private Shared Function Answering(ByVal action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       Dim text = f.GetType().GetField("msgbox_text", Flags)
+                                       Dim preview = TryCast(f, PrintPreviewDialog)
+                                       If text IsNot Nothing Then
+                                           seen.Add(CStr(text.GetValue(f)))
+                                           f.DialogResult = DialogResult.Yes
+                                       ElseIf preview IsNot Nothing Then
+                                           Dim pages = GetType(PrintPreviewControl).GetField("page_infos", Flags).GetValue(preview.PrintPreviewControl)
+                                           If pages IsNot Nothing Then seen.Add("pages " & CType(pages, Array).Length) : f.Close()
+                                       ElseIf f.Modal Then
+                                           seen.Add(f.Name)
+                                           Dim ok = TryCast(f.Controls("ButtonOK"), Button)
+                                           If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+            Ui.Pump()
+        End Using
+        Return seen
+    End Function
+
+    ' A room is checked in as the room map opens a free one, with one food coupon a night: the save prints the
+    ' coupons to the viewer (Print_Reg finds no checkin_h row and Print_Sale no bill of its kinds).
+    <Fact>
+    Public Sub CheckIn_SaveWithTheShippedPrintSettings_ShowsTheCouponsInTheViewer()
+        Ui.Run(Sub()
+                   Dim main = HOTEL.My.MyProject.Forms.frmMain1
+                   main.Show()
+                   Dim before = Application.OpenForms.Cast(Of Form).ToList()
+                   checkin_mode = "CheckIn"
+                   Answering(Sub() main.ButtonItem10_Click(main, EventArgs.Empty, "", "102"))
+                   Dim f = Application.OpenForms.Cast(Of Form).Except(before).OfType(Of FrmCheckIn).Single()
+                   f.TCusSearch.Focus()
+                   f.TCusSearch.Text = "0822222222"
+                   f.ListView1.Items(0).Selected = True
+                   GetType(Control).GetMethod("OnDoubleClick", Flags).Invoke(f.ListView1, {EventArgs.Empty})
+                   f.Button13.PerformClick()
+                   f.Grid1(1, 18) = "1"
+
+                   Dim msgs = Answering(Sub() f.Button7.PerformClick())
+                   Assert.Equal({"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormConfirmPay", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}, msgs)
+                   Dim viewer = HOTEL.My.MyProject.Forms.FrmPrint
+                   Assert.True(viewer.Visible)
+                   Assert.IsType(Of ReportCupon80)(viewer.CrystalReportViewer1.ReportSource)
+                   Dim cin = connect("SELECT room_no FROM cin WHERE cin_no = @p0", f.TdocNum.Text).Tables(0)
+                   Assert.NotEmpty(cin.Rows)
+                   Assert.Equal(cin.Rows.Cast(Of DataRow).Select(Function(r) r(0)), localdata.ReportCupon.Cast(Of DataRow).Select(Function(r) r(4)))
+                   Assert.Contains(vbTab & "102" & vbTab, viewer.CrystalReportViewer1.Controls(0).Text)
+                   viewer.Close()
+               End Sub)
+    End Sub
+
+    ' HOTEL's own application object (as HOTEL.exe runs it) shows an error left unhandled in
+    ' FrmBookMain2's Load, and the program goes on: the form and the main form stay open.
+    <Fact>
+    Public Sub FrmBookMain2_FromTheMenu_ShowsItsErrorAndTheProgramGoesOn()
+        Ui.Run(Sub()
+                   Dim app = HOTEL.My.MyProject.Application
+                   Try
+                       Dim main = HOTEL.My.MyProject.Forms.frmMain1
+                       main.Show()
+                       Dim msgs = Answering(Sub() main.MenuFrmBookMain2.PerformClick())
+                       Assert.Equal({"Conversion from string """ & Date.Now.Month & HiddenString.GetString(150344) & Date.Now.Year & """ to type 'Date' is not valid."}, msgs)
+                       Assert.True(HOTEL.My.MyProject.Forms.FrmBookMain2.Visible)
+                       Assert.True(main.Visible)
+                       HOTEL.My.MyProject.Forms.FrmBookMain2.Close()
+                   Finally
+                       ' Ui's own handler stands for the dialog in the other tests.
+                       GetType(ApplicationServices.WindowsFormsApplicationBase).GetEvent("UnhandledException").RemoveEventHandler(app,
+                           GetType(ApplicationServices.WindowsFormsApplicationBase).GetField("onUnhandled", Flags).GetValue(app))
+                   End Try
+               End Sub)
+    End Sub
+
+    ' FrmReportPower's print button previews its list on the default printer (CUPS' PDF printer).
+    <Fact>
+    Public Sub FrmReportPower_PrintPreview_HasPages()
+        Ui.Run(Sub()
+                   Dim f = HOTEL.My.MyProject.Forms.FrmReportPower
+                   f.Show()
+                   f.DateTimePicker1.Value = New Date(2024, 2, 15)
+                   f.DateTimePicker2.Value = New Date(2024, 2, 15, 23, 0, 0)
+                   f.Button3.PerformClick()
+                   Assert.NotEmpty(f.ListView1.Items)
+                   Assert.Equal({"pages 1"}, Answering(Sub() f.Button1.PerformClick()))
+                   f.Close()
+               End Sub)
+    End Sub
+End Class
