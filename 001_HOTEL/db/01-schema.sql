@@ -353,11 +353,6 @@ CREATE TABLE [Customers] (
     [Tcontry] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- INVs: FrmCheckIn.4.vb:131-139
-CREATE TABLE [INVs] (
-    [INV_ID] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
 -- ACC_hd: FrmCheckIn.5.vb:11-33,86-124,153-160
 -- note: BILL_CN = BILL | BILLSUB | BILLDEP. room_type/doc_ug/doc_rat land in grid columns that sum() runs CDec over, hence numeric.
 CREATE TABLE [ACC_hd] (
@@ -578,13 +573,6 @@ CREATE TABLE [tb_customers] (
     [c_contry] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_rooms: FrmCheckIn.8.vb:98
--- note: r_status = N'ว่าง' means free.
-CREATE TABLE [tb_rooms] (
-    [room_no] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [r_status] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
 -- MONEY_PAYTEMP: FrmCheckIn.9.vb:59
 CREATE TABLE [MONEY_PAYTEMP] (
     [BookingNo] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -687,21 +675,6 @@ CREATE TABLE [documentnumber] (
 
 -- document: FrmCheckIn.10.vb:76-78
 CREATE TABLE [document] (
-    [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- created: FrmCheckIn.10.vb:76 (DELETE created FROM document)
-CREATE TABLE [created] (
-    [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- Exdate: FrmCheckIn.10.vb:77
-CREATE TABLE [Exdate] (
-    [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- guest: FrmCheckIn.10.vb:78
-CREATE TABLE [guest] (
     [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 

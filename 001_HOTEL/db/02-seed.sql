@@ -17,7 +17,7 @@ INSERT INTO [A_SETTING_ROOMBOOK_SETTING] ([btype],[DoctypeRoom],[RoomPrice]) VAL
 INSERT INTO [ข้อมูลสินค้า] ([goodid],[customer_type],[price],[ชั่วโมง],[ล่วงหน้า]) VALUES
     (N'STD',N'ลูกค้าทั่วไป',800,300,700),(N'STD',N'เอเย่นต์',700,300,600),(N'DLX',N'ลูกค้าทั่วไป',1200,400,1000),(N'DLX',N'เอเย่นต์',1000,400,900);
 INSERT INTO [a_customer_type] ([customer_typemain],[customer_type]) VALUES (N'ลูกค้าทั่วไป',N'ลูกค้าทั่วไป'),(N'บริษัท',N'เอเย่นต์');
-INSERT INTO [tb_rooms] ([room_no],[r_status]) VALUES (N'101',N'ว่าง'),(N'102',N'ว่าง'),(N'201',N'ว่าง');
+INSERT INTO [Rooms] ([Roomname],[Room_Status]) VALUES (N'101',N'ว่าง'),(N'102',N'ว่าง'),(N'201',N'ว่าง');
 INSERT INTO [Room] ([RoomNO],[RoomTypeID],[Price],[Pic],[PromotionID],[CusType],[Hide],[Namephong]) VALUES
     (N'101',N'STD',800,0,1,N'ลูกค้าทั่วไป',0,N'101'),(N'102',N'STD',800,0,1,N'ลูกค้าทั่วไป',0,N'102'),(N'201',N'DLX',1200,0,1,N'ลูกค้าทั่วไป',0,N'201');
 INSERT INTO [Customers] ([CUS_ID],[CUS_FNAME],[CUS_LNAME],[CUS_TELHOME],[bankname]) VALUES (N'CU0001',N'สมชาย',N'ใจดี',N'0812345678',N'0');
@@ -37,7 +37,7 @@ INSERT INTO [TABLE_CUSTOMER] ([cusID],[name],[tel],[fax],[address],[typeprice]) 
 INSERT INTO [_rooms_master] ([No],[Aprice],[Bprice],[nomalPrice]) VALUES (N'101',700,750,800),(N'102',700,750,800),(N'201',1000,1100,1200);
 
 -- FrmBookMain2.2.vb: the status texts the code compares with.
-INSERT INTO [TMP_ROOM] ([CODE],[STATUS]) VALUES (N'BK-0000001',N'จอง'),(N'BK-0000002',N'ยกเลิกการจอง'),(N'BK-0000003',N'เช็คอิน');
+INSERT INTO [TMP_ROOM] ([CODE],[STATUS]) VALUES (N'1',N'จอง'),(N'2',N'ยกเลิกการจอง'),(N'3',N'เช็คอิน');
 
 -- ClickClean.vb / ClickBook.vb
 INSERT INTO [RoomState] ([ID],[RoomNo],[Money]) VALUES (1,N'101',100);

@@ -28,3 +28,15 @@ INSERT INTO [Customers] ([CUS_ID],[CUS_FNAME],[CUS_LNAME],[CUS_TELHOME],[banknam
 INSERT INTO [Tb_customer] ([C_ID],[c_no],[c_name],[c_blood1],[C_class],[c_mainlevel],[c_phone],[companyemail],[c_IDCard])
     VALUES (N'CU0101',N'CU0101',N'สมหญิง',N'รักดี',N'ลูกค้าทั่วไป',N'ลูกค้าทั่วไป',N'0822222222',N'0','2024-01-01');
 INSERT INTO [tb_customers] ([c_id],[c_name],[c_name2],[tel]) VALUES (N'CU0101',N'สมหญิง',N'รักดี',N'0822222222');
+
+-- FrmCheckIn's new guest (FrmCheckInSupper.vb SAVE_CUST) writes the workplace name (Tw) too.
+ALTER TABLE [customer] ADD [name_w] NVARCHAR(255) NOT NULL DEFAULT N'';
+GO
+-- The document numbers the check-in saves store (BOOK.book_no), which GET_DOC (FrmCheckIn.4.vb) reads on.
+CREATE VIEW [INVs] AS SELECT [book_no] AS [INV_ID] FROM [BOOK];
+GO
+-- A room's state (the room map, SAVE_ADD's check, FormSearchRoomsCin2): taken (จอง) while a saved stay
+-- holds tonight (BOOK_LISTROOM), else what Rooms records (SAVE_EDIT sets IN; the seed ว่าง = free).
+CREATE VIEW [tb_rooms] AS SELECT [Roomname] AS [room_no], CASE WHEN EXISTS (SELECT * FROM [BOOK_LISTROOM] b
+    WHERE b.[room_no] = [Rooms].[Roomname] AND DATEDIFF(day, b.[Chk_date], GETDATE()) = 0) THEN N'จอง' ELSE [Room_Status] END AS [r_status] FROM [Rooms];
+GO

@@ -11,9 +11,9 @@ Public Class FrmAddBook
     Private Sub FrmAddBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TroomNo.Text = ""
         If EDIT_ID = "" Then
-            ' The next number after the highest one, e.g. BK-0000003 gives BK-0000004.
-            Dim last As Object = connect("SELECT MAX([CODE]) FROM [TMP_ROOM]").Tables(0).Rows(0)(0)
-            TbookNo.Text = "BK-" & Format(If(IsDBNull(last), 0, CInt(Mid(last, 4))) + 1, "0000000")
+            ' The next number after the highest one, e.g. 3 gives 4 (the check-in reads numbers).
+            Dim last As Object = connect("SELECT MAX(CAST([CODE] AS INT)) FROM [TMP_ROOM]").Tables(0).Rows(0)(0)
+            TbookNo.Text = If(IsDBNull(last), 0, last) + 1
         Else
             TbookNo.Text = EDIT_ID
             Dim ds As DataSet = connect("SELECT [ROOMNO] FROM [CHECK_MASTER_DATA] WHERE [LOGID]=@p0", EDIT_ID)

@@ -73,12 +73,12 @@ Partial Public Class FrmCheckIn
             ' LIKE removes the sub-numbers of this document. For a document A100, that means
             ' A100-1, A100-2 and so on.
             connect("DELETE FROM documentnumber WHERE invoicenumber LIKE '" & SqlText(TdocNum.Text) & "-%'")
-            connect("DELETE created FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
-            connect("DELETE Exdate FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
-            connect("DELETE guest FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
+            connect("DELETE FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
+            connect("DELETE FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
+            connect("DELETE FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
             ' The old payment rows must be deleted before the rebind below. In the other order,
             ' the rows just tagged with this invoice would be removed.
-            connect("DELETE * FROM sir_pay WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
+            connect("DELETE FROM sir_pay WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
             ' Payment rows held under tmp_no are attached to this invoice and customer.
             connect("UPDATE sir_pay SET invoicenumber='" & SqlText(TdocNum.Text) & "',cus_id='" & SqlText(CUSTOMER_ID) & "' WHERE sir_pay='" & SqlText(tmp_no) & "'")
 

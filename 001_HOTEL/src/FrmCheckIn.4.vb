@@ -125,10 +125,10 @@ Partial Public Class FrmCheckIn
     End Sub
 
     Function GET_DOC() As String
-        ' Takes the text-highest INV_ID that starts with IV or BB and has the current year before
-        ' a dash. Only the part after the first dash is counted on, and CInt throws if that part
-        ' is not a number.
-        Dim cc As DataSet = connect("SELECT TOP 1 INV_ID from INVs where INV_ID LIKE '" & "IV" & "%" & Date.Now.Year & "-%' or INV_ID LIKE '" & "BB" & "%" & Date.Now.Year & "-%' ORDER BY INV_ID DESC")
+        ' Takes the text-highest INV_ID that starts with IV or BB and the current year (as Format
+        ' writes it) before a dash. Only the part after the first dash is counted on, and CInt
+        ' throws if that part is not a number.
+        Dim cc As DataSet = connect("SELECT TOP 1 INV_ID from INVs where INV_ID LIKE '" & "IV" & Format(Date.Now, "yyyy") & "%-%' or INV_ID LIKE '" & "BB" & Format(Date.Now, "yyyy") & "%-%' ORDER BY INV_ID DESC")
         If cc.Tables(0).Rows.Count = 0 Then
             Return "IV" & Format(Date.Now, "yyyyMM") & Format(1, "-0000")
         Else

@@ -127,7 +127,7 @@ Partial Public Class FrmCheckIn
                             If CDate(Grid1(i, 4)).Date = CDate(Grid1(i, 5)).Date Then
                                 step_day = 1
                             ElseIf (CDate(Grid1(i, 4)).Date <> CDate(Grid1(i, 5)).Date) Then
-                                If (CDec(Format(Grid1(i, 4), "dd")) >= 0 And CDec(Format(Grid1(i, 4), "dd")) <= CHK_IN_Before) Then
+                                If (CDec(Format(Grid1(i, 4), "HHmm")) >= 0 And CDec(Format(Grid1(i, 4), "HHmm")) <= CHK_IN_Before) Then
                                     step_day = step_day + 1
                                 End If
 
@@ -140,7 +140,7 @@ Partial Public Class FrmCheckIn
 
 
                         Dim CUR_DATE As Date = Grid1(i, 4)
-                        If (CDec(Format(Grid1(i, 4), "dd")) >= 0 And CDec(Format(Grid1(i, 4), "dd")) <= CHK_IN_Before) Then
+                        If (CDec(Format(Grid1(i, 4), "HHmm")) >= 0 And CDec(Format(Grid1(i, 4), "HHmm")) <= CHK_IN_Before) Then
                             CUR_DATE = CUR_DATE.AddDays(-1)
                         End If
                         Dim NEXTDATE As Date = CUR_DATE.AddMonths(1)
@@ -162,7 +162,7 @@ Partial Public Class FrmCheckIn
 
                     For j As Integer = 0 To step_day
                         Dim U_date As Date = Grid1(i, 4)
-                        If (CDec(Format(Grid1(i, 4), "dd")) >= 0 And CDec(Format(Grid1(i, 4), "dd")) <= CHK_IN_Before) Then
+                        If (CDec(Format(Grid1(i, 4), "HHmm")) >= 0 And CDec(Format(Grid1(i, 4), "HHmm")) <= CHK_IN_Before) Then
                             U_date = U_date.AddDays(-1)
                         End If
 

@@ -27,39 +27,39 @@ Partial Public Class FrmCheckIn
         ' written as text in the current culture's format.
         Sql = "INSERT INTO  [customer]  " & _
                          "            ([code_cus] " & _
+                         "           ,[cus_id] " & _
                          "           ,[name_cus] " & _
                          "           ,[name_cus2] " & _
                          "           ,[type_cus] " & _
                          "           ,[Email] " & _
                          "           ,[IDC] " & _
-                         "           ,[road_c] " & _
-                         "           ,[soi_c] " & _
                          "           ,[moo_c] " & _
-                         "           ,[tel_c] " & _
-                         "           ,[fax_c] " & _
+                         "           ,[soi_c] " & _
+                         "           ,[road_c] " & _
                          "           ,[tambon_c] " & _
                          "           ,[amphore_c] " & _
                          "           ,[province_c] " & _
                          "           ,[code_post_c] " & _
-                         "           ,[tax_id_c] " & _
+                         "           ,[tel_c] " & _
+                         "           ,[fax_c] " & _
+                         "           ,[name_w] " & _
                          "           ,[IDw] " & _
-                         "           ,[road_w] " & _
-                         "           ,[soi_w] " & _
                          "           ,[moo_w] " & _
-                         "           ,[tel_w] " & _
-                         "           ,[fax_w] " & _
+                         "           ,[soi_w] " & _
+                         "           ,[road_w] " & _
                          "           ,[tambon_w] " & _
                          "           ,[amphore_w] " & _
                          "           ,[province_w] " & _
                          "           ,[code_post_w] " & _
-                         "           ,[tax_in_w] " & _
-                         "           ,[country_w] " & _
+                         "           ,[tel_w] " & _
+                         "           ,[fax_w] " & _
                          "           ,[adddate] " & _
                          "           ,[main_type] " & _
                          "           ,[perfix] " & _
                          "           ,[sex] " & _
                          "           ,[idcard] " & _
                          "           ,[country] " & _
+                         "           ,[tax_in_w] " & _
                          "           ) " & _
                          "     VALUES " & _
                          "           ( " & nwId & _

@@ -28,7 +28,7 @@ Partial Public Class FrmCheckIn
             ' Backslashes and single quotes are doubled so the typed value stays inside the quoted
             ' literal of the query.
             Dim sxSql As String = CStr(sx).Replace("\", "\\").Replace("'", "''")
-            Dim d As DataSet = connect("SELECT cus_id,perfix,name1,name2,card_id,legal_person_type,type,email,sex,contry,no,moo,soi,road,tambon,ampore,province,zipcode,tel,fax  FROM `customer` WHERE `card_id` = '" & sxSql & "' ")
+            Dim d As DataSet = connect("SELECT * FROM customer WHERE card_id = '" & sxSql & "' ")
 
 
 
