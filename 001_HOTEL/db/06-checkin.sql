@@ -29,6 +29,14 @@ INSERT INTO [Tb_customer] ([C_ID],[c_no],[c_name],[c_blood1],[C_class],[c_mainle
     VALUES (N'CU0101',N'CU0101',N'สมหญิง',N'รักดี',N'ลูกค้าทั่วไป',N'ลูกค้าทั่วไป',N'0822222222',N'0','2024-01-01');
 INSERT INTO [tb_customers] ([c_id],[c_name],[c_name2],[tel]) VALUES (N'CU0101',N'สมหญิง',N'รักดี',N'0822222222');
 
+-- A guest FrmCheckIn's ID look-up (ButtonX5, frmCheckIn.14.vb) finds by national ID.
+INSERT INTO [customer] ([cus_id],[name1],[name2],[card_id],[tel]) VALUES (N'CU0102',N'สมศรี',N'มีสุข',N'3100100123456',N'0833333333');
+-- A bill FrmCheckIn opens (EDIT_ID = BL-0001, LoadBill) and checks in (SAVE_EDIT): room 301 at 800.
+INSERT INTO [ACC_hd] ([id],[BILL_CN],[doc_ac],[doc_cus]) VALUES (1,N'BILL',N'BL-0001',N'CU0101');
+INSERT INTO [ACC_hd] ([id],[BILL_CN],[doc_ac],[room_id],[doc_ro],[doc_st],[doc_ug],[doc_rat],[doc_rm]) VALUES (2,N'BILLSUB',N'BL-0001',N'301',N'STD',N'FC',800,1,800);
+INSERT INTO [customer_m] ([cus_id],[cus_name]) VALUES (N'CU0101',N'สมหญิง');
+INSERT INTO [SHOWHISTORY] ([invoicenumber],[works],[stid],[productid]) VALUES (N'BL-0001',1,N'301',N'STD');
+
 -- FrmCheckIn's new guest (FrmCheckInSupper.vb SAVE_CUST) writes the workplace name (Tw) too.
 ALTER TABLE [customer] ADD [name_w] NVARCHAR(255) NOT NULL DEFAULT N'';
 GO
@@ -36,7 +44,9 @@ GO
 CREATE VIEW [INVs] AS SELECT [book_no] AS [INV_ID] FROM [BOOK];
 GO
 -- A room's state (the room map, SAVE_ADD's check, FormSearchRoomsCin2): taken (จอง) while a saved stay
--- holds tonight (BOOK_LISTROOM), else what Rooms records (SAVE_EDIT sets IN; the seed ว่าง = free).
-CREATE VIEW [tb_rooms] AS SELECT [Roomname] AS [room_no], CASE WHEN EXISTS (SELECT * FROM [BOOK_LISTROOM] b
-    WHERE b.[room_no] = [Rooms].[Roomname] AND DATEDIFF(day, b.[Chk_date], GETDATE()) = 0) THEN N'จอง' ELSE [Room_Status] END AS [r_status] FROM [Rooms];
+-- holds tonight's night (BOOK_LISTROOM), or last night's until check-out (CHK_Out 12:00), else what Rooms
+-- records (SAVE_EDIT sets IN; the seed ว่าง = free).
+CREATE VIEW [tb_rooms] AS SELECT [Roomname] AS [room_no], CASE WHEN EXISTS (SELECT * FROM [BOOK_LISTROOM] b WHERE b.[room_no] = [Rooms].[Roomname]
+    AND (DATEDIFF(day, b.[Chk_date], GETDATE()) = 0 OR DATEDIFF(day, b.[Chk_date], GETDATE()) = 1 AND DATEPART(hour, GETDATE()) < 12))
+    THEN N'จอง' ELSE [Room_Status] END AS [r_status] FROM [Rooms];
 GO

@@ -56,7 +56,7 @@ Public Class BookingTests
     <Fact>
     Public Sub ClickBook_CancelsTheRoomsBooking()
         Ui.Run(Sub()
-                   connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='BK-0000001'")
+                   connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='1'")
                    Dim f As New HOTEL.ClickBook
                    f.RoomNo = "102"
                    Dim seen = Modal(Sub() f.ShowDialog(), Steps("ClickBook", Sub(w) f.ButtonX3.PerformClick()))
@@ -64,23 +64,7 @@ Public Class BookingTests
                    Assert.Equal("เลขที่ห้อง 102", f.Text)
                    Assert.True(f.ISOK)
                    Assert.False(CodeErr)
-                   Assert.Equal({"ยกเลิกการจอง"}, Rows("SELECT [STATUS] FROM [TMP_ROOM] WHERE [CODE]='BK-0000001'"))
-               End Sub)
-    End Sub
-
-    ' The check-in form looks the code up in its own bookings (book_room, numbered), which the
-    ' room map's booking codes are not among: it says so and starts blank.
-    <Fact>
-    Public Sub ClickBook_HandsTheBookingToTheCheckIn()
-        Ui.Run(Sub()
-                   Dim f As New HOTEL.ClickBook
-                   f.RoomNo = "102"
-                   Dim before = Application.OpenForms.Cast(Of Form).ToList()
-                   Assert.Equal({"ClickBook", "หมายเลขจอง BK-0000001"}, Modal(Sub() f.ShowDialog(), Steps("ClickBook", Sub(w) f.ButtonX2.PerformClick())))
-                   Dim checkIn As HOTEL.FrmCheckIn = Application.OpenForms.Cast(Of Form).Except(before).Single()
-                   Assert.Equal("CheckIn", checkin_mode)
-                   Assert.False(f.Visible)
-                   checkIn.Close()
+                   Assert.Equal({"ยกเลิกการจอง"}, Rows("SELECT [STATUS] FROM [TMP_ROOM] WHERE [CODE]='1'"))
                End Sub)
     End Sub
 
@@ -96,7 +80,7 @@ Public Class BookingTests
                                                   w.Close()
                                               End Sub)
                    Assert.Equal({"ClickBook", "FrmAddBook2"}, Modal(Sub() f.ShowDialog(), answers))
-                   Assert.Equal("BK-0000001", entry.TbookNo.Text)
+                   Assert.Equal("1", entry.TbookNo.Text)
                    Assert.Equal("102", entry.TroomNo.Text)
                    Assert.True(f.ISOK)
                End Sub)
@@ -286,16 +270,16 @@ Public Class BookingTests
     <Fact>
     Public Sub FrmBookMain2_ConfirmsTheRoomUse()
         Ui.Run(Sub()
-                   connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='BK-0000001'")
-                   Dim f = OpenBookMain2("BK-0000001")
+                   connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='1'")
+                   Dim f = OpenBookMain2("1")
                    Dim seen = Modal(Sub()
                                         f.ListView1.Items(0).Selected = True
                                         f.ButtonItem1.PerformClick()
                                     End Sub, NoWindows())
                    Assert.Contains("ต้องการยืนยันการใช้หรือไม่" & vbNewLine & "ยืนยันการใช้ห้อง", seen)
                    Assert.Contains("เรียบร้อย", seen)
-                   Assert.Equal({"ยืนยันการใช้ห้อง"}, Rows("SELECT [STATUS] FROM [TMP_ROOM] WHERE [CODE]='BK-0000001'"))
-                   Assert.Equal({"ผู้เข้าพัก"}, Rows("SELECT [STATUS] FROM [TMP_BOOKING_INFO] WHERE [BOOKING_NO]='BK-0000001'"))
+                   Assert.Equal({"ยืนยันการใช้ห้อง"}, Rows("SELECT [STATUS] FROM [TMP_ROOM] WHERE [CODE]='1'"))
+                   Assert.Equal({"ผู้เข้าพัก"}, Rows("SELECT [STATUS] FROM [TMP_BOOKING_INFO] WHERE [BOOKING_NO]='1'"))
                    f.Close()
                End Sub)
     End Sub
@@ -303,7 +287,7 @@ Public Class BookingTests
     <Fact>
     Public Sub FrmBookMain2_EntersANewBooking()
         Ui.Run(Sub()
-                   Dim f = OpenBookMain2("BK-0000001")
+                   Dim f = OpenBookMain2("1")
                    Dim no = ""
                    Dim seen = Modal(Sub() f.ButtonCancel.PerformClick(), Steps("FrmAddBook2", Sub(w)
                                                                                                   Dim b As HOTEL.FrmAddBook = w
@@ -322,19 +306,19 @@ Public Class BookingTests
     <Fact>
     Public Sub FrmBookMain2_ShowsTheInvoiceOfABooking_ButNotOfACancelledOne()
         Ui.Run(Sub()
-                   connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='BK-0000001'")
-                   Dim f = OpenBookMain2("BK-0000002")
+                   connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='1'")
+                   Dim f = OpenBookMain2("2")
                    Assert.Contains("ท่านได้ยกเลิกการจอง", Modal(Sub()
                                                                   f.ListView1.Items(0).Selected = True
                                                                   f.ButtonItem4.PerformClick()
                                                               End Sub, NoWindows()))
-                   f.ListView1.Items(0).SubItems(1).Text = "BK-0000001"
+                   f.ListView1.Items(0).SubItems(1).Text = "1"
                    Dim inv As HOTEL.FormBookingInvoice = Nothing
                    Modal(Sub() f.ButtonItem4.PerformClick(), Steps("FormBookingInvoice", Sub(w)
                                                                                             inv = w
                                                                                             w.Close()
                                                                                         End Sub))
-                   Assert.Equal({"BK-0000001", "จอง"}, {inv.LabelNo.Text, inv.LabelStatus.Text})
+                   Assert.Equal({"1", "จอง"}, {inv.LabelNo.Text, inv.LabelStatus.Text})
                    f.Close()
                End Sub)
     End Sub

@@ -32,7 +32,7 @@ Public Class CheckInTests
     End Function
 
     ' Finds the returning guest by phone and picks the one match, as a double-click on the list does.
-    Private Shared Sub PickGuest(ByVal f As FrmCheckIn, ByVal phone As String)
+    Friend Shared Sub PickGuest(ByVal f As FrmCheckIn, ByVal phone As String)
         f.TCusSearch.Focus()
         f.TCusSearch.Text = phone
         f.ListView1.Items(0).Selected = True
