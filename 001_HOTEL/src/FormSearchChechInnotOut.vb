@@ -21,7 +21,7 @@ Public Class FormSearchChechInnotOut
             sqlInsert &= " and Customers.CustomerName2 like N'" & Replace(TextBox2.Text, "'", "''") & "'"
         End If
 
-        Dim ds As DataSet = connect("SELECT In_Out,CheckTime,Item.Roomdate,Room,CustomerNO,Customers.CustomerName1,Customers.CustomerName2 FROM [Check In Out] " & _
+        Dim ds As DataSet = connect("SELECT In_Out,CheckTime,Item.Roomdate,Room,Customers.CustomerNO,Customers.CustomerName1,Customers.CustomerName2 FROM [Check In Out] " & _
             " INNER JOIN Item On Item.No =[Check In Out].No" & _
             " INNER JOIN  Customers ON [Check In Out].CustomerNo= Customers.CustomerNo " & _
             " INNER JOIN Room ON Room.Namephong= Item.Room " & sqlInsert & " ORDER BY Item.Room ")

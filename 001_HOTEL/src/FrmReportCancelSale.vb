@@ -8,7 +8,7 @@ Public Class FrmReportCancelSale
 
     Sub search()
        
-        Dim strsql = "select sale_key,salecancel_order,salecancel_billnumber,salecancel_price,salecancel_total,salecancel_receive,salecancel_change,`salecancel_companyname`, salecancel_date,salemodel_name from tbsalecancel where salecancel_key <> '' "
+        Dim strsql = "select sale_key,salecancel_order,salecancel_billnumber,salecancel_price,salecancel_total,salecancel_receive,salecancel_change,salecancel_companyname, salecancel_date,salemodel_name from tbsalecancel where salecancel_key <> '' "
 
         ' BETWEEN includes both ends, and DateTimePicker2's time of day caps the last day, so keep
         ' it at 23:59:59.

@@ -12,8 +12,8 @@ Public Class FrmReportCoupon
 
         ' Style 126 turns saledent_date into text with only its date part, so time of day is
         ' ignored and both end days are included.
-        strsql &= vbCrLf & " AND CONVERT(char(10),saledent_date,126)>='" & DateTimePicker1.Value.Date & "'" & _
-            vbCrLf & " AND CONVERT(char(10),saledent_date,126)<='" & DateTimePicker2.Value.Date & "'"
+        strsql &= vbCrLf & " AND CONVERT(char(10),saledent_date,126)>='" & DateTimePicker1.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "'" & _
+            vbCrLf & " AND CONVERT(char(10),saledent_date,126)<='" & DateTimePicker2.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) & "'"
         strsql &= vbCrLf & " order by saledent_date,saledent_coupon"
         ListView1.Items.Clear()
         Dim dsHIS As DataSet = connect(strsql)

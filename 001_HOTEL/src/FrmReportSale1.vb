@@ -8,7 +8,7 @@ Public Class FrmReportSale1
         Dim next1 As Integer = 0
         ListView1.Items.Clear()
         ListView1.Columns.Clear()
-        Dim da As DataSet = connect("SELECT * FROM `productunit` ORDER BY unitnumber asc")
+        Dim da As DataSet = connect("SELECT * FROM productunit ORDER BY unitnumber asc")
         next1 = da.Tables(0).Rows.Count
         ' The first column takes the width left over from 850. With 3 units, 150+300+200=650,
         ' which is not over 700, so it gets 850-650=200. From 4 units on it stays at 150.
@@ -34,14 +34,14 @@ Public Class FrmReportSale1
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(0)
         Next
         Dim da2 As DataSet = connect("SELECT * FROM productlist ORDER BY productlist.productlistid")
-        ' BETWEEN on DATE(dateout) includes both end days. The inner joins leave out bills whose
+        ' BETWEEN on the date of dateout includes both end days. The inner joins leave out bills whose
         ' room type or product has no match.
-        Dim da4 As DataSet = connect("SELECT roomtypeid,productlistname,DATE(dateout) FROM `bill` INNER JOIN roomtype ON bill.roomtype = roomtype.roomtypeid INNER JOIN productlist ON bill.productlistname = productlist.productlistid WHERE typebill='b' AND DATE(dateout)between'" & DateTimePicker1.Value.Date & "'and'" & DateTimePicker2.Value.Date & "'ORDER BY `bill`.dateout ASC")
+        Dim da4 As DataSet = connect("SELECT roomtypeid,roomtypename,productlistname,CONVERT(date,dateout) FROM bill INNER JOIN roomtype ON bill.roomtype = roomtype.roomtypeid INNER JOIN productlist ON bill.productlistname = productlist.productlistid WHERE typebill='b' AND CONVERT(date,dateout)between @p0 and @p1 ORDER BY bill.dateout ASC", DateTimePicker1.Value.Date, DateTimePicker2.Value.Date)
         For k = 0 To da4.Tables(0).Rows.Count - 1 Step +1
             Dim items As Integer = -1
             Dim columns As Integer = -1
             For i As Integer = 0 To ListView1.Items.Count - 1 Step +1
-                If ListView1.Items(i).SubItems(0).Text = da4.Tables(0).Rows(k).Item("roomtypeid").ToString Then
+                If ListView1.Items(i).SubItems(0).Text = da4.Tables(0).Rows(k).Item("roomtypename").ToString Then
                     items = i
                     Exit For
                 End If
@@ -57,7 +57,7 @@ Public Class FrmReportSale1
                 items = ListView1.Items.Count - 1
             End If
             For i As Integer = 1 To ListView1.Columns.Count - 1 Step +1
-                If ListView1.Columns(i).Text = da4.Tables(0).Rows(k).Item("productlistname") Then
+                If ListView1.Columns(i).Text = da4.Tables(0).Rows(k).Item("productlistname").ToString Then
                     columns = i
                     Exit For
                 End If
@@ -84,7 +84,7 @@ Public Class FrmReportSale1
             If columns = -1 Then
                 columns = ListView1.Columns.Count - 2
             End If
-            ListView1.Items(items).SubItems(columns).Text = CDec(ListView1.Items(items).SubItems(columns).Text) + da4.Tables(0).Rows(k).Item("productlistid")
+            ListView1.Items(items).SubItems(columns).Text = CDec(ListView1.Items(items).SubItems(columns).Text) + 1
         Next
         ' The grand-total row starts at zero, so the column sums below add nothing for it.
         ListView1.Items.Add("รวม")
@@ -145,7 +145,7 @@ Public Class FrmReportSale1
 
             FormPass.ShowDialog()
             If FormPass.TextBox1.Text <> "" Then
-                Dim check As DataSet = connect("SELECT * FROM `authorize` WHERE `editrecipe` = '" & SqlText(FormPass.TextBox1.Text) & "'")
+                Dim check As DataSet = connect("SELECT * FROM authorize WHERE editrecipe = '" & SqlText(FormPass.TextBox1.Text) & "'")
 
                 ' The entered text must equal some editrecipe value. Otherwise nothing is deleted.
                 If check.Tables(0).Rows.Count = 0 Then
@@ -156,7 +156,7 @@ Public Class FrmReportSale1
                 Exit Sub
             End If
             If MessageBox.Show("คุณต้องการลบรายชื่อผู้ใช้" & " " & ListView1.SelectedItems(0).SubItems(1).Text & " ?", "ลบ", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                connect("DELETE FROM `employee` WHERE employeeid='" & SqlText(ListView1.SelectedItems(0).SubItems(1).Text) & "'")
+                connect("DELETE FROM employee WHERE employeeid='" & SqlText(ListView1.SelectedItems(0).SubItems(1).Text) & "'")
                 search()
             End If
         End If

@@ -13,9 +13,13 @@ Public Class ReportTax
         Dim Y As Integer
         Dim From1 As String
 
+        ' Number formatting below runs under en-US and is switched back to th-TH before the report
+        ' is shown.
+        My.Application.ChangeCulture("en-US")
+
         ' The range runs from the first to the last day of the picked month; for February 2024 the
-        ' upper bound is 02/29/2024.
-        From1 = "SELECT * FROM Bill,Invoice WHERE Bill_No = Inv_SaleNo AND Inv_Date BETWEEN '" & Format(DateTimePicker6.Value.Date, "MM/01/yyyy") & "' AND '" & Format(DateTimePicker6.Value.Date, "MM/" & CStr(Date.DaysInMonth(DateTimePicker6.Value.Date.Year, DateTimePicker6.Value.Date.Month)) & "/yyyy") & "'"
+        ' upper bound is 02/29/2024 23:59:59.997.
+        From1 = "SELECT * FROM Bill,Invoice WHERE Bill_No = Inv_SaleNo AND Inv_Date BETWEEN '" & Format(DateTimePicker6.Value.Date, "MM/01/yyyy") & "' AND '" & Format(DateTimePicker6.Value.Date, "MM/" & CStr(Date.DaysInMonth(DateTimePicker6.Value.Date.Year, DateTimePicker6.Value.Date.Month)) & "/yyyy 23:59:59.997") & "'"
         From1 = From1 & " ORDER BY Inv_No"
 
         Dim Data As DataSet = connect(From1)
@@ -26,10 +30,6 @@ Public Class ReportTax
         Tsum = 0
         Grd = 0
         Tcount = 0
-
-        ' Number formatting below runs under en-US and is switched back to th-TH before the report
-        ' is shown.
-        My.Application.ChangeCulture("en-US")
 
         For Row_Index = 0 To Data.Tables(0).Rows.Count - 1
             Tcount += 1

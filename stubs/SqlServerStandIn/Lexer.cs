@@ -75,7 +75,8 @@ namespace SqlServerStandIn
                 if (c == '-' && i + 1 < n && s[i + 1] == '-') { while (i < n && s[i] != '\n') i++; continue; }
                 if (c == '/' && i + 1 < n && s[i + 1] == '*') { int e = s.IndexOf("*/", i + 2, StringComparison.Ordinal); i = e < 0 ? n : e + 2; continue; }
                 bool nq = (c == 'N' || c == 'n') && i + 1 < n && s[i + 1] == '\'';
-                if (c == '\'' || nq || c == '[' || c == '"' || c == '`')
+                if (c == '`') throw new SqlError(102, "Incorrect syntax near '`'.");
+                if (c == '\'' || nq || c == '[' || c == '"')
                 {
                     if (nq) i++;
                     char close = s[i] == '[' ? ']' : s[i];

@@ -516,6 +516,7 @@ namespace SqlServerStandIn
                     var f = new Dictionary<string, string> { { "year", "%Y" }, { "month", "%m" }, { "day", "%d" }, { "hour", "%H" }, { "minute", "%M" }, { "second", "%S" } };
                     return "CAST(strftime('" + f[Unit(a[0])] + "'," + D(a[1]) + ") AS INTEGER)";
                 }
+                case "DATE": throw new SqlError(195, "'DATE' is not a recognized built-in function name.");
                 case "NEWID": return "lower(hex(randomblob(16)))";
                 case "DATEADD":
                 {
