@@ -2080,11 +2080,11 @@ CREATE TABLE [Mudjum_RequestBuy_Total] (
 );
 
 -- pow_details: FrmReportPower.vb:10-109
--- note: dt_tb_time_rtr: NULL = not returned. The code also writes dt_tb_time_rtr='' / <>'' (SQL Server turns '' into 1900-01-01).
+-- note: dt_tb_time_rtr: '' = not returned (the code tests ='' / <>''), else the DATETIME of the return (formatted, DATEDIFF).
 CREATE TABLE [pow_details] (
     [room_code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dt_tb_time] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
-    [dt_tb_time_rtr] DATETIME NULL,
+    [dt_tb_time_rtr] SQL_VARIANT NOT NULL DEFAULT N'',
     [dt_tb_itm] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dt_tb_budget] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dt_tb_detailq] NVARCHAR(255) NOT NULL DEFAULT N'',

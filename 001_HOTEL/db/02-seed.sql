@@ -65,5 +65,5 @@ INSERT INTO [TopColorSettings] ([ที่อยู่],[โทรศัพท�
 -- Small report/settings forms
 INSERT INTO [pro_type] ([Pro_type_code],[Pro_type_name]) VALUES (N'F',N'อาหาร');
 INSERT INTO [hAlls] ([id_hall],[title]) VALUES (N'H1',N'ห้องประชุม 1');
-INSERT INTO [pow_details] ([room_code],[dt_tb_time],[dt_tb_time_rtr],[dt_tb_itm],[dt_tb_budget],[dt_tb_detailq],[dt_tb_room_q]) VALUES (N'101',CURRENT_TIMESTAMP,NULL,N'',N'',N'',N'');
+INSERT INTO [pow_details] ([room_code],[dt_tb_time],[dt_tb_time_rtr],[dt_tb_itm],[dt_tb_budget],[dt_tb_detailq],[dt_tb_room_q]) VALUES (N'101',CURRENT_TIMESTAMP,N'',N'',N'',N'',N'');
 INSERT INTO [TransactionHotel] ([TransactionHotelDate],[TransactionHotelPrice],[TransactionHotelPriceActual]) VALUES (CAST(CURRENT_TIMESTAMP AS DATE),800,900);

@@ -9,8 +9,8 @@ INSERT INTO [Entrance_Exit] ([Room_ID],[Room_Type],[Available]) VALUES (N'101',N
 
 -- FrmReportPower: one key returned after 2½ hours (a warning), one still out.
 INSERT INTO [pow_details] ([room_code],[dt_tb_time],[dt_tb_time_rtr],[dt_tb_itm],[dt_tb_budget],[dt_tb_detailq],[dt_tb_room_q]) VALUES
-    (N'201','2024-02-15 10:00:00','2024-02-15 12:30:00',N'กุญแจห้อง',N'0',N'แจ้งเตือน',N''),
-    (N'102','2024-02-15 11:00:00',NULL,N'กุญแจห้อง',N'0',N'',N'');
+    (N'201','2024-02-15 10:00:00',CAST('2024-02-15 12:30:00' AS DATETIME),N'กุญแจห้อง',N'0',N'แจ้งเตือน',N''),
+    (N'102','2024-02-15 11:00:00',N'',N'กุญแจห้อง',N'0',N'',N'');
 
 -- FrmReportSale1: its units and room types, and the code that allows a delete.
 INSERT INTO [productunit] ([unitnumber],[unitname]) VALUES (1,N'ห้อง'),(2,N'ชั่วโมง');

@@ -6,7 +6,7 @@ using System.Linq;
 
 namespace SqlServerStandIn
 {
-    enum Ty { None, Int, BigInt, Decimal, Float, Bit, DateTime, Text, Binary }
+    enum Ty { None, Int, BigInt, Decimal, Float, Bit, DateTime, Text, Binary, Variant }
 
     class Column { public string Name, Type; public bool Identity; }
 
@@ -74,6 +74,7 @@ namespace SqlServerStandIn
                 case "FLOAT": case "REAL": case "DOUBLE": return Ty.Float;
                 case "BIT": case "BOOLEAN": return Ty.Bit;
                 case "DATETIME": case "DATE": case "SMALLDATETIME": case "DATETIME2": case "TIMESTAMP": return Ty.DateTime;
+                case "SQL_VARIANT": return Ty.Variant;
                 case "VARBINARY": case "BINARY": case "IMAGE": case "BLOB": return Ty.Binary;
                 case "NVARCHAR": case "VARCHAR": case "NCHAR": case "CHAR": case "TEXT": case "NTEXT": case "UNIQUEIDENTIFIER": case "TIME": return Ty.Text;
                 default: return Ty.None;

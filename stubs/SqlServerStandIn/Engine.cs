@@ -276,6 +276,9 @@ namespace SqlServerStandIn
                     o = d;
                     return true;
                 }
+                case Ty.Variant: // a DATETIME put in (stored form) comes back as one, anything else as text
+                    o = s != null && DateTime.TryParseExact(s, Dates.Format, inv, DateTimeStyles.None, out var dv) ? (object)dv : Convert.ToString(v, inv);
+                    return true;
                 case Ty.Binary:
                     if (!(v is byte[])) return false;
                     o = v;

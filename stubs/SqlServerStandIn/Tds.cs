@@ -251,6 +251,7 @@ namespace SqlServerStandIn
                     case Ty.Bit: w.B(0x68); w.B(1); break;
                     case Ty.Float: w.B(0x6D); w.B(8); break;
                     case Ty.DateTime: w.B(0x6F); w.B(8); break;
+                    case Ty.Variant: w.B(0x62); w.U32(8016); break;
                     case Ty.Decimal: w.B(0x6A); w.B(17); w.B((byte)c.Prec); w.B((byte)c.Scale); break;
                     case Ty.Binary:
                         wide[i] = r.Rows.Any(x => x[i] is byte[] b && b.Length > 8000);
@@ -277,14 +278,20 @@ namespace SqlServerStandIn
                 case Ty.BigInt: if (v == null) w.B(0); else { w.B(8); w.I64((long)v); } return;
                 case Ty.Bit: if (v == null) w.B(0); else { w.B(1); w.B((bool)v ? (byte)1 : (byte)0); } return;
                 case Ty.Float: if (v == null) w.B(0); else { w.B(8); w.I64(BitConverter.DoubleToInt64Bits((double)v)); } return;
+                case Ty.Variant when v is string vs: // SSVARIANT: length, base type, property bytes, value
+                    var vb = Encoding.Unicode.GetBytes(vs);
+                    w.U32((uint)(9 + vb.Length)); w.B(0xE7); w.B(7); w.Bytes(Collation); w.U16(8000); w.Bytes(vb);
+                    return;
+                case Ty.Variant: if (v == null) w.U32(0); else { w.U32(10); w.B(0x3D); w.B(0); } goto case Ty.DateTime;
                 case Ty.DateTime:
                 {
-                    if (v == null) { w.B(0); return; }
+                    if (v == null) { if (c.Ty == Ty.DateTime) w.B(0); return; }
                     var d = (DateTime)v;
                     var days = (d.Date - new DateTime(1900, 1, 1)).Days;
                     var ticks = (long)Math.Round(d.TimeOfDay.Ticks / (TimeSpan.TicksPerMillisecond * 10 / 3.0));
                     if (ticks >= 25920000) { days++; ticks = 0; }
-                    w.B(8); w.U32((uint)days); w.U32((uint)ticks);
+                    if (c.Ty == Ty.DateTime) w.B(8);
+                    w.U32((uint)days); w.U32((uint)ticks);
                     return;
                 }
                 case Ty.Decimal:

@@ -43,7 +43,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub FrmReportPower_ListsTheKeysWithTheirTimeOut_AndFiltersTheReturnedOnes()
+    Public Sub FrmReportPower_ListsTheKeysWithTheirTimeOut_AndFiltersTheReturnedAndTheIssuedOnes()
         Ui.Run(Sub()
                    Dim f = HOTEL.My.MyProject.Forms.FrmReportPower
                    Dim rows = Search(f, f.ListView1, f.DateTimePicker1, f.DateTimePicker2, f.Button3)
@@ -56,6 +56,10 @@ Public Class ReportTests
                    f.ComboBox1.Text = "เฉพาะคืน"
                    f.Button3.PerformClick()
                    Assert.Equal({"201", "รวม"}, Lines(f.ListView1).Select(Function(i) i.SubItems(If(i.Text = "รวม", 0, 1)).Text))
+
+                   f.ComboBox1.Text = "เฉพาะจ่าย"
+                   f.Button3.PerformClick()
+                   Assert.Equal({"102", "รวม"}, Lines(f.ListView1).Select(Function(i) i.SubItems(If(i.Text = "รวม", 0, 1)).Text))
                    f.Close()
                End Sub)
     End Sub
