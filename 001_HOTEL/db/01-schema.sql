@@ -131,11 +131,6 @@ CREATE TABLE [_rooms_master] (
     [nomalPrice] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- _book_rooms: FrmBookRooms.vb:160-164
-CREATE TABLE [_book_rooms] (
-    [doc_num] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
 -- __booking: FrmBookRooms.vb:290-303,364-377,483-494
 CREATE TABLE [__booking] (
     [id] INT NOT NULL DEFAULT 0,

@@ -24,22 +24,22 @@ Public Class ClickBook
         If MessageBox.Show("ั้คุณต้องการยกเลิกใบจอง ใช่หรือไม่ !!", "ยกเลิกใบจอง", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then Exit Sub
         If RoomArr.Count = 0 Then
             Dim _MASTER_DATA_CHECK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomNo & "'")
-            connect("delete from CHECK_MASTER_DATA where ROOMNO='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
+            connect("delete from CHECK_MASTER_DATA where LOGID='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
             Dim _LOG_DATA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECK.Tables(0).Rows(0)("LOGID") & "'")
             If _LOG_DATA.Tables(0).Rows.Count <> 0 Then
-                connect("delete FROM LOG_DATA WHERE RECONCILE_TEXT= '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
-                connect("INSERT INTO LOG_DATA( RECONCILE_TEXT,  RECONCILE_CD) VALUES ('" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
+                connect("delete FROM LOG_DATA WHERE RECONCILE_TEXT= '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_TEXT") & "' AND RECONCILE_CD= '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
+                connect("INSERT INTO LOG_DATA( RECONCILE_TEXT,  RECONCILE_CD) VALUES ('" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD") & "')")
                 Call SET_STATUS_BOOKING(_LOG_DATA.Tables(0).Rows(0)("RECONCILE_CD"), False)
             End If
         Else
             For J As Integer = 0 To RoomArr.Count - 1
                 Dim _MASTER_DATA_CHECKK As DataSet = connect("select * from CHECK_MASTER_DATA INROOM where ROOMNO='" & RoomArr(J) & "'")
-                connect("delete from CHECK_MASTER_DATA where ROOMNO='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID") & "'")
-                connect("delete from DATA_CONN where CONN_DATA=" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID"))
+                connect("delete from CHECK_MASTER_DATA where LOGID='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID") & "'")
+                connect("delete from DATA_CONN where CONN_DATA='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID") & "'")
                 Dim _LOG_DATAA As DataSet = connect("select * from LOG_DATA where RECONCILE_CD='" & _MASTER_DATA_CHECKK.Tables(0).Rows(0)("LOGID") & "'")
                 If _LOG_DATAA.Tables(0).Rows.Count <> 0 Then
-                    connect("delete FROM LOG_DATA WHERE RECONCILE_TEXT= '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
-                    connect("INSERT INTO LOG_DATA( RECONCILE_TEXT,  RECONCILE_CD) VALUES ('" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
+                    connect("delete FROM LOG_DATA WHERE RECONCILE_TEXT= '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_TEXT") & "' AND RECONCILE_CD= '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD") & "'")
+                    connect("INSERT INTO LOG_DATA( RECONCILE_TEXT,  RECONCILE_CD) VALUES ('" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_TEXT") & "', '" & _LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD") & "')")
                     Call SET_STATUS_BOOKING(_LOG_DATAA.Tables(0).Rows(0)("RECONCILE_CD"), False)
                 End If
             Next

@@ -90,11 +90,11 @@ Public Class ClickClean
                     mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                 End If
 
-                connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                 ' The note is appended as "/user/room/time/text|memID|memNo|", e.g.
                 ' "/amy/201/<now>/late|M01|7|". The time uses the current culture's format.
                 connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(loginName) & "/" & SqlText(RoomNo) & "/" & Date.Now & "/" & _
-                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                 ' The room is charged and noted first, then its power is switched off.
                 Power_set(RoomNo, "off", "", "計時包房")
@@ -109,9 +109,9 @@ Public Class ClickClean
                         mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                     End If
 
-                    connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                    connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                     connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(loginName) & "/" & SqlText(RoomArr(i)) & "/" & Date.Now & "/" & _
-                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                     Power_set(RoomArr(i), "off", "", "計時包房")
                 Next
@@ -139,9 +139,9 @@ Public Class ClickClean
                     mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                 End If
 
-                connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                 connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(o.Tables(0).Rows(0).Item("MUID")) & "/" & SqlText(RoomNo) & "/" & Date.Now & "/" & _
-                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                 Power_set(RoomNo, "off", "", "計時包房")
             Else
@@ -155,9 +155,9 @@ Public Class ClickClean
                         mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                     End If
 
-                    connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                    connect("UPDATE [RoomTimeState] SET [Type] = '計時包房', RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                     connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(o.Tables(0).Rows(0).Item("MUID")) & "/" & SqlText(RoomArr(i)) & "/" & Date.Now & "/" & _
-                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                     Power_set(RoomArr(i), "off", "", "計時包房")
                 Next
@@ -196,7 +196,7 @@ Public Class ClickClean
 
                 connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
                 connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(loginName) & "/" & SqlText(RoomNo) & "/" & Date.Now & "/REPAIR!" & _
-                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                 ' The repair record keeps the same reporter as the note: loginName here and the
                 ' member's MUID in housekeeping mode.
@@ -214,7 +214,7 @@ Public Class ClickClean
 
                     connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
                     connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(loginName) & "/" & SqlText(RoomArr(i)) & "/" & Date.Now & "/REPAIR!" & _
-                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                     INSERT_REPAIR(RoomArr(i), loginName, RichTextBox1.Text) '報修資訊
                 Next
@@ -241,7 +241,7 @@ Public Class ClickClean
 
                 connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
                 connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(o.Tables(0).Rows(0).Item("MUID")) & "/" & SqlText(RoomNo) & "/" & Date.Now & "/REPAIR!" & _
-                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                        SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                 INSERT_REPAIR(RoomNo, o.Tables(0).Rows(0).Item("MUID"), RichTextBox1.Text) '報修資訊
             Else
@@ -257,7 +257,7 @@ Public Class ClickClean
 
                     connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
                     connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(o.Tables(0).Rows(0).Item("MUID")) & "/" & SqlText(RoomArr(i)) & "/" & Date.Now & "/REPAIR!" & _
-                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL)")
+                            SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
                     INSERT_REPAIR(RoomArr(i), o.Tables(0).Rows(0).Item("MUID"), RichTextBox1.Text) '報修資訊
                 Next

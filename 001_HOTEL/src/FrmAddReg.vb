@@ -134,7 +134,7 @@ Public Class FrmAddReg
         Dim Num As Integer = 1
         ' Date literals are month/day/year, and the upper bound ends at 23:59:59 on the month's
         ' last day.
-        dt = connect("select * from reg where Tdate between #" & Adate.Value.Month & "/1/" & Adate.Value.Year & "# and #" & Adate.Value.Month & "/" & Date.DaysInMonth(Adate.Value.Year, Adate.Value.Month) & "/" & Adate.Value.Year & " 23:59:59# GROUP BY TREFNO  Order By Guest_id desc")
+        dt = connect("select * from reg where Tdate between '" & Adate.Value.Month & "/1/" & Adate.Value.Year & "' and '" & Adate.Value.Month & "/" & Date.DaysInMonth(Adate.Value.Year, Adate.Value.Month) & "/" & Adate.Value.Year & " 23:59:59'  Order By Guest_id desc")
         If dt.Tables(0).Rows.Count = 0 Then
             Num = 1
         Else

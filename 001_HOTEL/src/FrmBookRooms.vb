@@ -157,7 +157,7 @@ Public Class FrmBookRooms
     ''' table starts at BK-0000001.
     ''' </summary>
     Function GET_DOC() As String
-        Dim ds As DataSet = Connect("select top 1 * from _book_rooms order by doc_num desc ")
+        Dim ds As DataSet = Connect("select top 1 * from __booking order by doc_num desc ")
         If ds.Tables(0).Rows.Count = 0 Then
             Return "BK-000" & Format(1, "0000")
         Else
@@ -436,6 +436,7 @@ Public Class FrmBookRooms
                 ' Renumbers column 0 so row numbers stay 1..n after a removal.
                 ListView1.Items(i).SubItems(0).Text = i + 1
             Next
+            Me.SumALl()
         End If
 
     End Sub

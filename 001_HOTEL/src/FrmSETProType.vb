@@ -96,13 +96,13 @@ Public Class FrmSETProType
             Dim seed As DataSet = connect("SELECT * FROM pro WHERE pro_type_id = '" & SqlText(lastcode) & "' ")
 
             For i As Integer = 0 To seed.Tables(0).Rows.Count - 1
-                connect("UPDATE pro SET pro_type_id = '" & SqlText(seed.Tables(0).Rows(i).Item("pro_type_id").ToString.Replace(lastcode & "|", TextBox2.Text & "|")) & "' WHERE pro_id = '" & SqlText(seed.Tables(0).Rows(i).Item("Pro_type_id").ToString))
+                connect("UPDATE pro SET pro_type_id = '" & SqlText(seed.Tables(0).Rows(i).Item("pro_type_id").ToString.Replace(lastcode & "|", TextBox2.Text & "|")) & "' WHERE pro_id = '" & SqlText(seed.Tables(0).Rows(i).Item("Pro_type_id").ToString) & "'")
             Next
 
             Dim seed2 As DataSet = connect("SELECT * FROM pro_nlist WHERE pro_type_id = '" & SqlText(lastcode) & "' ")
 
             For i As Integer = 0 To seed2.Tables(0).Rows.Count - 1
-                connect("UPDATE pro_nlist SET pro_type_id = '" & SqlText(seed2.Tables(0).Rows(i).Item("pro_type_id").ToString.Replace(lastcode & "|", TextBox2.Text & "|")) & "' WHERE pro_id = '" & SqlText(seed2.Tables(0).Rows(i).Item("Pro_type_id").ToString))
+                connect("UPDATE pro_nlist SET pro_type_id = '" & SqlText(seed2.Tables(0).Rows(i).Item("pro_type_id").ToString.Replace(lastcode & "|", TextBox2.Text & "|")) & "' WHERE pro_id = '" & SqlText(seed2.Tables(0).Rows(i).Item("Pro_type_id").ToString) & "'")
             Next
 
             ' The row picked for edit must still be selected, because SelectedItems(0) throws when
@@ -138,7 +138,7 @@ Public Class FrmSETProType
 
                 End If
 
-                connect("DELETE FROM pro_type WHERE Pro_type_id = '" & SqlText(ListView1.SelectedItems(0).SubItems(0).Text))
+                connect("DELETE FROM pro_type WHERE Pro_type_id = '" & SqlText(ListView1.SelectedItems(0).SubItems(0).Text) & "'")
                 MessageBox.Show("ลบเรียบร้อย", "คำเตือน", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 load_type()
@@ -157,8 +157,8 @@ Public Class FrmSETProType
         If ListView1.SelectedItems.Count <> 0 Then
 
             Button1.Text = Bupdate
-            TextBox2.Text = ListView1.SelectedItems(0).SubItems(1).Text
-            TextBox1.Text = ListView1.SelectedItems(0).SubItems(2).Text
+            TextBox2.Text = ListView1.SelectedItems(0).SubItems(2).Text
+            TextBox1.Text = ListView1.SelectedItems(0).SubItems(1).Text
             ' The old code is kept so the linked rows can still be found after the inputs change.
             lastcode = ListView1.SelectedItems(0).SubItems(1).Text
 

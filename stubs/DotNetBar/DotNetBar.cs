@@ -270,14 +270,21 @@ namespace DevComponents.DotNetBar
         public int ItemSpacing { get; set; }
         public bool MultiLine { get; set; }
 
+        // The items are drawn when the panel is shown: designers add a container to its panel
+        // before they add its sub-items and set their images.
         protected override Control CreateView()
         {
-            var p = new FlowLayoutPanel { AutoSize = true, WrapContents = MultiLine };
-            foreach (BaseItem item in SubItems)
+            var p = new FlowLayoutPanel { AutoSize = true };
+            p.HandleCreated += (s, e) =>
             {
-                var v = item.GetView();
-                if (v != null) p.Controls.Add(v);
-            }
+                p.WrapContents = MultiLine;
+                p.Controls.Clear();
+                foreach (BaseItem item in SubItems)
+                {
+                    var v = item.GetView();
+                    if (v != null) p.Controls.Add(v);
+                }
+            };
             return p;
         }
     }

@@ -57,14 +57,28 @@ Public Class BookingTests
     Public Sub ClickBook_CancelsTheRoomsBooking()
         Ui.Run(Sub()
                    connect("UPDATE [TMP_ROOM] SET [STATUS]=N'จอง' WHERE [CODE]='BK-0000001'")
-                   Dim f As New HOTEL.ClickBook
-                   f.RoomNo = "102"
-                   Dim seen = Modal(Sub() f.ShowDialog(), Steps("ClickBook", Sub(w) f.ButtonX3.PerformClick()))
-                   Assert.Equal({"ClickBook", "ั้คุณต้องการยกเลิกใบจอง ใช่หรือไม่ !!"}, seen.Take(2))
+                   Dim main = HOTEL.My.MyProject.Forms.frmMain1
+                   main.Show()
+                   Dim room = Function() CType(main.FlowLayoutPanel1.Controls("Room102"), Button)
+                   Dim f As HOTEL.ClickBook = Nothing
+                   Dim seen = Modal(Sub() room().PerformClick(), Steps("ClickBook", Sub(w)
+                                                                                          f = w
+                                                                                          f.ButtonX3.PerformClick()
+                                                                                      End Sub))
+                   Assert.Equal({"ClickBook", "ั้คุณต้องการยกเลิกใบจอง ใช่หรือไม่ !!"}, seen)
                    Assert.Equal("เลขที่ห้อง 102", f.Text)
                    Assert.True(f.ISOK)
                    Assert.False(CodeErr)
                    Assert.Equal({"ยกเลิกการจอง"}, Rows("SELECT [STATUS] FROM [TMP_ROOM] WHERE [CODE]='BK-0000001'"))
+                   Assert.Equal({"BK-0000001|102"}, Rows("SELECT [RECONCILE_CD],[RECONCILE_TEXT] FROM [LOG_DATA] WHERE [RECONCILE_CD]='BK-0000001'"))
+                   ' The room is free on the map: a click starts a check-in.
+                   Dim before = Application.OpenForms.Cast(Of Form).ToList()
+                   Ui.Answering(Sub() room().PerformClick())
+                   Dim shown = Application.OpenForms.Cast(Of Form).Except(before).ToList()
+                   Assert.Equal({"FrmCheckIn"}, shown.Select(Function(x) x.Name))
+                   shown.ForEach(Sub(x) x.Close())
+                   ' The other ClickBook tests open this booking.
+                   connect("INSERT INTO [CHECK_MASTER_DATA] ([ROOMNO],[LOGID]) VALUES (N'102',N'BK-0000001')")
                End Sub)
     End Sub
 
@@ -106,6 +120,7 @@ Public Class BookingTests
     Public Sub ClickClean_ChargesTheHourlyPackage_AndSwitchesThePowerOff()
         Ui.Run(Sub()
                    connect("UPDATE [RoomTimeState] SET [Type]='', [RcvMoney]=0, [Remark1]=''")
+                   connect("INSERT INTO [RoomTimeState] ([ID],[RoomType]) VALUES (2,N'201')")
                    Dim f As New HOTEL.ClickClean
                    f.RoomNo = "101"
                    Assert.Equal({"ClickClean"}, Modal(Sub() f.ShowDialog(), Steps("ClickClean", Sub(w)
@@ -114,6 +129,9 @@ Public Class BookingTests
                                                                                                 End Sub)))
                    Assert.Equal("計時功能101", f.Text)
                    Assert.True(f.ISOK)
+                   ' The other open timed room is left as it was.
+                   Assert.Equal({"|0.00|"}, Rows("SELECT [Type], [RcvMoney], [Remark1] FROM [RoomTimeState] WHERE [ID]=2"))
+                   connect("DELETE FROM [RoomTimeState] WHERE [ID]=2")
                    Dim r = connect("SELECT [Type], [RcvMoney], [Remark1] FROM [RoomTimeState]").Tables(0).Rows(0)
                    Assert.Equal("計時包房", r(0))
                    Assert.Equal(100D, CDec(r(1)))
@@ -192,6 +210,7 @@ Public Class BookingTests
     Public Sub FrmBookRooms_RecordsABooking_WithTheCustomerAndRoomPickedInTheSearches()
         Ui.Run(Sub()
                    connect("DELETE FROM [_booking] WHERE [roomNo]='101'")
+                   connect("DELETE FROM [__booking]")
                    Dim day = Date.Today.AddDays(30)
                    Dim f = HOTEL.My.MyProject.Forms.FrmBookRooms
                    f.Show()
@@ -212,6 +231,16 @@ Public Class BookingTests
                    Assert.Equal("BK-0000001|C001|บริษัท ทดสอบ จำกัด|1400", Rows("SELECT TOP 1 [doc_num],[cus_id],[cusName],CAST([total] AS INT) FROM [__booking] ORDER BY [id] DESC").First())
                    Assert.Equal({day, day.AddDays(1)}.Select(Function(d) d.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)), connect("SELECT [DateInRoom] FROM [_booking] WHERE [roomNo]='101' AND [DocNumERP]='BK-0000001' ORDER BY [DateInRoom]").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0)).ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)))
                    Assert.Equal(0, f.ListView1.Items.Count)
+
+                   ' A second booking gets the next number and can't take the first one's night.
+                   f.Button6.PerformClick()
+                   Assert.Equal("BK-0000002", f.TdocNum.Text)
+                   Modal(Sub() f.Button2.PerformClick(), Steps("FormSearchCust", Sub(w) Pick(HOTEL.My.MyProject.Forms.FormSearchCust.ListView1, "C001")))
+                   Modal(Sub() f.Button3.PerformClick(), Steps("FormSearchRooms", Sub(w) Pick(HOTEL.My.MyProject.Forms.FormSearchRooms.ListView1, "101")))
+                   f.Tstart.Value = day.AddDays(1)
+                   f.Button4.PerformClick()
+                   Assert.Equal("จองแล้ว " & day.AddDays(1).ToString("dd/MM/yyyy") & "  ", f.ListView1.Items(0).SubItems(8).Text)
+                   Assert.Equal({"กรุณาตรวจไม่มีเลขที่ห้องไม่ถูกต้อง หรือไม่ว่าง"}, Modal(Sub() f.Button7.PerformClick(), NoWindows()))
                    f.Close()
                End Sub)
     End Sub
@@ -305,7 +334,12 @@ Public Class BookingTests
         Ui.Run(Sub()
                    Dim f = OpenBookMain2("BK-0000001")
                    Dim no = ""
-                   Dim seen = Modal(Sub() f.ButtonCancel.PerformClick(), Steps("FrmAddBook2", Sub(w)
+                   ' The new-booking item is drawn inside the side panel and clicked there.
+                   Dim all As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(all(x)))
+                   Dim item = all(f.ItemPanel2).OfType(Of Button).Single(Function(b) b.Text = "ยกเลิก")
+                   Assert.True(item.Visible)
+                   Assert.True(f.ItemPanel2.ClientRectangle.Contains(f.ItemPanel2.RectangleToClient(item.RectangleToScreen(item.ClientRectangle))))
+                   Dim seen = Modal(Sub() item.PerformClick(), Steps("FrmAddBook2", Sub(w)
                                                                                                   Dim b As HOTEL.FrmAddBook = w
                                                                                                   no = b.TbookNo.Text
                                                                                                   b.TroomNo.Text = "201"
@@ -342,16 +376,22 @@ Public Class BookingTests
     <Fact>
     Public Sub FrmAddReg_AddsARegistrationCard_AndEditsIt()
         Ui.Run(Sub()
-                   Dim f = HOTEL.My.MyProject.Forms.FrmAddReg
-                   f.IEdit = 0
-                   Modal(Sub() f.Show(), NoWindows())
-                   f.AName.Text = "John Smith"
-                   f.Aroom.Text = "101"
-                   f.Anation.Text = "UK"
-                   Assert.Contains("ยืนยันในการบันทึกข้อมูลใช่หรือไม่", Modal(Sub() f.ButtonX2.PerformClick(), NoWindows()))
-                   Assert.False(f.Visible)
-                   Dim id = CInt(Rows("SELECT MAX([Guest_id]) FROM [REG]")(0))
-                   Assert.Equal({"101|John Smith|UK"}, Rows("SELECT [TROOM],[TNAME],[Tnation] FROM [REG] WHERE [Guest_id]=@p0", id))
+                   connect("DELETE FROM [REG]")
+                   Dim f As HOTEL.FrmAddReg, id As Integer
+                   ' Cards of one month are numbered yy/0001, yy/0002, ...
+                   For Each no In {"0001", "0002"}
+                       f = HOTEL.My.MyProject.Forms.FrmAddReg
+                       f.IEdit = 0
+                       Assert.Empty(Modal(Sub() f.Show(), NoWindows()))
+                       Assert.Equal(Format(Date.Now, "yy") & "/" & no, f.Ano.Text)
+                       f.AName.Text = "John Smith"
+                       f.Aroom.Text = "101"
+                       f.Anation.Text = "UK"
+                       Assert.Equal({"ยืนยันในการบันทึกข้อมูลใช่หรือไม่"}, Modal(Sub() f.ButtonX2.PerformClick(), NoWindows()))
+                       Assert.False(f.Visible)
+                       id = CInt(Rows("SELECT MAX([Guest_id]) FROM [REG]")(0))
+                       Assert.Equal({Format(Date.Now, "yy") & "/" & no & "|101|John Smith|UK"}, Rows("SELECT [TREFNO],[TROOM],[TNAME],[Tnation] FROM [REG] WHERE [Guest_id]=@p0", id))
+                   Next
 
                    f = HOTEL.My.MyProject.Forms.FrmAddReg
                    f.IEdit = id
