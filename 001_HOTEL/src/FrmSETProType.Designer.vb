@@ -148,17 +148,17 @@ Partial Class FrmSETProType
         'TextBox2
         '
         Me.TextBox2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.TextBox2.Location = New System.Drawing.Point(110, 330)
+        Me.TextBox2.Location = New System.Drawing.Point(284, 330)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(84, 23)
+        Me.TextBox2.Size = New System.Drawing.Size(136, 23)
         Me.TextBox2.TabIndex = 1
         '
         'TextBox1
         '
         Me.TextBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.TextBox1.Location = New System.Drawing.Point(284, 330)
+        Me.TextBox1.Location = New System.Drawing.Point(110, 330)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(136, 23)
+        Me.TextBox1.Size = New System.Drawing.Size(84, 23)
         Me.TextBox1.TabIndex = 2
         '
         'Button1
