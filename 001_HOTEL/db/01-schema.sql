@@ -1215,6 +1215,7 @@ CREATE TABLE [TypeOfCustomer] (
 -- custom: FrmCheckIn_EditOnly.6.vb:126-205
 CREATE TABLE [custom] (
     [cusID] INT NOT NULL DEFAULT 0,
+    [cus_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_name] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_name2] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_type] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1229,6 +1230,7 @@ CREATE TABLE [custom] (
     [c_code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [c_tel] NVARCHAR(255) NOT NULL DEFAULT N'',
     [c_fax] NVARCHAR(255) NOT NULL DEFAULT N'',
+    [w_name] NVARCHAR(255) NOT NULL DEFAULT N'',
     [w_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [w_moo] NVARCHAR(255) NOT NULL DEFAULT N'',
     [w_soi] NVARCHAR(255) NOT NULL DEFAULT N'',

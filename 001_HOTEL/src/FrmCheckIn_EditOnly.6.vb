@@ -128,7 +128,7 @@ Partial Public Class FrmCheckIn_EditOnly
 
 
         connect("INSERT INTO custom(" + _
-                         "cusID , " & _
+                         "cusID , cus_no, " & _
                          "cus_name, " & _
                          "cus_name2, " & _
                          "cus_type, " & _
@@ -143,7 +143,7 @@ Partial Public Class FrmCheckIn_EditOnly
                          "c_code, " & _
                          "c_tel, " & _
                          "c_fax, " & _
-                         "w_no, " & _
+                         "w_name, w_no, " & _
                          "w_moo, " & _
                          "w_soi, " & _
                          "w_road, " & _
@@ -161,7 +161,7 @@ Partial Public Class FrmCheckIn_EditOnly
                          "cus_count, " & _
                          "cus_tax, " & _
                          "cus_group) VALUES(" & _
-                         r7 & _
+                         r7 & ", " & _
                          "'" & SAVE_CUST & "', " & _
                          "'" & SqlText(Me.TcusName.Text) & "', " & _
                          "'" & SqlText(Me.TCusName2.Text) & "', " & _

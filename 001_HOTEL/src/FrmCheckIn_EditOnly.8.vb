@@ -24,17 +24,17 @@ Partial Public Class FrmCheckIn_EditOnly
                 TCusID1 = SAVE_CUST()
 
             End If
-            Dim ds2696 As DataSet = connect("select * from Book_Room where book_no=" & EDIT_ID & ";")
+            Dim ds2696 As DataSet = connect("select * from Book_Room where book_no='" & EDIT_ID & "';")
             For i As Integer = 0 To ds2696.Tables(0).Rows.Count - 1
-                connect("Insert into HisCheckRoom(Roomnum,roomprice,Roompro,book_no,UserName) values(" & "'" & ds2696.Tables(0).Rows(i).Item("Room") & "','" & ds2696.Tables(0).Rows(i).Item("roomPrice") & ");")
+                connect("Insert into HisCheckRoom(Roomnum,roomprice,Roompro,book_no,UserName) values(" & "'" & ds2696.Tables(0).Rows(i).Item("Room") & "','" & ds2696.Tables(0).Rows(i).Item("roomPrice") & "','" & ds2696.Tables(0).Rows(i).Item("roompricepro") & "','" & EDIT_ID & "','" & loginName & "');")
             Next
 
             Dim thisdate As Date = System.DateTime.Now
 
-            connect("delete from Book_Room where book_no=" & TdocNum.Text & ";")
-            connect("delete from Book where book_no=" & TdocNum.Text & ";")
+            connect("delete from Book_Room where book_no='" & TdocNum.Text & "';")
+            connect("delete from Book where book_no='" & TdocNum.Text & "';")
 
-            connect("Insert Into Book(Book_no,Paid_no,cust_num,serial_no)values(" & TdocNum.Text & "," & TCusID1 & "," & tmp_no & ");")
+            connect("Insert Into Book(Book_no,cust_num,serial_no)values('" & TdocNum.Text & "','" & TCusID1 & "','" & tmp_no & "');")
 
             Dim result As String = "" 'GET ROOMS
             For j As Integer = 0 To TselectRoom.Items.Count - 1

@@ -59,6 +59,7 @@ Partial Public Class FrmCheckIn_EditOnly
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim FormSearchChechIn As New FormSearchChechIn With {.Stays = True}
         FormSearchChechIn.ShowDialog()
         ' An empty SelectNO means nothing was picked, so EDIT_ID and the loaded bill stay
         ' unchanged.
@@ -137,6 +138,7 @@ Partial Public Class FrmCheckIn_EditOnly
         f.Tname.Text = TdocNum.Text
         ' With no customer number, the new scan is tied to tmp_no.
         f.cust_no = ""
+        f.DocumentScan = True
         f.ShowDialog()
         ' ShowDialog blocks until the dialog closes, so the list reloads after any scans added
         ' there.
@@ -160,7 +162,7 @@ Partial Public Class FrmCheckIn_EditOnly
         If TCusID.Text <> "" Then
             cusID = TCusID.Text
         End If
-        dt = connect("Select * From DocumentScan Where  cus_ID ='" & Replace(cusID, "'", "''") & "' or '" & Replace(tmp_no, "'", "''") & "' Order By nameDoc")
+        dt = connect("Select * From DocumentScan Where  cus_ID ='" & Replace(cusID, "'", "''") & "' or cus_ID='" & Replace(tmp_no, "'", "''") & "' Order By nameDoc")
         Dim i As Integer
         For i = 0 To dt.Tables(0).Rows.Count - 1
             Dim buttonItem3 As New DevComponents.DotNetBar.ButtonItem()
