@@ -22,7 +22,7 @@ Partial Public Class FrmCheckIn
         ' complete before they are read below.
         proc.WaitForExit()
 
-        If System.IO.File.Exists("\Import\Cardid.txt") Then
+        If System.IO.File.Exists(PathF & "\Cardid.txt") Then
 
             Dim objReader As New System.IO.StreamReader(PathF & "\Cardid.txt")
             Dim sAll As String

@@ -20,7 +20,7 @@ Partial Public Class FrmCheckIn_EditOnly
 
         Dim num As Integer
 
-        If (System.IO.File.Exists("\IDCard.txt")) Then
+        If (System.IO.File.Exists(PathF & "\IDCard.txt")) Then
             Dim with_4 As New System.IO.StreamReader(PathF & "\IDCard.txt")
             Dim allContents As String = with_4.ReadToEnd()
             with_4.Close()
@@ -148,14 +148,14 @@ Partial Public Class FrmCheckIn_EditOnly
                         Application.DoEvents()
                         Dim myString As New StringBuilder()
                         For Each b As Byte In img_byte
-                            myString.Append(b.ToString("X"))
+                            myString.Append(b.ToString("X2"))
                         Next
                         For i As Integer = 31 To 50
                             FrmShowPreviewSmartCard.ProgressBarX1.Value = i
                         Next
                         Application.DoEvents()
                         If TCusID.Text <> "" Then
-                            Dim sql As String = "INSERT INTO ptu_pic(cus_id,cus_pic) VALUES ("
+                            Dim sql As String = "INSERT INTO ptu_pic(cus_pic,cus_id) VALUES ("
                             sql &= ""
                             sql &= ""
                             sql &= ""
@@ -163,13 +163,13 @@ Partial Public Class FrmCheckIn_EditOnly
                             sql &= ""
                             sql &= ""
                             sql &= "0x" & myString.ToString
-                            sql &= "'" & Replace(TCusID.Text, "'", "''") & "'"
+                            sql &= ",'" & Replace(TCusID.Text, "'", "''") & "'"
                             sql &= ""
                             sql &= ""
                             sql &= ")"
                             Call connect(sql)
                         Else
-                            Dim sql As String = "INSERT INTO ptu_pic(cus_id,cus_pic) VALUES ("
+                            Dim sql As String = "INSERT INTO ptu_pic(cus_pic,cus_id) VALUES ("
                             sql &= ""
                             sql &= ""
                             sql &= ""
@@ -178,7 +178,7 @@ Partial Public Class FrmCheckIn_EditOnly
                             sql &= ""
                             sql &= "0x" & myString.ToString
                             sql &= ""
-                            sql &= "'" & tmp_no & "'"
+                            sql &= ",'" & tmp_no & "'"
                             sql &= ""
                             sql &= ")"
                             Call connect(sql)
@@ -250,7 +250,7 @@ Partial Public Class FrmCheckIn_EditOnly
                         Application.DoEvents()
                         Dim myString As New StringBuilder()
                         For Each b As Byte In img_byte
-                            myString.Append(b.ToString("X"))
+                            myString.Append(b.ToString("X2"))
                         Next
                         For i As Integer = 31 To 50
                             FrmShowPreviewSmartCard.ProgressBarX1.Value = i
@@ -258,7 +258,7 @@ Partial Public Class FrmCheckIn_EditOnly
                         Application.DoEvents()
 
                         If TCusID.Text <> "" Then
-                            Dim sql As String = "INSERT INTO ptu_pic(cus_id,cus_pic) VALUES ("
+                            Dim sql As String = "INSERT INTO ptu_pic(cus_pic,cus_id) VALUES ("
                             sql &= ""
                             sql &= ""
                             sql &= ""
@@ -266,13 +266,13 @@ Partial Public Class FrmCheckIn_EditOnly
                             sql &= ""
                             sql &= ""
                             sql &= "0x" & myString.ToString
-                            sql &= "'" & Replace(TCusID.Text, "'", "''") & "'"
+                            sql &= ",'" & Replace(TCusID.Text, "'", "''") & "'"
                             sql &= ""
                             sql &= ""
                             sql &= ")"
                             Call connect(sql)
                         Else
-                            Dim sql As String = "INSERT INTO ptu_pic(cus_id,cus_pic) VALUES ("
+                            Dim sql As String = "INSERT INTO ptu_pic(cus_pic,cus_id) VALUES ("
                             sql &= ""
                             sql &= ""
                             sql &= ""
@@ -281,7 +281,7 @@ Partial Public Class FrmCheckIn_EditOnly
                             sql &= ""
                             sql &= "0x" & myString.ToString
                             sql &= ""
-                            sql &= "'" & tmp_no & "'"
+                            sql &= ",'" & tmp_no & "'"
                             sql &= ""
                             sql &= ")"
                             Call connect(sql)

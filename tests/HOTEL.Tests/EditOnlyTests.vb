@@ -1,0 +1,119 @@
+Imports HOTEL
+
+' FrmCheckIn_EditOnly's jobs (open another stay, documents, a new guest's save) and the Thai ID card read
+' through the reader stand-ins, opened as the main form opens them, against the seed of 001_HOTEL/db.
+Public Class EditOnlyTests
+
+    ' Runs the action; a message box is answered Yes, a dialog of the program by answer (else closed).
+    ' Returns the message texts and the dialogs' names, in order.
+    Private Shared Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                       If text IsNot Nothing Then
+                                           seen.Add(CStr(text.GetValue(f)))
+                                           f.DialogResult = DialogResult.Yes
+                                       ElseIf f.Modal AndAlso Not seen.Contains(f.Name) Then
+                                           seen.Add(f.Name)
+                                           If answer IsNot Nothing Then answer(f) Else f.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+            Ui.Pump()
+        End Using
+        Return seen
+    End Function
+
+    ' A card in the reader stand-ins (THAIID_CARD): a new guest with a photo. The program folder, where the
+    ' reader's programs lie, is HOTEL.exe's (the test host runs from elsewhere).
+    Private Shared Sub PutCard()
+        Path_Program = AppDomain.CurrentDomain.BaseDirectory & "\"
+        Dim jpg As New IO.MemoryStream
+        Using b As New Drawing.Bitmap(20, 25)
+            b.Save(jpg, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim card = IO.Path.Combine(IO.Path.GetTempPath(), "hotel-tests-card.txt")
+        IO.File.WriteAllLines(card, {"1101700203451", "นาย#สมศักดิ์##ทดสอบ", "Mr.#Somsak##Thodsob", "25300115", "1", "", "", "",
+                                     "99#4###พหลโยธิน#คลองหนึ่ง#คลองหลวง#ปทุมธานี", Convert.ToBase64String(jpg.ToArray())})
+        Environment.SetEnvironmentVariable("THAIID_CARD", card)
+    End Sub
+
+    ' Button1 lists the stays (HOTEL_CHECK_IN); the one picked is loaded.
+    <Fact>
+    Public Sub Button1_OpensAnotherStay()
+        Ui.Run(Sub()
+                   connect("INSERT INTO HOTEL_CHECK_IN (CL_EDIT_ID, CL_CHECK_IN_ID, CL_CUS_ID) VALUES ('H2030-0002', 'H2030-0002', 'C00-00001')")
+                   connect("INSERT INTO HOTEL_CHECK_IN_PRICE_DAY (CL_EDIT_ID, CL_CIPD_DATE_IN, CL_CIPD_DATE_OUT, CL_CIPD_ROOM_NO, CL_CIPD_PRICE) VALUES ('H2030-0002', '2030-02-01 14:00', '2030-02-02 12:00', '103', 900)")
+                   Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
+                   Answering(Sub() f.Show())
+                   Dim msgs = Answering(Sub() f.Button1.PerformClick(),
+                                        Sub(d)
+                                            Dim list = CType(d.Controls.Find("ListView1", True)(0), ListView)
+                                            list.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "H2030-0002").Selected = True
+                                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
+                                        End Sub)
+                   Assert.Equal({"FormSearchChechIn"}, msgs)
+                   Assert.Equal("H2030-0002", f.TdocNum.Text)
+                   Assert.Equal("103", f.Grid1(1, 2))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' A document recorded through ButtonX1 (FrmAddSaveImage) shows as a button of the stay.
+    <Fact>
+    Public Sub ButtonX1_AttachedDocument_ShowsItsButton()
+        Ui.Run(Sub()
+                   Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
+                   Answering(Sub() f.Show())
+                   Dim msgs = Answering(Sub() f.ButtonX1.PerformClick(),
+                                        Sub(d)
+                                            CType(d, FrmAddSaveImage).ComboBox1.Text = "passport"
+                                            CType(d, FrmAddSaveImage).ButtonSave.PerformClick()
+                                        End Sub)
+                   Assert.Equal({"FrmAddSaveImage"}, msgs)
+                   Assert.Contains(f.ItemPanel1.Items.Cast(Of DevComponents.DotNetBar.BaseItem), Function(b) b.Text.StartsWith("passport,"))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' The card read through ReadThaiIDCard.exe puts a new guest on the stay; the save stores the customer
+    ' (custom) and the stay's Book row; the statements built from hidden texts show their placeholders.
+    <Fact>
+    Public Sub NewGuestFromTheCard_SaveStoresTheCustomer()
+        Ui.Run(Sub()
+                   PutCard()
+                   Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
+                   Answering(Sub() f.Show())
+                   Assert.Empty(Answering(Sub() f.ButtonX7.PerformClick()))
+                   Assert.Equal({"", "สมศักดิ์", "ทดสอบ", "ปทุมธานี"}, {f.TCusID.Text, f.TcusName.Text, f.TCusName2.Text, f.Tc_province.Text})
+                   Assert.Equal(1, connect("SELECT COUNT(*) FROM ptu_pic WHERE cus_id = @p0", f.tmp_no).Tables(0).Rows(0)(0))
+
+                   Dim msgs = Answering(Sub() f.Button7.PerformClick())
+                   Assert.Equal(HiddenString.GetString(2664), msgs.First())
+                   Assert.Equal(HiddenString.GetString(2792), msgs.Last())
+                   Assert.All(msgs.Skip(1).Take(msgs.Count - 2), Sub(m) Assert.Contains("{", m)) ' only the hidden statements fail
+                   Dim cus = connect("SELECT cus_no, c_privince FROM custom WHERE cus_name = 'สมศักดิ์'").Tables(0)
+                   Assert.Equal({"C00-00002", "ปทุมธานี"}, {cus.Rows(0)("cus_no"), cus.Rows(0)("c_privince")})
+                   Assert.Equal(1, connect("SELECT COUNT(*) FROM Book WHERE book_no = 'H2030-0001' AND cust_num = 'C00-00002'").Tables(0).Rows(0)(0))
+               End Sub)
+    End Sub
+
+    ' FrmCheckIn's ButtonX7 runs Kernel.exe: the card's guest fills the form and its photo is stored.
+    <Fact>
+    Public Sub CheckIn_ReadsTheIdCard_ThroughKernelExe()
+        Ui.Run(Sub()
+                   PutCard()
+                   checkin_mode = "CheckIn"
+                   Dim f As New FrmCheckIn With {.tmp_room = "101", .Fstart = Date.Now, .Fend = Date.Now.AddDays(1)}
+                   Answering(Sub() f.Show())
+                   Assert.Empty(Answering(Sub() f.ButtonX7.PerformClick()))
+                   Assert.Equal({"1101700203451", "นาย", "สมศักดิ์", "ชาย", "99", "คลองหลวง"}, {f.TcusCardID.Text, f.Tcusperfix.Text, f.TcusName.Text, f.TcusSex.Text, f.Tc_no.Text, f.Tc_ampore.Text})
+                   Assert.Equal(1, connect("SELECT COUNT(*) FROM customer_id WHERE cus_id = @p0 AND cus_pic IS NOT NULL", f.tmp_no).Tables(0).Rows(0)(0))
+                   f.Close()
+               End Sub)
+    End Sub
+End Class
