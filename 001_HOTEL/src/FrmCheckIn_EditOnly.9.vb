@@ -67,6 +67,7 @@ Partial Public Class FrmCheckIn_EditOnly
             Me.EDIT_ID = FormSearchChechIn.SelectNO
             Call LoadBill()
         End If
+        FormSearchChechIn.Dispose()
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
