@@ -131,11 +131,6 @@ CREATE TABLE [_rooms_master] (
     [nomalPrice] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- _book_rooms: FrmBookRooms.vb:160-164
-CREATE TABLE [_book_rooms] (
-    [doc_num] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
 -- __booking: FrmBookRooms.vb:290-303,364-377,483-494
 CREATE TABLE [__booking] (
     [id] INT NOT NULL DEFAULT 0,
@@ -351,11 +346,6 @@ CREATE TABLE [Customers] (
     [Tw_fax] NVARCHAR(255) NOT NULL DEFAULT N'',
     [WTax] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Tcontry] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- INVs: FrmCheckIn.4.vb:131-139
-CREATE TABLE [INVs] (
-    [INV_ID] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
 -- ACC_hd: FrmCheckIn.5.vb:11-33,86-124,153-160
@@ -578,13 +568,6 @@ CREATE TABLE [tb_customers] (
     [c_contry] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_rooms: FrmCheckIn.8.vb:98
--- note: r_status = N'ว่าง' means free.
-CREATE TABLE [tb_rooms] (
-    [room_no] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [r_status] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
 -- MONEY_PAYTEMP: FrmCheckIn.9.vb:59
 CREATE TABLE [MONEY_PAYTEMP] (
     [BookingNo] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -687,21 +670,6 @@ CREATE TABLE [documentnumber] (
 
 -- document: FrmCheckIn.10.vb:76-78
 CREATE TABLE [document] (
-    [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- created: FrmCheckIn.10.vb:76 (DELETE created FROM document)
-CREATE TABLE [created] (
-    [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- Exdate: FrmCheckIn.10.vb:77
-CREATE TABLE [Exdate] (
-    [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
-);
-
--- guest: FrmCheckIn.10.vb:78
-CREATE TABLE [guest] (
     [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
@@ -1215,6 +1183,7 @@ CREATE TABLE [TypeOfCustomer] (
 -- custom: FrmCheckIn_EditOnly.6.vb:126-205
 CREATE TABLE [custom] (
     [cusID] INT NOT NULL DEFAULT 0,
+    [cus_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_name] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_name2] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_type] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1229,6 +1198,7 @@ CREATE TABLE [custom] (
     [c_code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [c_tel] NVARCHAR(255) NOT NULL DEFAULT N'',
     [c_fax] NVARCHAR(255) NOT NULL DEFAULT N'',
+    [w_name] NVARCHAR(255) NOT NULL DEFAULT N'',
     [w_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [w_moo] NVARCHAR(255) NOT NULL DEFAULT N'',
     [w_soi] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -2080,11 +2050,11 @@ CREATE TABLE [Mudjum_RequestBuy_Total] (
 );
 
 -- pow_details: FrmReportPower.vb:10-109
--- note: dt_tb_time_rtr: NULL = not returned. The code also writes dt_tb_time_rtr='' / <>'' (SQL Server turns '' into 1900-01-01).
+-- note: dt_tb_time_rtr: '' = not returned (the code tests ='' / <>''), else the DATETIME of the return (formatted, DATEDIFF).
 CREATE TABLE [pow_details] (
     [room_code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dt_tb_time] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
-    [dt_tb_time_rtr] DATETIME NULL,
+    [dt_tb_time_rtr] SQL_VARIANT NOT NULL DEFAULT N'',
     [dt_tb_itm] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dt_tb_budget] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dt_tb_detailq] NVARCHAR(255) NOT NULL DEFAULT N'',
