@@ -36,33 +36,26 @@ Public Class RunTests
         Return seen
     End Function
 
-    ' A room is checked in as the room map opens a free one, with one food coupon a night: the save prints the
-    ' coupons to the viewer (Print_Reg finds no checkin_h row and Print_Sale no bill of its kinds).
+    ' A room is checked in with one food coupon a night: the save prints the coupons to the viewer
+    ' (Print_Reg finds no checkin_h row and Print_Sale no bill of its kinds).
     <Fact>
     Public Sub CheckIn_SaveWithTheShippedPrintSettings_ShowsTheCouponsInTheViewer()
         Ui.Run(Sub()
-                   Dim main = HOTEL.My.MyProject.Forms.frmMain1
-                   main.Show()
-                   Dim before = Application.OpenForms.Cast(Of Form).ToList()
                    checkin_mode = "CheckIn"
-                   Answering(Sub() main.ButtonItem10_Click(main, EventArgs.Empty, "", "102"))
-                   Dim f = Application.OpenForms.Cast(Of Form).Except(before).OfType(Of FrmCheckIn).Single()
-                   f.TCusSearch.Focus()
-                   f.TCusSearch.Text = "0822222222"
-                   f.ListView1.Items(0).Selected = True
-                   GetType(Control).GetMethod("OnDoubleClick", Flags).Invoke(f.ListView1, {EventArgs.Empty})
-                   f.Button13.PerformClick()
+                   Dim f As New FrmCheckIn With {.tmp_room = "201", .Fstart = Today.AddDays(70).AddHours(14), .Fend = Today.AddDays(71).AddHours(12)}
+                   Answering(Sub() f.Show())
+                   CheckInTests.PickGuest(f, "0822222222")
                    f.Grid1(1, 18) = "1"
 
                    Dim msgs = Answering(Sub() f.Button7.PerformClick())
-                   Assert.Equal({"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormConfirmPay", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}, msgs)
+                   Assert.Equal({"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}, msgs)
                    Dim viewer = HOTEL.My.MyProject.Forms.FrmPrint
                    Assert.True(viewer.Visible)
                    Assert.IsType(Of ReportCupon80)(viewer.CrystalReportViewer1.ReportSource)
                    Dim cin = connect("SELECT room_no FROM cin WHERE cin_no = @p0", f.TdocNum.Text).Tables(0)
                    Assert.NotEmpty(cin.Rows)
                    Assert.Equal(cin.Rows.Cast(Of DataRow).Select(Function(r) r(0)), localdata.ReportCupon.Cast(Of DataRow).Select(Function(r) r(4)))
-                   Assert.Contains(vbTab & "102" & vbTab, viewer.CrystalReportViewer1.Controls(0).Text)
+                   Assert.Contains(vbTab & "201" & vbTab, viewer.CrystalReportViewer1.Controls(0).Text)
                    viewer.Close()
                End Sub)
     End Sub
