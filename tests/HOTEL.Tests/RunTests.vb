@@ -60,12 +60,13 @@ Public Class RunTests
                End Sub)
     End Sub
 
-    ' HOTEL's own application object (as HOTEL.exe runs it) shows an error left unhandled in
-    ' FrmBookMain2's Load, and the program goes on: the form and the main form stay open.
+    ' HOTEL's own application object, started as its Run starts it, shows an error left unhandled
+    ' in FrmBookMain2's Load, and the program goes on: the form and the main form stay open.
     <Fact>
     Public Sub FrmBookMain2_FromTheMenu_ShowsItsErrorAndTheProgramGoesOn()
         Ui.Run(Sub()
                    Dim app = HOTEL.My.MyProject.Application
+                   GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnStartup", Flags).Invoke(app, {New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({}))})
                    Try
                        Dim main = HOTEL.My.MyProject.Forms.frmMain1
                        main.Show()
