@@ -1485,22 +1485,13 @@ CREATE TABLE [BILL_D] (
     [Total] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- checkin_h: Print_Report.6.vb:16-91
-CREATE TABLE [checkin_h] (
-    [id] INT NOT NULL DEFAULT 0,
-    [reg_id] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [hn] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [receipt] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [price] DECIMAL(18,2) NOT NULL DEFAULT 0,
-    [room] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [sex] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [name] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [address] NVARCHAR(MAX) NOT NULL DEFAULT N'',
-    [birthday] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
-    [idcard] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [checkin_date] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
-    [checkout_date] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
-);
+-- checkin_h: Print_Report.6.vb:16-91. The registration cards Print_Reg prints are those FrmAddReg
+-- saves (REG), found by the Guest_id it hands on (reg_id); REG keeps no birthday (SQL Server's empty date).
+GO
+CREATE VIEW [checkin_h] AS SELECT [Guest_id] AS [id], CAST([Guest_id] AS NVARCHAR(255)) AS [reg_id], N'' AS [hn], N'' AS [receipt],
+    0 AS [price], [TROOM] AS [room], N'' AS [sex], [TNAME] AS [name], [TADD] AS [address], CAST(N'' AS DATETIME) AS [birthday],
+    [TCARDNO] AS [idcard], [TDATE] AS [checkin_date], [TDATE] AS [checkout_date] FROM [REG];
+GO
 
 -- settings: Print_Report.6.vb:26-236
 CREATE TABLE [settings] (

@@ -37,7 +37,7 @@ Public Class RunTests
     End Function
 
     ' A room is checked in with one food coupon a night: the save prints the coupons to the viewer
-    ' (Print_Reg finds no checkin_h row and Print_Sale no bill of its kinds).
+    ' (Print_Reg finds no registration card under the stay's number and Print_Sale no bill of its kinds).
     <Fact>
     Public Sub CheckIn_SaveWithTheShippedPrintSettings_ShowsTheCouponsInTheViewer()
         Ui.Run(Sub()
@@ -56,6 +56,25 @@ Public Class RunTests
                    Assert.NotEmpty(cin.Rows)
                    Assert.Equal(cin.Rows.Cast(Of DataRow).Select(Function(r) r(0)), localdata.ReportCupon.Cast(Of DataRow).Select(Function(r) r(4)))
                    Assert.Contains(vbTab & "201" & vbTab, viewer.CrystalReportViewer1.Controls(0).Text)
+                   viewer.Close()
+               End Sub)
+    End Sub
+
+    ' FrmAddReg's save and print: the card is saved and Print_Reg shows it in the viewer.
+    <Fact>
+    Public Sub FrmAddReg_SaveAndPrint_ShowsTheCardInTheViewer()
+        Ui.Run(Sub()
+                   Dim f = HOTEL.My.MyProject.Forms.FrmAddReg
+                   f.IEdit = 0
+                   Answering(Sub() f.Show())
+                   f.AName.Text = "Mr.Anna Printed"
+                   f.Aroom.Text = "102"
+                   Assert.Equal({"ยืนยันในการบันทึกข้อมูลใช่หรือไม่"}, Answering(Sub() f.ButtonX3.PerformClick()))
+                   Dim id = connect("SELECT [Guest_id] FROM [REG] WHERE [TNAME] = 'Mr.Anna Printed'").Tables(0).Rows(0)(0)
+                   Dim viewer = HOTEL.My.MyProject.Forms.FrmPrint
+                   Assert.True(viewer.Visible)
+                   Assert.Equal({CStr(id) & "|102|Anna Printed"}, localdata.ReportReg.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(3) & "|" & r(5)))
+                   Assert.Contains(vbTab & "Anna Printed" & vbTab, viewer.CrystalReportViewer1.Controls(0).Text)
                    viewer.Close()
                End Sub)
     End Sub
