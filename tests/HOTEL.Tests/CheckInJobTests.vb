@@ -5,48 +5,11 @@ Imports HOTEL.Module1
 ' 001_HOTEL/db. Stays are saved ahead (no room taken today) except where a test checks a room in today.
 Public Class CheckInJobTests
 
-    ' Runs the action; every modal window is answered: a message box Yes/OK, an input box with input,
-    ' a window named in steps by its step, any other dialog by its ButtonOK or closing it.
-    ' Returns the messages and the windows' names, in order.
-    Private Shared Function Answering(ByVal action As Action, Optional ByVal input As String = "", Optional ByVal steps As Dictionary(Of String, Action(Of Form)) = Nothing) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim done As New HashSet(Of Form)
-        Using t As New Windows.Forms.Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso Not done.Contains(x)).ToList()
-                                       Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                       Dim box = f.Controls.OfType(Of TextBox).FirstOrDefault()
-                                       If text IsNot Nothing Then
-                                           seen.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = DialogResult.Yes
-                                       ElseIf steps IsNot Nothing AndAlso steps.ContainsKey(f.Name) Then
-                                           seen.Add(f.Name)
-                                           f.BeginInvoke(steps(f.Name), f)
-                                       ElseIf f.Modal AndAlso box IsNot Nothing AndAlso f.AcceptButton IsNot Nothing Then
-                                           box.Text = input
-                                           f.AcceptButton.PerformClick()
-                                       ElseIf f.Modal Then
-                                           seen.Add(f.Name)
-                                           Dim ok = TryCast(f.Controls("ButtonOK"), Button)
-                                           If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
-                                       Else
-                                           Continue For
-                                       End If
-                                       done.Add(f)
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-            Ui.Pump()
-        End Using
-        Return seen
-    End Function
-
     ' Opens a check-in of room as the room map does, the stay from start (at 14:00) for one night.
     Private Shared Function Open(ByVal mode As String, ByVal room As String, ByVal start As Date) As FrmCheckIn
         checkin_mode = mode
         Dim f As New FrmCheckIn With {.tmp_room = room, .Fstart = start.Date.AddHours(14), .Fend = start.Date.AddDays(1).AddHours(12)}
-        Assert.Empty(Answering(Sub() f.Show()))
+        Assert.Empty(CheckInTests.Answering(Sub() f.Show()))
         Return f
     End Function
 
@@ -59,7 +22,7 @@ Public Class CheckInJobTests
         Ui.Run(Sub()
                    Dim f = Open("Book", "201", Today.AddDays(30))
                    f.TcusName.Text = "สมปอง" : f.Tc_moo.Text = "5" : f.Tc_road.Text = "สุขุมวิท" : f.Tw.Text = "บริษัท ก" : f.TwTax.Text = "0105555555555"
-                   Assert.Equal(Saved, Answering(Sub() f.Button7.PerformClick()))
+                   Assert.Equal(Saved, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                    Dim c = connect("SELECT c.cus_id, c.moo_c, c.road_c, c.name_w, c.tax_in_w, c.adddate FROM customer c JOIN BOOK b ON b.Cus_id = c.cus_id WHERE b.book_no = @p0 AND c.name_cus = N'สมปอง'", f.TdocNum.Text).Tables(0).Rows(0)
                    Assert.StartsWith("CU", CStr(c("cus_id")))
                    Assert.Equal({"5", "สุขุมวิท", "บริษัท ก", "0105555555555"}, {c("moo_c"), c("road_c"), c("name_w"), c("tax_in_w")})
@@ -73,8 +36,8 @@ Public Class CheckInJobTests
         Ui.Run(Sub()
                    checkin_mode = "CheckIn"
                    Dim f As New FrmCheckIn
-                   Answering(Sub() f.Show())
-                   Assert.Equal({"เลขบัตรประชาชน : 3100100123456   ชื่อ : สมศรี มีสุข"}, Answering(Sub() f.ButtonX5.PerformClick(), "3 1001 00123 45 6"))
+                   CheckInTests.Answering(Sub() f.Show())
+                   Assert.Equal({"เลขบัตรประชาชน : 3100100123456   ชื่อ : สมศรี มีสุข"}, CheckInTests.Answering(Sub() f.ButtonX5.PerformClick(), "3 1001 00123 45 6"))
                    Assert.Equal({"CU0102", "สมศรี", "มีสุข", "0833333333"}, {f.TCusID.Text, f.TcusName.Text, f.TCusName2.Text, f.Tc_tel.Text})
                    f.Close()
                End Sub)
@@ -86,9 +49,9 @@ Public Class CheckInJobTests
         Ui.Run(Sub()
                    checkin_mode = "CheckIn"
                    Dim f As New FrmCheckIn With {.EDIT_ID = "BL-0001"}
-                   Assert.Empty(Answering(Sub() f.Show()))
+                   Assert.Empty(CheckInTests.Answering(Sub() f.Show()))
                    Assert.Equal({"สมหญิง", "301"}, {f.TcusName.Text, CStr(f.Grid1(1, 2))})
-                   Assert.Equal({"คุณเช็คลูกค้าเข้าพัก ใช่หรือไม่ ?", "กำลังปริ้นเอกสาร"}, Answering(Sub() f.Button7.PerformClick()))
+                   Assert.Equal({"คุณเช็คลูกค้าเข้าพัก ใช่หรือไม่ ?", "กำลังปริ้นเอกสาร"}, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                    Assert.Equal(1, connect("SELECT COUNT(*) FROM History1 WHERE site = 'BL-0001' AND Stid = '301'").Tables(0).Rows(0)(0))
                    f.Close()
                End Sub)
@@ -100,7 +63,7 @@ Public Class CheckInJobTests
         Ui.Run(Sub()
                    Dim f = Open("CheckIn", "201", Today.AddDays(40))
                    CheckInTests.PickGuest(f, "0822222222")
-                   Assert.Equal(Saved, Answering(Sub() f.Button7.PerformClick()))
+                   Assert.Equal(Saved, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                    Assert.Equal(Today.AddDays(40), CDate(connect("SELECT MIN(Chk_date) FROM BOOK_LISTROOM WHERE book_no = @p0", f.TdocNum.Text).Tables(0).Rows(0)(0)))
                End Sub)
     End Sub
@@ -113,7 +76,7 @@ Public Class CheckInJobTests
                    For Each d In {50, 51}
                        Dim f = Open("Book", "201", Today.AddDays(d))
                        CheckInTests.PickGuest(f, "0822222222")
-                       Assert.Equal(Saved, Answering(Sub() f.Button7.PerformClick()))
+                       Assert.Equal(Saved, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                        docs.Add(f.TdocNum.Text)
                    Next
                    Dim n = CInt(docs(0).Substring(docs(0).IndexOf("-") + 1))
@@ -130,10 +93,10 @@ Public Class CheckInJobTests
                    For Each attempt In {Saved, refused.Skip(1).ToArray()}
                        checkin_mode = ""
                        Dim before = Application.OpenForms.Cast(Of Form).ToList()
-                       Answering(Sub() main.ButtonItem10_Click(Nothing, Nothing, "", "102"))
+                       CheckInTests.Answering(Sub() main.ButtonItem10_Click(Nothing, Nothing, "", "102"))
                        Dim f As FrmCheckIn = Application.OpenForms.Cast(Of Form).Except(before).Single()
                        CheckInTests.PickGuest(f, "0822222222")
-                       Assert.Equal(attempt, Answering(Sub() f.Button7.PerformClick()))
+                       Assert.Equal(attempt, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                        main.ListRooms()
                        Assert.Equal("102" & vbCrLf & "จอง", main.FlowLayoutPanel1.Controls("Room102").Text)
                    Next
@@ -147,7 +110,7 @@ Public Class CheckInJobTests
                    Dim book As New ClickBook With {.RoomNo = "102"}
                    Dim before = Application.OpenForms.Cast(Of Form).ToList()
                    Dim steps As New Dictionary(Of String, Action(Of Form)) From {{"ClickBook", Sub(w) book.ButtonX2.PerformClick()}}
-                   Assert.Equal({"ClickBook"}, Answering(Sub() book.ShowDialog(), steps:=steps))
+                   Assert.Equal({"ClickBook"}, CheckInTests.Answering(Sub() book.ShowDialog(), steps:=steps))
                    Dim f As FrmCheckIn = Application.OpenForms.Cast(Of Form).Except(before).Single()
                    Assert.Equal({"1", "สมชาย", "102", "800.00"}, {f.TbookNo.Text, f.TcusName.Text, CStr(f.Grid1(1, 2)), CStr(f.Grid1(1, 8))})
                    f.Close()

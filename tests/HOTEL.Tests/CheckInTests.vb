@@ -5,23 +5,42 @@ Imports HOTEL.Module1
 ' the seed of 001_HOTEL/db (02-seed.sql, 06-checkin.sql).
 Public Class CheckInTests
 
-    ' Runs the action; every modal window it opens is answered: a message box with Yes, a dialog of
-    ' the program by pressing its OK button (FormConfirmPay, FormConfirmOverBill) or closing it.
-    ' Returns the message texts and the dialogs' names, in order.
-    Private Shared Function Answering(ByVal action As Action) As List(Of String)
+    Friend Const Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+
+    ' Runs the action; every modal window it opens is answered: a message box with Yes, an input box
+    ' with input, a window named in steps by its step, a print preview once it holds its pages (their
+    ' count is returned as "pages N"), any other dialog of the program by its OK button (FormConfirmPay,
+    ' FormConfirmOverBill) or by closing it. Returns the message texts and the windows' names, in order.
+    Friend Shared Function Answering(ByVal action As Action, Optional ByVal input As String = "", Optional ByVal steps As Dictionary(Of String, Action(Of Form)) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
+        Dim done As New HashSet(Of Form)
         Using t As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso Not done.Contains(x)).ToList()
+                                       Dim text = f.GetType().GetField("msgbox_text", Flags)
+                                       Dim box = f.Controls.OfType(Of TextBox).FirstOrDefault()
                                        If text IsNot Nothing Then
                                            seen.Add(CStr(text.GetValue(f)))
                                            f.DialogResult = DialogResult.Yes
+                                       ElseIf TypeOf f Is PrintPreviewDialog Then
+                                           Dim pages = GetType(PrintPreviewControl).GetField("page_infos", Flags).GetValue(CType(f, PrintPreviewDialog).PrintPreviewControl)
+                                           If pages Is Nothing Then Continue For
+                                           seen.Add("pages " & CType(pages, Array).Length)
+                                           f.Close()
+                                       ElseIf steps IsNot Nothing AndAlso steps.ContainsKey(f.Name) Then
+                                           seen.Add(f.Name)
+                                           f.BeginInvoke(steps(f.Name), f)
+                                       ElseIf f.Modal AndAlso box IsNot Nothing AndAlso f.AcceptButton IsNot Nothing Then
+                                           box.Text = input
+                                           f.AcceptButton.PerformClick()
                                        ElseIf f.Modal Then
                                            seen.Add(f.Name)
                                            Dim ok = TryCast(f.Controls("ButtonOK"), Button)
                                            If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
+                                       Else
+                                           Continue For
                                        End If
+                                       done.Add(f)
                                    Next
                                End Sub
             t.Start()

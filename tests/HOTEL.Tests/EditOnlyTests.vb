@@ -4,30 +4,6 @@ Imports HOTEL
 ' through the reader stand-ins, opened as the main form opens them, against the seed of 001_HOTEL/db.
 Public Class EditOnlyTests
 
-    ' Runs the action; a message box is answered Yes, a dialog of the program by answer (else closed).
-    ' Returns the message texts and the dialogs' names, in order.
-    Private Shared Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
-        Dim seen As New List(Of String)
-        Using t As New Windows.Forms.Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                       If text IsNot Nothing Then
-                                           seen.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = DialogResult.Yes
-                                       ElseIf f.Modal AndAlso Not seen.Contains(f.Name) Then
-                                           seen.Add(f.Name)
-                                           If answer IsNot Nothing Then answer(f) Else f.Close()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-            Ui.Pump()
-        End Using
-        Return seen
-    End Function
-
     ' A card in the reader stand-ins (THAIID_CARD): a new guest with a photo. The program folder, where the
     ' reader's programs lie, is HOTEL.exe's (the test host runs from elsewhere).
     Private Shared Sub PutCard()
@@ -49,13 +25,13 @@ Public Class EditOnlyTests
                    connect("INSERT INTO HOTEL_CHECK_IN (CL_EDIT_ID, CL_CHECK_IN_ID, CL_CUS_ID) VALUES ('H2030-0002', 'H2030-0002', 'C00-00001')")
                    connect("INSERT INTO HOTEL_CHECK_IN_PRICE_DAY (CL_EDIT_ID, CL_CIPD_DATE_IN, CL_CIPD_DATE_OUT, CL_CIPD_ROOM_NO, CL_CIPD_PRICE) VALUES ('H2030-0002', '2030-02-01 14:00', '2030-02-02 12:00', '103', 900)")
                    Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
-                   Answering(Sub() f.Show())
-                   Dim msgs = Answering(Sub() f.Button1.PerformClick(),
+                   CheckInTests.Answering(Sub() f.Show())
+                   Dim msgs = CheckInTests.Answering(Sub() f.Button1.PerformClick(), steps:=New Dictionary(Of String, Action(Of Form)) From {{"FormSearchChechIn",
                                         Sub(d)
                                             Dim list = CType(d.Controls.Find("ListView1", True)(0), ListView)
                                             list.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "H2030-0002").Selected = True
                                             GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
-                                        End Sub)
+                                        End Sub}})
                    Assert.Equal({"FormSearchChechIn"}, msgs)
                    Assert.Equal("H2030-0002", f.TdocNum.Text)
                    Assert.Equal("103", f.Grid1(1, 2))
@@ -68,12 +44,12 @@ Public Class EditOnlyTests
     Public Sub ButtonX1_AttachedDocument_ShowsItsButton()
         Ui.Run(Sub()
                    Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
-                   Answering(Sub() f.Show())
-                   Dim msgs = Answering(Sub() f.ButtonX1.PerformClick(),
+                   CheckInTests.Answering(Sub() f.Show())
+                   Dim msgs = CheckInTests.Answering(Sub() f.ButtonX1.PerformClick(), steps:=New Dictionary(Of String, Action(Of Form)) From {{"FrmAddSaveImage",
                                         Sub(d)
                                             CType(d, FrmAddSaveImage).ComboBox1.Text = "passport"
                                             CType(d, FrmAddSaveImage).ButtonSave.PerformClick()
-                                        End Sub)
+                                        End Sub}})
                    Assert.Equal({"FrmAddSaveImage"}, msgs)
                    Assert.Contains(f.ItemPanel1.Items.Cast(Of DevComponents.DotNetBar.BaseItem), Function(b) b.Text.StartsWith("passport,"))
                    f.Close()
@@ -87,12 +63,12 @@ Public Class EditOnlyTests
         Ui.Run(Sub()
                    PutCard()
                    Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
-                   Answering(Sub() f.Show())
-                   Assert.Empty(Answering(Sub() f.ButtonX7.PerformClick()))
+                   CheckInTests.Answering(Sub() f.Show())
+                   Assert.Empty(CheckInTests.Answering(Sub() f.ButtonX7.PerformClick()))
                    Assert.Equal({"", "สมศักดิ์", "ทดสอบ", "ปทุมธานี"}, {f.TCusID.Text, f.TcusName.Text, f.TCusName2.Text, f.Tc_province.Text})
                    Assert.Equal(1, connect("SELECT COUNT(*) FROM ptu_pic WHERE cus_id = @p0", f.tmp_no).Tables(0).Rows(0)(0))
 
-                   Dim msgs = Answering(Sub() f.Button7.PerformClick())
+                   Dim msgs = CheckInTests.Answering(Sub() f.Button7.PerformClick())
                    Assert.Equal(HiddenString.GetString(2664), msgs.First())
                    Assert.Equal(HiddenString.GetString(2792), msgs.Last())
                    Assert.All(msgs.Skip(1).Take(msgs.Count - 2), Sub(m) Assert.Contains("{", m)) ' only the hidden statements fail
@@ -109,8 +85,8 @@ Public Class EditOnlyTests
                    PutCard()
                    checkin_mode = "CheckIn"
                    Dim f As New FrmCheckIn With {.tmp_room = "101", .Fstart = Date.Now, .Fend = Date.Now.AddDays(1)}
-                   Answering(Sub() f.Show())
-                   Assert.Empty(Answering(Sub() f.ButtonX7.PerformClick()))
+                   CheckInTests.Answering(Sub() f.Show())
+                   Assert.Empty(CheckInTests.Answering(Sub() f.ButtonX7.PerformClick()))
                    Assert.Equal({"1101700203451", "นาย", "สมศักดิ์", "ชาย", "99", "คลองหลวง"}, {f.TcusCardID.Text, f.Tcusperfix.Text, f.TcusName.Text, f.TcusSex.Text, f.Tc_no.Text, f.Tc_ampore.Text})
                    Assert.Equal(1, connect("SELECT COUNT(*) FROM customer_id WHERE cus_id = @p0 AND cus_pic IS NOT NULL", f.tmp_no).Tables(0).Rows(0)(0))
                    f.Close()

@@ -6,36 +6,6 @@ Imports HOTEL.Module1
 Public Class RunTests
     Private Const Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
 
-    ' Answers every modal window: a message box with Yes, a dialog by its OK button or by closing it
-    ' (a print preview once it holds its pages: their count is returned as "pages N").
-    ' Returns the message texts and dialog names, in order.
-    Private Shared Function Answering(ByVal action As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Using t As New Windows.Forms.Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       Dim text = f.GetType().GetField("msgbox_text", Flags)
-                                       Dim preview = TryCast(f, PrintPreviewDialog)
-                                       If text IsNot Nothing Then
-                                           seen.Add(CStr(text.GetValue(f)))
-                                           f.DialogResult = DialogResult.Yes
-                                       ElseIf preview IsNot Nothing Then
-                                           Dim pages = GetType(PrintPreviewControl).GetField("page_infos", Flags).GetValue(preview.PrintPreviewControl)
-                                           If pages IsNot Nothing Then seen.Add("pages " & CType(pages, Array).Length) : f.Close()
-                                       ElseIf f.Modal Then
-                                           seen.Add(f.Name)
-                                           Dim ok = TryCast(f.Controls("ButtonOK"), Button)
-                                           If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-            Ui.Pump()
-        End Using
-        Return seen
-    End Function
-
     ' A room is checked in with one food coupon a night: the save prints the coupons to the viewer
     ' (Print_Reg finds no registration card under the stay's number and Print_Sale no bill of its kinds).
     <Fact>
@@ -43,11 +13,11 @@ Public Class RunTests
         Ui.Run(Sub()
                    checkin_mode = "CheckIn"
                    Dim f As New FrmCheckIn With {.tmp_room = "201", .Fstart = Today.AddDays(70).AddHours(14), .Fend = Today.AddDays(71).AddHours(12)}
-                   Answering(Sub() f.Show())
+                   CheckInTests.Answering(Sub() f.Show())
                    CheckInTests.PickGuest(f, "0822222222")
                    f.Grid1(1, 18) = "1"
 
-                   Dim msgs = Answering(Sub() f.Button7.PerformClick())
+                   Dim msgs = CheckInTests.Answering(Sub() f.Button7.PerformClick())
                    Assert.Equal({"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}, msgs)
                    Dim viewer = HOTEL.My.MyProject.Forms.FrmPrint
                    Assert.True(viewer.Visible)
@@ -66,10 +36,10 @@ Public Class RunTests
         Ui.Run(Sub()
                    Dim f = HOTEL.My.MyProject.Forms.FrmAddReg
                    f.IEdit = 0
-                   Answering(Sub() f.Show())
+                   CheckInTests.Answering(Sub() f.Show())
                    f.AName.Text = "Mr.Anna Printed"
                    f.Aroom.Text = "102"
-                   Assert.Equal({"ยืนยันในการบันทึกข้อมูลใช่หรือไม่"}, Answering(Sub() f.ButtonX3.PerformClick()))
+                   Assert.Equal({"ยืนยันในการบันทึกข้อมูลใช่หรือไม่"}, CheckInTests.Answering(Sub() f.ButtonX3.PerformClick()))
                    Dim id = connect("SELECT [Guest_id] FROM [REG] WHERE [TNAME] = 'Mr.Anna Printed'").Tables(0).Rows(0)(0)
                    Dim viewer = HOTEL.My.MyProject.Forms.FrmPrint
                    Assert.True(viewer.Visible)
@@ -89,7 +59,7 @@ Public Class RunTests
                    Try
                        Dim main = HOTEL.My.MyProject.Forms.frmMain1
                        main.Show()
-                       Dim msgs = Answering(Sub() main.MenuFrmBookMain2.PerformClick())
+                       Dim msgs = CheckInTests.Answering(Sub() main.MenuFrmBookMain2.PerformClick())
                        Assert.Equal({"Conversion from string """ & Date.Now.Month & HiddenString.GetString(150344) & Date.Now.Year & """ to type 'Date' is not valid."}, msgs)
                        Assert.True(HOTEL.My.MyProject.Forms.FrmBookMain2.Visible)
                        Assert.True(main.Visible)
@@ -112,7 +82,7 @@ Public Class RunTests
                    f.DateTimePicker2.Value = New Date(2024, 2, 15, 23, 0, 0)
                    f.Button3.PerformClick()
                    Assert.NotEmpty(f.ListView1.Items)
-                   Assert.Equal({"pages 1"}, Answering(Sub() f.Button1.PerformClick()))
+                   Assert.Equal({"pages 1"}, CheckInTests.Answering(Sub() f.Button1.PerformClick()))
                    f.Close()
                End Sub)
     End Sub
