@@ -74,8 +74,6 @@ Partial Public Class FrmCheckIn
             ' A100-1, A100-2 and so on.
             connect("DELETE FROM documentnumber WHERE invoicenumber LIKE '" & SqlText(TdocNum.Text) & "-%'")
             connect("DELETE FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
-            connect("DELETE FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
-            connect("DELETE FROM document WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")
             ' The old payment rows must be deleted before the rebind below. In the other order,
             ' the rows just tagged with this invoice would be removed.
             connect("DELETE FROM sir_pay WHERE invoicenumber='" & SqlText(TdocNum.Text) & "'")

@@ -4,8 +4,6 @@ Imports HOTEL.Module1
 ' HOTEL as its users run it (issue 7): a save prints to the viewer with the shipped print settings,
 ' an error left unhandled is shown and the program goes on, a list report's preview has pages.
 Public Class RunTests
-    Private Const Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-
     ' A room is checked in with one food coupon a night: the save prints the coupons to the viewer
     ' (Print_Reg finds no registration card under the stay's number and Print_Sale no bill of its kinds).
     <Fact>
@@ -55,7 +53,7 @@ Public Class RunTests
     Public Sub FrmBookMain2_FromTheMenu_ShowsItsErrorAndTheProgramGoesOn()
         Ui.Run(Sub()
                    Dim app = HOTEL.My.MyProject.Application
-                   GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnStartup", Flags).Invoke(app, {New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({}))})
+                   GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnStartup", CheckInTests.Flags).Invoke(app, {New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({}))})
                    Try
                        Dim main = HOTEL.My.MyProject.Forms.frmMain1
                        main.Show()
@@ -67,7 +65,7 @@ Public Class RunTests
                    Finally
                        ' Ui's own handler stands for the dialog in the other tests.
                        GetType(ApplicationServices.WindowsFormsApplicationBase).GetEvent("UnhandledException").RemoveEventHandler(app,
-                           GetType(ApplicationServices.WindowsFormsApplicationBase).GetField("onUnhandled", Flags).GetValue(app))
+                           GetType(ApplicationServices.WindowsFormsApplicationBase).GetField("onUnhandled", CheckInTests.Flags).GetValue(app))
                    End Try
                End Sub)
     End Sub
