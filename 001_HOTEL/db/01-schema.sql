@@ -1486,11 +1486,20 @@ CREATE TABLE [BILL_D] (
 );
 
 -- checkin_h: Print_Report.6.vb:16-91. The registration cards Print_Reg prints are those FrmAddReg
--- saves (REG), found by the Guest_id it hands on (reg_id); REG keeps no birthday (SQL Server's empty date).
+-- saves (REG), found by the Guest_id it hands on (reg_id), and the rooms of a stay FrmCheckIn saves
+-- (MONEY_PAY's room lines), found by its document number, with the stay's guest (BOOK.Cus_id): a
+-- returning one in tb_customers, a new one in customer. Neither keeps a birthday (SQL Server's empty date).
 GO
 CREATE VIEW [checkin_h] AS SELECT [Guest_id] AS [id], CAST([Guest_id] AS NVARCHAR(255)) AS [reg_id], N'' AS [hn], N'' AS [receipt],
     0 AS [price], [TROOM] AS [room], N'' AS [sex], [TNAME] AS [name], [TADD] AS [address], CAST(N'' AS DATETIME) AS [birthday],
-    [TCARDNO] AS [idcard], [TDATE] AS [checkin_date], [TDATE] AS [checkout_date] FROM [REG];
+    [TCARDNO] AS [idcard], [TDATE] AS [checkin_date], [TDATE] AS [checkout_date] FROM [REG]
+UNION ALL SELECT m.[IDPAY], m.[booking_no], N'', N'', m.[room_price], m.[room_no], COALESCE(t.[c_sex], c.[sex], N''),
+    COALESCE(t.[c_name] + N' ' + t.[c_name2], c.[name_cus] + N' ' + c.[name_cus2], m.[cust_name]),
+    COALESCE(t.[no] + N' ' + t.[road] + N' ' + t.[tambon] + N' ' + t.[ampore] + N' ' + t.[privince],
+             c.[IDC] + N' ' + c.[road_c] + N' ' + c.[tambon_c] + N' ' + c.[amphore_c] + N' ' + c.[province_c], m.[cust_add]),
+    CAST(N'' AS DATETIME), COALESCE(t.[c_cardid], c.[idcard], N''), m.[day_arrival], m.[day_depart]
+    FROM [MONEY_PAY] m JOIN [BOOK] b ON b.[book_no] = m.[booking_no] LEFT JOIN [tb_customers] t ON t.[c_id] = b.[Cus_id]
+    LEFT JOIN [customer] c ON c.[cus_id] = b.[Cus_id] WHERE m.[day_arrival] IS NOT NULL;
 GO
 
 -- settings: Print_Report.6.vb:26-236

@@ -17,7 +17,7 @@ Partial Module Module1
 
     ' Print settings: the layout of each document, whether it is previewed (shipped: the saves'
     ' prints go to the viewer), and the copies printed.
-    Public Receipt_Report As String = ""
+    Public Receipt_Report As String = "บิลเงินสด"
     Public POS_Report As String = ""
     Public Deposit_Report As String = ""
     Public Cupon_แบบ As String = "ใบเสร็จ 8 ซม."

@@ -47,6 +47,8 @@ Partial Module Print_Report
             Print_สำคัญรับ_HHOTEL2(id, preview)
             Exit Sub
         End If
+        ' The bill's lines, printed one a row.
+        datas = connect("select * from T_BillCash where vn = @p0", id)
 
         Dim ippatient As DataSet
         ippatient = connect("select * from T_Patient")

@@ -4,19 +4,22 @@ Imports HOTEL.Module1
 ' HOTEL as its users run it (issue 7): a save prints to the viewer with the shipped print settings,
 ' an error left unhandled is shown and the program goes on, a list report's preview has pages.
 Public Class RunTests
-    ' A room is checked in with one food coupon a night: the save prints the coupons to the viewer
-    ' (Print_Reg finds no registration card under the stay's number and Print_Sale no bill of its kinds).
+    ' A room is checked in and paid with one food coupon a night: the save prints the registration
+    ' card, the cash bill and, last in the viewer, the coupons.
     <Fact>
-    Public Sub CheckIn_SaveWithTheShippedPrintSettings_ShowsTheCouponsInTheViewer()
+    Public Sub CheckIn_SaveWithTheShippedPrintSettings_PrintsTheCardTheBillAndTheCoupons()
         Ui.Run(Sub()
                    checkin_mode = "CheckIn"
                    Dim f As New FrmCheckIn With {.tmp_room = "201", .Fstart = Today.AddDays(70).AddHours(14), .Fend = Today.AddDays(71).AddHours(12)}
                    CheckInTests.Answering(Sub() f.Show())
                    CheckInTests.PickGuest(f, "0822222222")
                    f.Grid1(1, 18) = "1"
+                   f.Button13.PerformClick()
 
                    Dim msgs = CheckInTests.Answering(Sub() f.Button7.PerformClick())
-                   Assert.Equal({"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}, msgs)
+                   Assert.Equal({"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormConfirmPay", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}, msgs)
+                   Assert.Equal({"201|สมหญิง รักดี"}, localdata.ReportReg.Cast(Of DataRow).Select(Function(r) r(3) & "|" & r(5)))
+                   Assert.Equal("201", localdata.ReportBillCash.Rows(0)(7))
                    Dim viewer = HOTEL.My.MyProject.Forms.FrmPrint
                    Assert.True(viewer.Visible)
                    Assert.IsType(Of ReportCupon80)(viewer.CrystalReportViewer1.ReportSource)
