@@ -481,6 +481,13 @@ namespace torviLor
                 error_txt = "timeout";
                 isconnect = false;
 
+                // The worker may still produce a reader after the timeout; close it once it arrives.
+                ThreadPool.RegisterWaitForSingleObject(reqOb.ArEvnt, delegate (object state, bool timedOut)
+                {
+                    DatabaseReader late = reqOb.result as DatabaseReader;
+                    if (late != null) late.CloseReader();
+                }, null, Timeout.Infinite, true);
+
                 return null;
             }
         }
