@@ -56,9 +56,14 @@ namespace torviLor
             }
             else if (dataType == typeof(long))
             {
-                // 64-bit integers are narrowed to int. Values outside the int range make
-                // Convert.ToInt32 throw OverflowException, and nothing here catches it.
-                return System.Convert.ToInt32(reader.GetInt64(fieldNO));
+                // 64-bit integers are narrowed to int when they fit. Values outside the int range
+                // are returned as long.
+                long value = reader.GetInt64(fieldNO);
+                if (value >= int.MinValue && value <= int.MaxValue)
+                {
+                    return (int)value;
+                }
+                return value;
             }
             else if (dataType == typeof(double))
             {
@@ -164,11 +169,11 @@ namespace torviLor
 
                 System.Type dataType = obj.GetType();
 
-                // SQLite returns integers as long. They are narrowed to int here, and a value
-                // outside the int range throws, which the catch below turns into error text.
-                if (dataType == typeof(long))
+                // SQLite returns integers as long. They are narrowed to int when they fit; values
+                // outside the int range are returned as long.
+                if (dataType == typeof(long) && (long)obj >= int.MinValue && (long)obj <= int.MaxValue)
                 {
-                    return System.Convert.ToInt32((long)obj);
+                    return (int)(long)obj;
                 }
 
                 return obj;
