@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Data.SqlClient;
+using System.Globalization;
 using System.IO;
 using System.Linq;
 using System.Text;
@@ -155,7 +156,7 @@ namespace torviLor
             }
             else if ((type == typeof(int)) || (type == typeof(double)))
             {
-                return data.ToString();
+                return Convert.ToString(data, CultureInfo.InvariantCulture);
             }
             else if (type == typeof(bool))
             {
