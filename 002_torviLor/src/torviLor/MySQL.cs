@@ -3,7 +3,7 @@ using MySql.Data.MySqlClient;
 namespace torviLor
 {
     /// <summary>
-    /// Wraps a MySQL data reader like SQLite_Reader: NULL as null, 64-bit integers narrowed to int, and the
+    /// Wraps a MySQL data reader like SQLite_Reader: NULL as null, 64-bit integers narrowed to int when they fit, and the
     /// reader closed once no rows are left.
     /// </summary>
     public class MySQL_Reader : DatabaseReader
@@ -51,7 +51,7 @@ namespace torviLor
 
         internal static object Narrow(object obj)
         {
-            if (obj is long) return System.Convert.ToInt32((long)obj);
+            if (obj is long && (long)obj >= int.MinValue && (long)obj <= int.MaxValue) return (int)(long)obj;
             return obj;
         }
 
