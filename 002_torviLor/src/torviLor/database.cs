@@ -141,8 +141,8 @@ namespace torviLor
         }
 
         /// <summary>
-        /// Renders a value as SQL literal text. Types other than string, int, double, bool and
-        /// DateTime become NULL; for example, a long or decimal value is stored as NULL.
+        /// Renders a value as SQL literal text. Types other than string, int, long, double, bool and
+        /// DateTime become NULL; for example, a decimal value is stored as NULL.
         /// </summary>
         public static string GetStringForDB(object data)
         {
@@ -154,7 +154,7 @@ namespace torviLor
             {
                 return "'" + AddEscapeChar(data.ToString()) + "'";
             }
-            else if ((type == typeof(int)) || (type == typeof(double)))
+            else if ((type == typeof(int)) || (type == typeof(long)) || (type == typeof(double)))
             {
                 return Convert.ToString(data, CultureInfo.InvariantCulture);
             }
