@@ -119,12 +119,14 @@ namespace torviLor.Tests
         public void CheckoutRoomClearsItsCards()
         {
             t.Run("createroomcard", Telrerix.CreateArg(Telrerix.Key));
+            t.Exec("update room set RoomGroup=5000000000 where ID=1;");
 
             Assert.Equal("OK : 1 cards is cleared", t.Run("checkoutroom", "1"));
 
             Assert.Equal(0, t.Scalar("select count(*) from renveto_card where CardStatus=1;"));
             Assert.Equal(t.CardBlock(1), t.Scalar("select CardHexData from renveto_logCard where Operate='clear';"));
             Assert.Equal("201", t.Scalar("select RoomNO from chkin_log where ID=1 and FloorNO=2 and BuildingNO=1;"));
+            Assert.Equal(5000000000L, t.Scalar("select RoomGroupNO from chkin_log where ID=1;"));
             Assert.Equal("idle", t.Scalar("select RoomStatus from room where ID=1 and CheckInTime is null;"));
         }
 
