@@ -1,6 +1,6 @@
 Imports HOTEL.Module1
 
-' The booking and room pop-up jobs (hotel-jobs.md 2.3-2.7): each form opened as the main form
+' The booking and room pop-up jobs: each form opened as the main form
 ' opens it, its dialogs and message boxes answered from here, the result read from the screen and
 ' the database. Rows: 001_HOTEL/db/02-seed.sql and 07-booking.sql.
 Public Class BookingTests

@@ -1,7 +1,7 @@
 Imports HOTEL
 Imports HOTEL.Module1
 
-' FrmCheckIn's jobs of issue 8 (hotel-jobs.md 2.1), opened as the main form opens it, against the seed of
+' FrmCheckIn's jobs, opened as the main form opens it, against the seed of
 ' 001_HOTEL/db. Stays are saved ahead (no room taken today) except where a test checks a room in today.
 Public Class CheckInJobTests
 

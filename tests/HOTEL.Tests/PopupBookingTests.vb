@@ -1,6 +1,6 @@
 Imports HOTEL.Module1
 
-' More booking jobs (hotel-jobs.md 2.5, 2.8), with BookingTests' helpers.
+' More booking jobs, with BookingTests' helpers.
 Partial Public Class BookingTests
 
     <Fact>

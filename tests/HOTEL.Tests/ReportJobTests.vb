@@ -1,6 +1,6 @@
 Imports HOTEL.Module1
 
-' Report jobs of hotel-jobs.md §3 over rows the shipped seed lacks: each test inserts its rows on
+' Report jobs over rows the shipped seed lacks: each test inserts its rows on
 ' 15 February 2024 and around it, opens the form, searches the range and reads the list.
 Public Class ReportJobTests
     Private Shared ReadOnly Day As New Date(2024, 2, 15)

@@ -1,6 +1,6 @@
 Imports HOTEL.Module1
 
-' The report forms that work (hotel-jobs.md §3): each opened as the main form opens it, its dates
+' The report forms that work: each opened as the main form opens it, its dates
 ' set, its button clicked, the result read from its list, from localdata and from the preview.
 ' Rows: 001_HOTEL/db/05-reports.sql (February 2024).
 Public Class ReportTests

@@ -1,7 +1,7 @@
 Imports HOTEL
 Imports HOTEL.Module1
 
-' HOTEL as its users run it (issue 7): a save prints to the viewer with the shipped print settings,
+' HOTEL as its users run it: a save prints to the viewer with the shipped print settings,
 ' an error left unhandled is shown and the program goes on, a list report's preview has pages.
 Public Class RunTests
     ' A room is checked in and paid with one food coupon a night: the save prints the registration
