@@ -24,28 +24,28 @@ GO
 
 
 -- ==============================================================================================
--- A. Booking list (FrmBookMain2.2.vb, clear text)
+-- A. Booking list (FrmBookMain2.MenuButtons.vb, clear text)
 -- ==============================================================================================
 
--- TMP_ROOM: FrmBookMain2.2.vb:12,23
+-- TMP_ROOM: FrmBookMain2.MenuButtons.vb:12,23
 CREATE TABLE [TMP_ROOM] (
     [CODE] NVARCHAR(255) NOT NULL DEFAULT N'',
     [STATUS] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- TMP_BOOKING_INFO: FrmBookMain2.2.vb:24
+-- TMP_BOOKING_INFO: FrmBookMain2.MenuButtons.vb:24
 CREATE TABLE [TMP_BOOKING_INFO] (
     [BOOKING_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [STATUS] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- TMP_BOOKING_INFO_DETAIL: FrmBookMain2.2.vb:25
+-- TMP_BOOKING_INFO_DETAIL: FrmBookMain2.MenuButtons.vb:25
 CREATE TABLE [TMP_BOOKING_INFO_DETAIL] (
     [BOOKING_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [STATUS] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- TMP_PRICE: FrmBookMain2.2.vb:26
+-- TMP_PRICE: FrmBookMain2.MenuButtons.vb:26
 CREATE TABLE [TMP_PRICE] (
     [BOOKING_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [STATUS] NVARCHAR(255) NOT NULL DEFAULT N''
@@ -179,7 +179,7 @@ CREATE TABLE [_log_rooms] (
 -- E. FrmCheckIn* / FrmCheckIn_EditOnly* (check-in form; each partial file uses its own tables)
 -- ==============================================================================================
 
--- Tb_customer: FrmCheckIn.3.vb:6-46,228; FrmCheckIn.11.vb:19-62; FrmCheckIn_EditOnly.2.vb:106-145; Print_Report.8.vb:13-103
+-- Tb_customer: FrmCheckIn.CustomerSearch.vb:6-46,228; FrmCheckIn.ListAndPrintButtons.vb:19-62; FrmCheckIn_EditOnly.PhoneListsAndCustomerSearch.vb:106-145; Print_Report.Reg3.vb:13-103
 -- note: One table under a case-insensitive collation: Tb_customer / tb_CUSTOMER / tb_customer. c_IDCard is used as a DATE (DateDiff). Over feeds CDec.
 CREATE TABLE [Tb_customer] (
     [C_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -263,14 +263,14 @@ CREATE TABLE [Tb_customer] (
     [customer_tax] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Tb_customermain: FrmCheckIn.3.vb:237-265
+-- Tb_customermain: FrmCheckIn.CustomerSearch.vb:237-265
 CREATE TABLE [Tb_customermain] (
     [nametype] NVARCHAR(255) NOT NULL DEFAULT N'',
     [C_class] NVARCHAR(255) NOT NULL DEFAULT N'',
     [dayforCustomer] INT NOT NULL DEFAULT 0
 );
 
--- Customers: FrmCheckIn.4.vb:13-30; FormSearchChechInnotOut.vb:24-47; FrmCheckIn.15.vb:86-128; FrmCheckIn_EditOnly.11.vb:14-51
+-- Customers: FrmCheckIn.FormLoad.vb:13-30; FormSearchChechInnotOut.vb:24-47; FrmCheckIn.IdCardReader.vb:86-128; FrmCheckIn_EditOnly.IdCardLookup.vb:14-51
 -- note: Customers / customers. bankname is copied into Tover and later CDec()-ed, so seed it with numeric text (e.g. 0).
 CREATE TABLE [Customers] (
     [CUS_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -348,7 +348,7 @@ CREATE TABLE [Customers] (
     [Tcontry] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- ACC_hd: FrmCheckIn.5.vb:11-33,86-124,153-160
+-- ACC_hd: FrmCheckIn.LoadBillAndTypes.vb:11-33,86-124,153-160
 -- note: BILL_CN = BILL | BILLSUB | BILLDEP. room_type/doc_ug/doc_rat land in grid columns that sum() runs CDec over, hence numeric.
 CREATE TABLE [ACC_hd] (
     [id] INT NOT NULL DEFAULT 0,
@@ -377,7 +377,7 @@ CREATE TABLE [ACC_hd] (
     [DOC_TAX] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- ACC_hd2: FrmCheckIn.5.vb:15,134-150
+-- ACC_hd2: FrmCheckIn.LoadBillAndTypes.vb:15,134-150
 CREATE TABLE [ACC_hd2] (
     [BILL_CN] NVARCHAR(255) NOT NULL DEFAULT N'',
     [doc_ac] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -393,7 +393,7 @@ CREATE TABLE [ACC_hd2] (
     [doc_paytax] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- customer_m: FrmCheckIn.5.vb:37-81
+-- customer_m: FrmCheckIn.LoadBillAndTypes.vb:37-81
 CREATE TABLE [customer_m] (
     [cus_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -429,8 +429,8 @@ CREATE TABLE [customer_m] (
     [cus_over] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- customer_type: FrmCheckIn.5.vb:193-196; FrmCheckIn_EditOnly.12.vb:87-122
--- note: Column 3 (index 2) must be the display name: FrmCheckIn.4.vb:172 looks for "เอเย่น" in Items(i)(2). Customer_Type in EditOnly.12 is the same table (CI).
+-- customer_type: FrmCheckIn.LoadBillAndTypes.vb:193-196; FrmCheckIn_EditOnly.IdCardReader.vb:87-122
+-- note: Column 3 (index 2) must be the display name: FrmCheckIn.FormLoad.vb:172 looks for "เอเย่น" in Items(i)(2). Customer_Type in EditOnly.IdCardReader is the same table (CI).
 CREATE TABLE [customer_type] (
     [ctype_id] INT NOT NULL DEFAULT 0,
     [ctype_code] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -470,21 +470,21 @@ CREATE TABLE [customer_type] (
     [Cus_OfficeConty] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- customer_typemain: FrmCheckIn.5.vb:199-202
--- note: Index 2 must be the name: FrmCheckIn.4.vb:167 looks for "ทั่วไป".
+-- customer_typemain: FrmCheckIn.LoadBillAndTypes.vb:199-202
+-- note: Index 2 must be the name: FrmCheckIn.FormLoad.vb:167 looks for "ทั่วไป".
 CREATE TABLE [customer_typemain] (
     [type_id] INT NOT NULL DEFAULT 0,
     [ctype_id] INT NOT NULL DEFAULT 0,
     [ctype_name] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- check_room_semester_type: FrmCheckIn.6.vb:102
+-- check_room_semester_type: FrmCheckIn.RoomGrid.vb:102
 CREATE TABLE [check_room_semester_type] (
     [NO_Room] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Room_Type_ID] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- CHECK_PRICE_TYPE: FrmCheckIn.6.vb:107-157
+-- CHECK_PRICE_TYPE: FrmCheckIn.RoomGrid.vb:107-157
 -- note: SEME_TYPE_ID holds the customer-type TEXT shown in TCusType.
 CREATE TABLE [CHECK_PRICE_TYPE] (
     [Room_Type_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -492,14 +492,14 @@ CREATE TABLE [CHECK_PRICE_TYPE] (
     [Price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Price_Adden: FrmCheckIn.6.vb:129-139
+-- Price_Adden: FrmCheckIn.RoomGrid.vb:129-139
 CREATE TABLE [Price_Adden] (
     [Room_Type_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Price_Adden] DECIMAL(18,2) NULL
 );
 
--- Room: FrmCheckIn.7.vb:43-101; FormSearchChechInnotOut.vb:27; FrmReportCancel.vb:16-17
--- note: Room / room (CI). PromotionID is concatenated unquoted (FrmCheckIn.7.vb:52).
+-- Room: FrmCheckIn.PaymentGrid.vb:43-101; FormSearchChechInnotOut.vb:27; FrmReportCancel.vb:16-17
+-- note: Room / room (CI). PromotionID is concatenated unquoted (FrmCheckIn.PaymentGrid.vb:52).
 CREATE TABLE [Room] (
     [RoomNO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [RoomTypeID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -513,26 +513,26 @@ CREATE TABLE [Room] (
     [projectID] INT NOT NULL DEFAULT 0
 );
 
--- CUSTYPE_GROUPROOM_ROOMTYPE: FrmCheckIn.7.vb:52
+-- CUSTYPE_GROUPROOM_ROOMTYPE: FrmCheckIn.PaymentGrid.vb:52
 CREATE TABLE [CUSTYPE_GROUPROOM_ROOMTYPE] (
     [CusTypeGrID] INT NOT NULL DEFAULT 0,
     [RoomTypeID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CusTypeName] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- PROMOTION: FrmCheckIn.7.vb:52-57
+-- PROMOTION: FrmCheckIn.PaymentGrid.vb:52-57
 CREATE TABLE [PROMOTION] (
     [PromotionID] INT NOT NULL DEFAULT 0,
     [CusTypeGrID] INT NOT NULL DEFAULT 0,
     [Discount] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- TBLROOMTYPE: FrmCheckIn.7.vb:52
+-- TBLROOMTYPE: FrmCheckIn.PaymentGrid.vb:52
 CREATE TABLE [TBLROOMTYPE] (
     [RoomTypeID] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_customers: FrmCheckIn.8.vb:12-45
+-- tb_customers: FrmCheckIn.EditCustomer.vb:12-45
 CREATE TABLE [tb_customers] (
     [c_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [c_name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -568,15 +568,15 @@ CREATE TABLE [tb_customers] (
     [c_contry] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- MONEY_PAYTEMP: FrmCheckIn.9.vb:59
+-- MONEY_PAYTEMP: FrmCheckIn.SaveAdd.vb:59
 CREATE TABLE [MONEY_PAYTEMP] (
     [BookingNo] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CusID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [EMPID] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- MONEY_PAY: FrmCheckIn.9.vb:79-111,215-268
--- note: get_id("MONEY_PAY","ID") (FrmCheckIn.9.vb:62) but the value is written to IDPAY; the 2nd/3rd INSERTs give neither, so ID is IDENTITY here. cust_id receives a date text (Grid2 col 3).
+-- MONEY_PAY: FrmCheckIn.SaveAdd.vb:79-111,215-268
+-- note: get_id("MONEY_PAY","ID") (FrmCheckIn.SaveAdd.vb:62) but the value is written to IDPAY; the 2nd/3rd INSERTs give neither, so ID is IDENTITY here. cust_id receives a date text (Grid2 col 3).
 CREATE TABLE [MONEY_PAY] (
     [ID] INT IDENTITY(1,1) NOT NULL,
     [IDPAY] INT NOT NULL DEFAULT 0,
@@ -602,14 +602,14 @@ CREATE TABLE [MONEY_PAY] (
     [CupPrice] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- BOOK_TEMP: FrmCheckIn.9.vb:121,272
+-- BOOK_TEMP: FrmCheckIn.SaveAdd.vb:121,272
 CREATE TABLE [BOOK_TEMP] (
     [room_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [status] NVARCHAR(255) NOT NULL DEFAULT N'',
     [book_no] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- BOOK_LISTROOM: FrmCheckIn.9.vb:170-195
+-- BOOK_LISTROOM: FrmCheckIn.SaveAdd.vb:170-195
 CREATE TABLE [BOOK_LISTROOM] (
     [ID] INT NOT NULL DEFAULT 0,
     [room_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -619,7 +619,7 @@ CREATE TABLE [BOOK_LISTROOM] (
     [book_no] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- GEN_CUPON: FrmCheckIn.9.vb:252,274
+-- GEN_CUPON: FrmCheckIn.SaveAdd.vb:252,274
 CREATE TABLE [GEN_CUPON] (
     [room_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Room_no_OLD] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -627,7 +627,7 @@ CREATE TABLE [GEN_CUPON] (
     [price_other] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- BOOK: FrmCheckIn.9.vb:277-319; FrmCheckIn_EditOnly.8.vb:35-37
+-- BOOK: FrmCheckIn.SaveAdd.vb:277-319; FrmCheckIn_EditOnly.SaveEdit.vb:35-37
 -- note: BOOK / Book (CI). KW gets 'True'/'False' text.
 CREATE TABLE [BOOK] (
     [book_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -654,7 +654,7 @@ CREATE TABLE [BOOK] (
     [serial_no] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- SHOWHISTORY: FrmCheckIn.10.vb:13-62,346
+-- SHOWHISTORY: FrmCheckIn.SaveEdit.vb:13-62,346
 CREATE TABLE [SHOWHISTORY] (
     [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N'',
     [works] INT NOT NULL DEFAULT 0,
@@ -663,24 +663,24 @@ CREATE TABLE [SHOWHISTORY] (
     [price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- documentnumber: FrmCheckIn.10.vb:75
+-- documentnumber: FrmCheckIn.SaveEdit.vb:75
 CREATE TABLE [documentnumber] (
     [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- document: FrmCheckIn.10.vb:76-78
+-- document: FrmCheckIn.SaveEdit.vb:76-78
 CREATE TABLE [document] (
     [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- sir_pay: FrmCheckIn.10.vb:81-83
+-- sir_pay: FrmCheckIn.SaveEdit.vb:81-83
 CREATE TABLE [sir_pay] (
     [sir_pay] NVARCHAR(255) NOT NULL DEFAULT N'',
     [invoicenumber] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_id] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- History1: FrmCheckIn.10.vb:104-175,306-333
+-- History1: FrmCheckIn.SaveEdit.vb:104-175,306-333
 -- note: Start_time/End_time/date1 receive CStr(Date) or price text depending on the grid, so NVARCHAR. [unique] needs brackets (reserved word).
 CREATE TABLE [History1] (
     [unique] INT NOT NULL DEFAULT 0,
@@ -707,13 +707,13 @@ CREATE TABLE [History1] (
     [pay] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Rooms: FrmCheckIn.10.vb:182
+-- Rooms: FrmCheckIn.SaveEdit.vb:182
 CREATE TABLE [Rooms] (
     [Roomname] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Room_Status] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- CupponREP: FrmCheckIn.10.vb:253-364
+-- CupponREP: FrmCheckIn.SaveEdit.vb:253-364
 CREATE TABLE [CupponREP] (
     [id] INT NOT NULL DEFAULT 0,
     [unique] INT NOT NULL DEFAULT 0,
@@ -731,13 +731,13 @@ CREATE TABLE [CupponREP] (
     [ประเภทลักษณะของบริการ] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- room_book: FrmCheckIn.10.vb:369
+-- room_book: FrmCheckIn.SaveEdit.vb:369
 CREATE TABLE [room_book] (
     [id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [status] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Booking: FrmCheckIn.10.vb:370; Print_Report.14.vb:24-34
+-- Booking: FrmCheckIn.SaveEdit.vb:370; Print_Report.BookingTypeAndCouponFromNo.vb:24-34
 -- note: Booking / booking (CI).
 CREATE TABLE [Booking] (
     [booking_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -756,7 +756,7 @@ CREATE TABLE [Booking] (
     [discount] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- INVOICE: FrmCheckIn.10.vb:373-404; ReportTax.vb:18-72
+-- INVOICE: FrmCheckIn.SaveEdit.vb:373-404; ReportTax.vb:18-72
 -- note: INVOICE / Invoice (CI). Thai column names are written unbracketed by the code.
 CREATE TABLE [INVOICE] (
     [houseRNT] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -785,7 +785,7 @@ CREATE TABLE [INVOICE] (
     [Inv_Vat] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- book_room: FrmCheckIn.12.vb:18-199; FrmCheckIn_EditOnly.8.vb:27-124
+-- book_room: FrmCheckIn.CheckInFromBooking.vb:18-199; FrmCheckIn_EditOnly.SaveEdit.vb:27-124
 -- note: book_room / Book_Room (CI). book_no compared unquoted, so numeric.
 CREATE TABLE [book_room] (
     [book_no] INT NOT NULL DEFAULT 0,
@@ -801,13 +801,13 @@ CREATE TABLE [book_room] (
     [roomDiscount] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- book_room_detail: FrmCheckIn.12.vb:19,92,138-144
+-- book_room_detail: FrmCheckIn.CheckInFromBooking.vb:19,92,138-144
 CREATE TABLE [book_room_detail] (
     [book_no] INT NOT NULL DEFAULT 0,
     [room_id] INT NOT NULL DEFAULT 0
 );
 
--- reserve_room: FrmCheckIn.12.vb:20,120-189
+-- reserve_room: FrmCheckIn.CheckInFromBooking.vb:20,120-189
 CREATE TABLE [reserve_room] (
     [book_no] INT NOT NULL DEFAULT 0,
     [br_detail_id] INT NOT NULL DEFAULT 0,
@@ -821,7 +821,7 @@ CREATE TABLE [reserve_room] (
     [total] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- book_date: FrmCheckIn.12.vb:21,95-139
+-- book_date: FrmCheckIn.CheckInFromBooking.vb:21,95-139
 CREATE TABLE [book_date] (
     [book_no] INT NOT NULL DEFAULT 0,
     [pro_room] INT NOT NULL DEFAULT 0,
@@ -831,7 +831,7 @@ CREATE TABLE [book_date] (
     [price_bed] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- cus_data: FrmCheckIn.12.vb:39-75
+-- cus_data: FrmCheckIn.CheckInFromBooking.vb:39-75
 CREATE TABLE [cus_data] (
     [cus_ID] INT NOT NULL DEFAULT 0,
     [cus_code] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -865,21 +865,21 @@ CREATE TABLE [cus_data] (
     [over] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- tb_room_type: FrmCheckIn.12.vb:92-145
+-- tb_room_type: FrmCheckIn.CheckInFromBooking.vb:92-145
 CREATE TABLE [tb_room_type] (
     [roomType_id] INT NOT NULL DEFAULT 0,
     [pro_id] INT NOT NULL DEFAULT 0,
     [br_detail_id] INT NOT NULL DEFAULT 0
 );
 
--- tb_promotion: FrmCheckIn.12.vb:94-95
+-- tb_promotion: FrmCheckIn.CheckInFromBooking.vb:94-95
 CREATE TABLE [tb_promotion] (
     [pro_id] INT NOT NULL DEFAULT 0,
     [pro_code] INT NOT NULL DEFAULT 0,
     [pro_room] INT NOT NULL DEFAULT 0
 );
 
--- tb_years: FrmCheckIn.12.vb:165-171
+-- tb_years: FrmCheckIn.CheckInFromBooking.vb:165-171
 CREATE TABLE [tb_years] (
     [year_id] INT NOT NULL DEFAULT 0,
     [name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -887,7 +887,7 @@ CREATE TABLE [tb_years] (
     [status] INT NOT NULL DEFAULT 0
 );
 
--- Customer: FormSearchChechInVAT.vb:29-40; frmCheckIn.14.vb:31-85; FrmCheckInSupper.vb:12-99; FrmCheckIn_EditOnly.5.vb:145; FrmCheckIn_EditOnly.7.vb:19-52; FrmCheckIn_EditOnly.9.vb:10-47; ReportDays.vb:16-47
+-- Customer: FormSearchChechInVAT.vb:29-40; FrmCheckIn.IdCardLookup.vb:31-85; FrmCheckInSupper.vb:12-99; FrmCheckIn_EditOnly.RoomAndPaymentGrids.vb:145; FrmCheckIn_EditOnly.EditCustomer.vb:19-52; FrmCheckIn_EditOnly.ControlEvents.vb:10-47; ReportDays.vb:16-47
 -- note: Customer / customer / CUSTOMER / dbo.Customer / [customer] / `customer`: one table under CI collation, so the union of 7 different layouts.
 CREATE TABLE [Customer] (
     [cusID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1039,14 +1039,14 @@ CREATE TABLE [ข้อมูลสินค้า] (
     [ล่วงหน้า] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- customer_id: FrmCheckIn.15.vb:145-210
+-- customer_id: FrmCheckIn.IdCardReader.vb:145-210
 CREATE TABLE [customer_id] (
     [cus_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_pic] VARBINARY(MAX) NULL,
     [cus_id_st] INT NOT NULL DEFAULT 0
 );
 
--- tb_custommer: FrmCheckIn_EditOnly.3.vb:11-28
+-- tb_custommer: FrmCheckIn_EditOnly.FormLoad.vb:11-28
 CREATE TABLE [tb_custommer] (
     [CusNum] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CusName_company] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1054,13 +1054,13 @@ CREATE TABLE [tb_custommer] (
     [CusName2] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_checkin: FrmCheckIn_EditOnly.3.vb:120-135
+-- tb_checkin: FrmCheckIn_EditOnly.FormLoad.vb:120-135
 CREATE TABLE [tb_checkin] (
     [id] INT NOT NULL DEFAULT 0,
     [billid] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- HOTEL_CHECK_IN: FrmCheckIn_EditOnly.4.vb:7-85
+-- HOTEL_CHECK_IN: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:7-85
 CREATE TABLE [HOTEL_CHECK_IN] (
     [CL_EDIT_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CL_CHECK_IN_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1072,7 +1072,7 @@ CREATE TABLE [HOTEL_CHECK_IN] (
     [CL_CAR_TYPE_NAME] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- HOTEL_CHECK_IN_PRICE_DAY: FrmCheckIn_EditOnly.4.vb:8,88-118
+-- HOTEL_CHECK_IN_PRICE_DAY: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:8,88-118
 -- note: Columns that land in grid columns 7-12/18 are numeric because sum() CDec()s them.
 CREATE TABLE [HOTEL_CHECK_IN_PRICE_DAY] (
     [CL_EDIT_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1092,7 +1092,7 @@ CREATE TABLE [HOTEL_CHECK_IN_PRICE_DAY] (
     [CL_CIPD_ROOM_PARAN] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- HOTEL_CHECK_IN_OTHER: FrmCheckIn_EditOnly.4.vb:9,122-138
+-- HOTEL_CHECK_IN_OTHER: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:9,122-138
 CREATE TABLE [HOTEL_CHECK_IN_OTHER] (
     [CL_EDIT_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CL_CIPO_NAME] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1107,14 +1107,14 @@ CREATE TABLE [HOTEL_CHECK_IN_OTHER] (
     [CL_CIPO_NET_PRICE] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- HOTEL_CHECK_IN_OTHER_DAY: FrmCheckIn_EditOnly.4.vb:10,144-151
+-- HOTEL_CHECK_IN_OTHER_DAY: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:10,144-151
 CREATE TABLE [HOTEL_CHECK_IN_OTHER_DAY] (
     [CL_EDIT_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CL_NAME_CONT] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CL_CONT_ID] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- HOTEL_CUSTOMER: FrmCheckIn_EditOnly.4.vb:30-78
+-- HOTEL_CUSTOMER: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:30-78
 CREATE TABLE [HOTEL_CUSTOMER] (
     [CL_CUS_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CL_CUS_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1150,23 +1150,23 @@ CREATE TABLE [HOTEL_CUSTOMER] (
     [CL_CUS_W_TAX] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- HOTEL_CUSTOMER_TYPE: FrmCheckIn_EditOnly.4.vb:185-188
--- note: Index 2 must contain "เข้าพัก" for one row (EditOnly.3.vb:167).
+-- HOTEL_CUSTOMER_TYPE: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:185-188
+-- note: Index 2 must contain "เข้าพัก" for one row (EditOnly.FormLoad.vb:167).
 CREATE TABLE [HOTEL_CUSTOMER_TYPE] (
     [CL_CUS_TYPE_ID] INT NOT NULL DEFAULT 0,
     [CL_CUS_TYPE_CODE] NVARCHAR(255) NOT NULL DEFAULT N'',
     [CL_CUS_TYPE_NAME] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- HOTEL_CUSTOMER_TYPE_MAIN: FrmCheckIn_EditOnly.4.vb:192-195
--- note: Index 2 must contain "บุคคล" for one row (EditOnly.3.vb:160).
+-- HOTEL_CUSTOMER_TYPE_MAIN: FrmCheckIn_EditOnly.LoadBillAndTypes.vb:192-195
+-- note: Index 2 must contain "บุคคล" for one row (EditOnly.FormLoad.vb:160).
 CREATE TABLE [HOTEL_CUSTOMER_TYPE_MAIN] (
     [CL_CUS_TYPE_MAIN_ID] INT NOT NULL DEFAULT 0,
     [CL_CUS_TYPE_ID] INT NOT NULL DEFAULT 0,
     [CL_CUS_TYPE_NAME] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- ProCus: FrmCheckIn_EditOnly.5.vb:139-187
+-- ProCus: FrmCheckIn_EditOnly.RoomAndPaymentGrids.vb:139-187
 CREATE TABLE [ProCus] (
     [Num_Stock] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Cus_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1175,12 +1175,12 @@ CREATE TABLE [ProCus] (
     [Cus_Type_Name] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- TypeOfCustomer: FrmCheckIn_EditOnly.5.vb:145-149
+-- TypeOfCustomer: FrmCheckIn_EditOnly.RoomAndPaymentGrids.vb:145-149
 CREATE TABLE [TypeOfCustomer] (
     [Price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- custom: FrmCheckIn_EditOnly.6.vb:126-205
+-- custom: FrmCheckIn_EditOnly.SumAndSaveCustomer.vb:126-205
 CREATE TABLE [custom] (
     [cusID] INT NOT NULL DEFAULT 0,
     [cus_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1219,12 +1219,12 @@ CREATE TABLE [custom] (
     [cus_group] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- bok0: FrmCheckIn_EditOnly.6.vb:132 (get_id only)
+-- bok0: FrmCheckIn_EditOnly.SumAndSaveCustomer.vb:132 (get_id only)
 CREATE TABLE [bok0] (
     [cusID] INT NOT NULL DEFAULT 0
 );
 
--- HisCheckRoom: FrmCheckIn_EditOnly.8.vb:29
+-- HisCheckRoom: FrmCheckIn_EditOnly.SaveEdit.vb:29
 CREATE TABLE [HisCheckRoom] (
     [Roomnum] NVARCHAR(255) NOT NULL DEFAULT N'',
     [roomprice] DECIMAL(18,2) NOT NULL DEFAULT 0,
@@ -1233,14 +1233,14 @@ CREATE TABLE [HisCheckRoom] (
     [UserName] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- customertype: FrmCheckIn_EditOnly.9.vb:89-91,195-198
+-- customertype: FrmCheckIn_EditOnly.ControlEvents.vb:89-91,195-198
 CREATE TABLE [customertype] (
     [custype] NVARCHAR(255) NOT NULL DEFAULT N'',
     [custype_main] NVARCHAR(255) NOT NULL DEFAULT N'',
     [custype_price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- DocumentScan: FrmCheckIn_EditOnly.9.vb:163-181
+-- DocumentScan: FrmCheckIn_EditOnly.ControlEvents.vb:163-181
 CREATE TABLE [DocumentScan] (
     [ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1249,7 +1249,7 @@ CREATE TABLE [DocumentScan] (
     [Doc_Date] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
--- room_tpye: FrmCheckIn_EditOnly.9.vb:203-215
+-- room_tpye: FrmCheckIn_EditOnly.ControlEvents.vb:203-215
 CREATE TABLE [room_tpye] (
     [RMT_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [custype] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1257,7 +1257,7 @@ CREATE TABLE [room_tpye] (
     [RM_Rate] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- ptu_pic: FrmCheckIn_EditOnly.12.vb:130-184
+-- ptu_pic: FrmCheckIn_EditOnly.IdCardReader.vb:130-184
 CREATE TABLE [ptu_pic] (
     [cus_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cus_pic] VARBINARY(MAX) NULL
@@ -1347,7 +1347,7 @@ CREATE TABLE [sellshop] (
 -- I. Print_Report*.vb (print modules)
 -- ==============================================================================================
 
--- T_BillCash: Print_Report.2.vb:31-111
+-- T_BillCash: Print_Report.Sale.vb:31-111
 CREATE TABLE [T_BillCash] (
     [vn] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1361,7 +1361,7 @@ CREATE TABLE [T_BillCash] (
     [Vat] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- T_Patient: Print_Report.2.vb:52-70
+-- T_Patient: Print_Report.Sale.vb:52-70
 CREATE TABLE [T_Patient] (
     [txname] NVARCHAR(255) NOT NULL DEFAULT N'',
     [address] NVARCHAR(MAX) NOT NULL DEFAULT N'',
@@ -1370,7 +1370,7 @@ CREATE TABLE [T_Patient] (
     [branch] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- sale: Print_Report.3.vb:32-109
+-- sale: Print_Report.SalePOS.vb:32-109
 CREATE TABLE [sale] (
     [sale_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [sale_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1386,13 +1386,13 @@ CREATE TABLE [sale] (
     [vegetable] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- user_login: Print_Report.3.vb:32-40
+-- user_login: Print_Report.SalePOS.vb:32-40
 CREATE TABLE [user_login] (
     [user_login_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [member_shared_name] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- management: Print_Report.3.vb:53-73
+-- management: Print_Report.SalePOS.vb:53-73
 CREATE TABLE [management] (
     [hotelname] NVARCHAR(255) NOT NULL DEFAULT N'',
     [address] NVARCHAR(MAX) NOT NULL DEFAULT N'',
@@ -1401,7 +1401,7 @@ CREATE TABLE [management] (
     [email] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Bill_Header2: Print_Report.4.vb:24-200
+-- Bill_Header2: Print_Report.SaleVat.vb:24-200
 CREATE TABLE [Bill_Header2] (
     [รหัส] INT NOT NULL DEFAULT 0,
     [รหัสบริษัท] INT NOT NULL DEFAULT 0,
@@ -1416,7 +1416,7 @@ CREATE TABLE [Bill_Header2] (
     [ความเห็น2] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );
 
--- BillDetail: Print_Report.4.vb:25-82
+-- BillDetail: Print_Report.SaleVat.vb:25-82
 CREATE TABLE [BillDetail] (
     [รหัส] INT NOT NULL DEFAULT 0,
     [รหัสBillHeader] INT NOT NULL DEFAULT 0,
@@ -1432,7 +1432,7 @@ CREATE TABLE [BillDetail] (
     [ยอดสุทธิ] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Company: Print_Report.4.vb:24-82; Print_Report.5.vb:16-90; Print_Report.17.vb:12-30
+-- Company: Print_Report.SaleVat.vb:24-82; Print_Report.INVVat.vb:16-90; Print_Report.DepPerAndPicture1.vb:12-30
 -- note: Company / COMPANY (CI). Header row for three different print layouts.
 CREATE TABLE [Company] (
     [รหัส] INT NOT NULL DEFAULT 0,
@@ -1457,7 +1457,7 @@ CREATE TABLE [Company] (
     [company_phone] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- BILL_H: Print_Report.5.vb:12-100
+-- BILL_H: Print_Report.INVVat.vb:12-100
 CREATE TABLE [BILL_H] (
     [ID_BILL] INT NOT NULL DEFAULT 0,
     [Date_Regis] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
@@ -1473,7 +1473,7 @@ CREATE TABLE [BILL_H] (
     [remark] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );
 
--- BILL_D: Print_Report.5.vb:14-55
+-- BILL_D: Print_Report.INVVat.vb:14-55
 CREATE TABLE [BILL_D] (
     [ID_BILL] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Number] INT NOT NULL DEFAULT 0,
@@ -1485,7 +1485,7 @@ CREATE TABLE [BILL_D] (
     [Total] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- checkin_h: Print_Report.6.vb:16-91. The registration cards Print_Reg prints are those FrmAddReg
+-- checkin_h: Print_Report.Reg.vb:16-91. The registration cards Print_Reg prints are those FrmAddReg
 -- saves (REG), found by the Guest_id it hands on (reg_id), and the rooms of a stay FrmCheckIn saves
 -- (MONEY_PAY's room lines), found by its document number, with the stay's guest (BOOK.Cus_id): a
 -- returning one in tb_customers, a new one in customer. Neither keeps a birthday (SQL Server's empty date).
@@ -1502,7 +1502,7 @@ UNION ALL SELECT m.[IDPAY], m.[booking_no], N'', N'', m.[room_price], m.[room_no
     LEFT JOIN [customer] c ON c.[cus_id] = b.[Cus_id] WHERE m.[day_arrival] IS NOT NULL;
 GO
 
--- settings: Print_Report.6.vb:26-236
+-- settings: Print_Report.Reg.vb:26-236
 CREATE TABLE [settings] (
     [id] INT NOT NULL DEFAULT 0,
     [code_print2] DECIMAL(18,2) NOT NULL DEFAULT 0,
@@ -1515,27 +1515,27 @@ CREATE TABLE [settings] (
     [LocalReportReg] INT NOT NULL DEFAULT 0
 );
 
--- sign2: Print_Report.6.vb:50-81
+-- sign2: Print_Report.Reg.vb:50-81
 CREATE TABLE [sign2] (
     [hn] NVARCHAR(255) NOT NULL DEFAULT N'',
     [sign] VARBINARY(MAX) NULL
 );
 
--- sign_icode: Print_Report.6.vb:56-59
+-- sign_icode: Print_Report.Reg.vb:56-59
 CREATE TABLE [sign_icode] (
     [code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [posi] NVARCHAR(255) NOT NULL DEFAULT N'',
     [expire] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
--- patient: Print_Report.6.vb:69-74
+-- patient: Print_Report.Reg.vb:69-74
 CREATE TABLE [patient] (
     [hn] NVARCHAR(255) NOT NULL DEFAULT N'',
     [icode] NVARCHAR(255) NOT NULL DEFAULT N'',
     [icode_name] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- REGISTRATION: Print_Report.7.vb:12-62
+-- REGISTRATION: Print_Report.Reg2.vb:12-62
 CREATE TABLE [REGISTRATION] (
     [Id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [BookDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
@@ -1548,19 +1548,19 @@ CREATE TABLE [REGISTRATION] (
     [CarCodeType] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- VEHICLE: Print_Report.7.vb:12 (comma join)
+-- VEHICLE: Print_Report.Reg2.vb:12 (comma join)
 CREATE TABLE [VEHICLE] (
     [VehicleId] INT NOT NULL DEFAULT 0
 );
 
--- tbSystem: Print_Report.7.vb:25-28
+-- tbSystem: Print_Report.Reg2.vb:25-28
 CREATE TABLE [tbSystem] (
     [StartDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
     [InsureLong] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
     [Normal] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
--- tbCom: Print_Report.7.vb:30-45
+-- tbCom: Print_Report.Reg2.vb:30-45
 CREATE TABLE [tbCom] (
     [Id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [NameCom] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1569,14 +1569,14 @@ CREATE TABLE [tbCom] (
     [Fax] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tbAcc_no: Print_Report.7.vb:51-56
+-- tbAcc_no: Print_Report.Reg2.vb:51-56
 CREATE TABLE [tbAcc_no] (
     [Type_CarCode] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Acc_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [BankName] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_settems_item: Print_Report.8.vb:13-103
+-- tb_settems_item: Print_Report.Reg3.vb:13-103
 CREATE TABLE [tb_settems_item] (
     [settem_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [settem_customer_id] INT NOT NULL DEFAULT 0,
@@ -1587,7 +1587,7 @@ CREATE TABLE [tb_settems_item] (
     [settems_item_tax] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_Temp: Print_Report.8.vb:29-116
+-- tb_Temp: Print_Report.Reg3.vb:29-116
 CREATE TABLE [tb_Temp] (
     [temp_id] INT NOT NULL DEFAULT 0,
     [room_id] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1601,7 +1601,7 @@ CREATE TABLE [tb_Temp] (
     [temp_status] INT NOT NULL DEFAULT 0
 );
 
--- tb_debt: Print_Report.8.vb:31-133
+-- tb_debt: Print_Report.Reg3.vb:31-133
 CREATE TABLE [tb_debt] (
     [invoice_id] INT NOT NULL DEFAULT 0,
     [invoice_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1615,13 +1615,13 @@ CREATE TABLE [tb_debt] (
     [room_id] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_settems: Print_Report.8.vb:34-37
+-- tb_settems: Print_Report.Reg3.vb:34-37
 CREATE TABLE [tb_settems] (
     [settem_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [settem_no] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- tb_vat: Print_Report.8.vb:40-56
+-- tb_vat: Print_Report.Reg3.vb:40-56
 CREATE TABLE [tb_vat] (
     [company_name] NVARCHAR(255) NOT NULL DEFAULT N'',
     [company_name_eng] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1631,7 +1631,7 @@ CREATE TABLE [tb_vat] (
     [vat_item] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- tbreceipt: Print_Report.9.vb:14-84
+-- tbreceipt: Print_Report.สำคัญรับ_WELLERIO.vb:14-84
 CREATE TABLE [tbreceipt] (
     [id_receipt] NVARCHAR(255) NOT NULL DEFAULT N'',
     [id_invno] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1647,7 +1647,7 @@ CREATE TABLE [tbreceipt] (
     [typepaymentcartid] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- tbpayment: Print_Report.9.vb:21-121
+-- tbpayment: Print_Report.สำคัญรับ_WELLERIO.vb:21-121
 CREATE TABLE [tbpayment] (
     [receipt_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [id_receipt] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1663,7 +1663,7 @@ CREATE TABLE [tbpayment] (
     [address_customer] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );
 
--- tbreceipt_d: Print_Report.9.vb:29-112
+-- tbreceipt_d: Print_Report.สำคัญรับ_WELLERIO.vb:29-112
 CREATE TABLE [tbreceipt_d] (
     [id_receipt] NVARCHAR(255) NOT NULL DEFAULT N'',
     [idrec_d] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1675,7 +1675,7 @@ CREATE TABLE [tbreceipt_d] (
     [TotalReceipt_list] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- tbreceipt_d_cn: Print_Report.9.vb:30-121
+-- tbreceipt_d_cn: Print_Report.สำคัญรับ_WELLERIO.vb:30-121
 CREATE TABLE [tbreceipt_d_cn] (
     [id_receipt] NVARCHAR(255) NOT NULL DEFAULT N'',
     [idrec_d] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1687,7 +1687,7 @@ CREATE TABLE [tbreceipt_d_cn] (
     [sumVatCn] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- tbprefix_company: Print_Report.9.vb:37-56
+-- tbprefix_company: Print_Report.สำคัญรับ_WELLERIO.vb:37-56
 CREATE TABLE [tbprefix_company] (
     [prefix_comp] NVARCHAR(255) NOT NULL DEFAULT N'',
     [fax_comp] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1697,7 +1697,7 @@ CREATE TABLE [tbprefix_company] (
     [invno_deposit] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Bill_IN: Print_Report.10.vb:23-76
+-- Bill_IN: Print_Report.สำคัญรับ_HHOTEL2.vb:23-76
 -- note: Column with the same name as its table.
 CREATE TABLE [Bill_IN] (
     [BILL_IN] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1707,7 +1707,7 @@ CREATE TABLE [Bill_IN] (
     [Bill_Telephone] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Police_report: Print_Report.10.vb:27-100
+-- Police_report: Print_Report.สำคัญรับ_HHOTEL2.vb:27-100
 CREATE TABLE [Police_report] (
     [code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Date_BILL] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
@@ -1725,7 +1725,7 @@ CREATE TABLE [Police_report] (
     [BILL_other] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- User1: Print_Report.10.vb:32-46
+-- User1: Print_Report.สำคัญรับ_HHOTEL2.vb:32-46
 CREATE TABLE [User1] (
     [Hname] NVARCHAR(255) NOT NULL DEFAULT N'',
     [add1] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1735,12 +1735,12 @@ CREATE TABLE [User1] (
     [BILL_VAT] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Setting_charge_vat: Print_Report.11.vb:9,123
+-- Setting_charge_vat: Print_Report.SaleCreditAndFolio1.vb:9,123
 CREATE TABLE [Setting_charge_vat] (
     [Service_charge] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- property: Print_Report.11.vb:9-22
+-- property: Print_Report.SaleCreditAndFolio1.vb:9-22
 CREATE TABLE [property] (
     [name_property] NVARCHAR(255) NOT NULL DEFAULT N'',
     [tax_number] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1749,7 +1749,7 @@ CREATE TABLE [property] (
     [fax] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Debit: Print_Report.11.vb:27-55
+-- Debit: Print_Report.SaleCreditAndFolio1.vb:27-55
 CREATE TABLE [Debit] (
     [code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1762,7 +1762,7 @@ CREATE TABLE [Debit] (
     [total_all] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Debit_log: Print_Report.11.vb:28-43
+-- Debit_log: Print_Report.SaleCreditAndFolio1.vb:28-43
 CREATE TABLE [Debit_log] (
     [code] NVARCHAR(255) NOT NULL DEFAULT N'',
     [roomno] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1773,7 +1773,7 @@ CREATE TABLE [Debit_log] (
     [price_discount] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Roomservices: Print_Report.11.vb:107-152
+-- Roomservices: Print_Report.SaleCreditAndFolio1.vb:107-152
 CREATE TABLE [Roomservices] (
     [No_Form_In] NVARCHAR(255) NOT NULL DEFAULT N'',
     [date_folio] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1786,7 +1786,7 @@ CREATE TABLE [Roomservices] (
     [detail] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );
 
--- Roomno: Print_Report.11.vb:108-114
+-- Roomno: Print_Report.SaleCreditAndFolio1.vb:108-114
 CREATE TABLE [Roomno] (
     [No_Form_In] NVARCHAR(255) NOT NULL DEFAULT N'',
     [roomno] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1795,7 +1795,7 @@ CREATE TABLE [Roomno] (
     [total_price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- Bill_Folio: Print_Report.12.vb:36-88
+-- Bill_Folio: Print_Report.Folio2AndBooking.vb:36-88
 CREATE TABLE [Bill_Folio] (
     [id] INT NOT NULL DEFAULT 0,
     [bill_no] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1809,13 +1809,13 @@ CREATE TABLE [Bill_Folio] (
     [arrival] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Bill_Folio_D: Print_Report.12.vb:36
+-- Bill_Folio_D: Print_Report.Folio2AndBooking.vb:36
 CREATE TABLE [Bill_Folio_D] (
     [bill_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [description] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );
 
--- Booking_H: Print_Report.12.vb:135-168
+-- Booking_H: Print_Report.Folio2AndBooking.vb:135-168
 CREATE TABLE [Booking_H] (
     [No] NVARCHAR(255) NOT NULL DEFAULT N'',
     [company] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1825,12 +1825,12 @@ CREATE TABLE [Booking_H] (
     [dep_date] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
--- Booking_D: Print_Report.12.vb:135
+-- Booking_D: Print_Report.Folio2AndBooking.vb:135
 CREATE TABLE [Booking_D] (
     [BookingNo] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- booking_RoomList: Print_Report.12.vb:137-153
+-- booking_RoomList: Print_Report.Folio2AndBooking.vb:137-153
 CREATE TABLE [booking_RoomList] (
     [BookingNo] NVARCHAR(255) NOT NULL DEFAULT N'',
     [StartDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
@@ -1842,7 +1842,7 @@ CREATE TABLE [booking_RoomList] (
     [RoomNumber] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- Booking_cut: Print_Report.12.vb:138-167
+-- Booking_cut: Print_Report.Folio2AndBooking.vb:138-167
 CREATE TABLE [Booking_cut] (
     [No] NVARCHAR(255) NOT NULL DEFAULT N'',
     [bookingRoomId] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1850,7 +1850,7 @@ CREATE TABLE [Booking_cut] (
     [amount] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- USER_H: Print_Report.13.vb:11-25
+-- USER_H: Print_Report.InvBooking.vb:11-25
 CREATE TABLE [USER_H] (
     [u_name] NVARCHAR(255) NOT NULL DEFAULT N'',
     [u_address] NVARCHAR(MAX) NOT NULL DEFAULT N'',
@@ -1859,7 +1859,7 @@ CREATE TABLE [USER_H] (
     [u_web] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- CUSTOMER_H: Print_Report.13.vb:29-53
+-- CUSTOMER_H: Print_Report.InvBooking.vb:29-53
 CREATE TABLE [CUSTOMER_H] (
     [b_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [c_name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1870,12 +1870,12 @@ CREATE TABLE [CUSTOMER_H] (
     [monthly] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- SELLMAS: Print_Report.13.vb:31
+-- SELLMAS: Print_Report.InvBooking.vb:31
 CREATE TABLE [SELLMAS] (
     [DOC_NO] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- SELLREC: Print_Report.13.vb:31-44
+-- SELLREC: Print_Report.InvBooking.vb:31-44
 CREATE TABLE [SELLREC] (
     [DOCMAS_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [ROOMN] DECIMAL(18,2) NOT NULL DEFAULT 0,
@@ -1887,7 +1887,7 @@ CREATE TABLE [SELLREC] (
     [discount] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- EXTRACHARG: Print_Report.13.vb:33-53
+-- EXTRACHARG: Print_Report.InvBooking.vb:33-53
 CREATE TABLE [EXTRACHARG] (
     [EXTRAC_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [EXNO] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1895,7 +1895,7 @@ CREATE TABLE [EXTRACHARG] (
     [EXAMT] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- ADVANC: Print_Report.13.vb:35-53
+-- ADVANC: Print_Report.InvBooking.vb:35-53
 CREATE TABLE [ADVANC] (
     [DOC_NO] NVARCHAR(255) NOT NULL DEFAULT N'',
     [ADDATE] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
@@ -1915,13 +1915,13 @@ CREATE TABLE [ADVANC] (
     [bilNote] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );
 
--- people: Print_Report.14.vb:24
+-- people: Print_Report.BookingTypeAndCouponFromNo.vb:24
 CREATE TABLE [people] (
     [CustomerID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [customer_name] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- cin: Print_Report.14.vb:70-79
+-- cin: Print_Report.BookingTypeAndCouponFromNo.vb:70-79
 CREATE TABLE [cin] (
     [cin_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [day] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
@@ -1931,7 +1931,7 @@ CREATE TABLE [cin] (
     [customer_type] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- buy_foodlist: Print_Report.15.vb:31-39
+-- buy_foodlist: Print_Report.Coupon.vb:31-39
 CREATE TABLE [buy_foodlist] (
     [bf_id] NVARCHAR(255) NOT NULL DEFAULT N'',
     [cuponno] INT NOT NULL DEFAULT 0,
@@ -1941,12 +1941,12 @@ CREATE TABLE [buy_foodlist] (
     [volume] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- view_bf: Print_Report.15.vb:44 (a view in the original)
+-- view_bf: Print_Report.Coupon.vb:44 (a view in the original)
 CREATE TABLE [view_bf] (
     [cuponno] INT NOT NULL DEFAULT 0
 );
 
--- t$tnP: Print_Report.16.vb:21-37
+-- t$tnP: Print_Report.Dep.vb:21-37
 CREATE TABLE [t$tnP] (
     [t$DEPId] INT NOT NULL DEFAULT 0,
     [t$Dprice] DECIMAL(18,2) NOT NULL DEFAULT 0,
@@ -1956,7 +1956,7 @@ CREATE TABLE [t$tnP] (
     [t$DRefer] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- t$config: Print_Report.16.vb:22-31
+-- t$config: Print_Report.Dep.vb:22-31
 CREATE TABLE [t$config] (
     [t$ShopName] NVARCHAR(255) NOT NULL DEFAULT N'',
     [t$ShopAddress] NVARCHAR(MAX) NOT NULL DEFAULT N'',
@@ -1965,7 +1965,7 @@ CREATE TABLE [t$config] (
     [t$ShopBRANCH_NO] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- TR_Deposit: Print_Report.17.vb:10-46
+-- TR_Deposit: Print_Report.DepPerAndPicture1.vb:10-46
 CREATE TABLE [TR_Deposit] (
     [TR_Dep_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [TR_Dep_name] NVARCHAR(255) NOT NULL DEFAULT N'',
@@ -1975,7 +1975,7 @@ CREATE TABLE [TR_Deposit] (
     [TR_Dep_price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
--- room_number: Print_Report.17.vb:188-191
+-- room_number: Print_Report.DepPerAndPicture1.vb:188-191
 CREATE TABLE [room_number] (
     [TR_number] INT NOT NULL DEFAULT 0,
     [TR_picture] VARBINARY(MAX) NULL
@@ -2244,7 +2244,7 @@ CREATE TABLE [hAlls] (
 -- K. Non-table objects the code needs
 -- ==============================================================================================
 
--- Print_Report.14.vb:4 and :55 call connect("สีตัวบน") (comment: 'ตั้งค่า = settings). A batch that is a
+-- Print_Report.BookingTypeAndCouponFromNo.vb:4 and :55 call connect("สีตัวบน") (comment: 'ตั้งค่า = settings). A batch that is a
 -- bare name is an implicit EXEC in T-SQL, so on SQL Server this must be a stored procedure that
 -- returns one row with the columns the code reads (ที่อยู่, โทรศัพท์, แฟกซ์, เซล, Line). A stand-in
 -- has to treat a bare-identifier batch as "SELECT * FROM <backing table>".
@@ -2258,6 +2258,6 @@ CREATE TABLE [TopColorSettings] (
 GO
 CREATE PROCEDURE [สีตัวบน] AS SELECT * FROM [TopColorSettings];
 GO
--- view_bf (Print_Report.15.vb:44) and vcoupon_sale_coupon (FrmReportCoupon.vb:11) look like views in
+-- view_bf (Print_Report.Coupon.vb:44) and vcoupon_sale_coupon (FrmReportCoupon.vb:11) look like views in
 -- the original database; they are plain tables above so that the queries bind.
 

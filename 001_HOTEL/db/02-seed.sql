@@ -5,10 +5,10 @@
 -- ==============================================================================================
 
 -- FrmCheckIn load: index 2 of each row is the display name; the form selects the row whose name
--- contains ทั่วไป (customer_typemain) and เอเย่น (customer_type) - FrmCheckIn.4.vb:167,172.
+-- contains ทั่วไป (customer_typemain) and เอเย่น (customer_type) - FrmCheckIn.FormLoad.vb:167,172.
 INSERT INTO [customer_typemain] ([type_id],[ctype_id],[ctype_name]) VALUES (1,1,N'ลูกค้าทั่วไป'),(2,2,N'บริษัท');
 INSERT INTO [customer_type] ([ctype_id],[ctype_code],[ctype_name]) VALUES (1,N'G',N'ลูกค้าทั่วไป'),(2,N'A',N'เอเย่นต์');
--- Prices are keyed by the customer-type TEXT shown in TCusType (FrmCheckIn.6.vb:107, FrmCheckInOut.vb:136,145).
+-- Prices are keyed by the customer-type TEXT shown in TCusType (FrmCheckIn.RoomGrid.vb:107, FrmCheckInOut.vb:136,145).
 INSERT INTO [check_room_semester_type] ([NO_Room],[Room_Type_ID]) VALUES (N'101',N'STD'),(N'102',N'STD'),(N'201',N'DLX');
 INSERT INTO [CHECK_PRICE_TYPE] ([Room_Type_ID],[SEME_TYPE_ID],[Price]) VALUES
     (N'STD',N'ลูกค้าทั่วไป',800),(N'STD',N'เอเย่นต์',700),(N'DLX',N'ลูกค้าทั่วไป',1200),(N'DLX',N'เอเย่นต์',1000);
@@ -26,7 +26,7 @@ INSERT INTO [Tb_customer] ([C_ID],[c_no],[c_name],[C_class],[c_mainlevel],[c_pho
 INSERT INTO [Tb_customermain] ([nametype],[C_class],[dayforCustomer]) VALUES (N'ลูกค้าทั่วไป',N'ลูกค้าทั่วไป',0),(N'ลูกค้าทั่วไป',N'เอเย่นต์',365);
 INSERT INTO [tb_years] ([year_id],[name],[note],[status]) VALUES (1,N'ค่าบริการโรงแรม',N'ค่าบริการโรงแรม',1);
 
--- FrmCheckIn_EditOnly load: names containing บุคคล / เข้าพัก (FrmCheckIn_EditOnly.3.vb:160,167).
+-- FrmCheckIn_EditOnly load: names containing บุคคล / เข้าพัก (FrmCheckIn_EditOnly.FormLoad.vb:160,167).
 INSERT INTO [HOTEL_CUSTOMER_TYPE_MAIN] ([CL_CUS_TYPE_MAIN_ID],[CL_CUS_TYPE_ID],[CL_CUS_TYPE_NAME]) VALUES (1,1,N'บุคคลทั่วไป'),(2,2,N'นิติบุคคล');
 INSERT INTO [HOTEL_CUSTOMER_TYPE] ([CL_CUS_TYPE_ID],[CL_CUS_TYPE_CODE],[CL_CUS_TYPE_NAME]) VALUES (1,N'G',N'ผู้เข้าพัก'),(2,N'A',N'เอเย่นต์');
 INSERT INTO [customertype] ([custype],[custype_main],[custype_price]) VALUES (N'ผู้เข้าพัก',N'บุคคลทั่วไป',500);
@@ -36,7 +36,7 @@ INSERT INTO [room_tpye] ([RMT_ID],[custype],[DefRate],[RM_Rate]) VALUES (N'STD',
 INSERT INTO [TABLE_CUSTOMER] ([cusID],[name],[tel],[fax],[address],[typeprice]) VALUES (N'C001',N'บริษัท ทดสอบ จำกัด',N'021234567',N'',N'กรุงเทพฯ',N'A');
 INSERT INTO [_rooms_master] ([No],[Aprice],[Bprice],[nomalPrice]) VALUES (N'101',700,750,800),(N'102',700,750,800),(N'201',1000,1100,1200);
 
--- FrmBookMain2.2.vb: the status texts the code compares with.
+-- FrmBookMain2.MenuButtons.vb: the status texts the code compares with.
 INSERT INTO [TMP_ROOM] ([CODE],[STATUS]) VALUES (N'1',N'จอง'),(N'2',N'ยกเลิกการจอง'),(N'3',N'เช็คอิน');
 
 -- ClickClean.vb / ClickBook.vb

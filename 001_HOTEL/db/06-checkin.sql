@@ -1,7 +1,7 @@
 -- 001_HOTEL check-in rows (T-SQL), loaded after 01-schema.sql and 02-seed.sql: what FrmCheckIn and
 -- FrmCheckIn_EditOnly need beyond the common seed.
 
--- The bill (cash) round: check_round_bill (Module1.3.vb) lets FrmCheckIn save only while a round is
+-- The bill (cash) round: check_round_bill (Module1.Payments.vb) lets FrmCheckIn save only while a round is
 -- open (no close_time). The code of the first commit never shows this table; it is new, as its caller.
 CREATE TABLE [BILL_ROUND] (
     [work_no] INT NOT NULL DEFAULT 0,
@@ -18,7 +18,7 @@ INSERT INTO [HOTEL_CHECK_IN] ([CL_EDIT_ID],[CL_CHECK_IN_ID],[CL_GROUP_TYPE],[CL_
 INSERT INTO [HOTEL_CUSTOMER] ([CL_CUS_ID],[CL_CUS_NO],[CL_CUS_NAME],[CL_CUS_NAME2],[CL_CUS_TYPE_MAIN_NAME],[CL_CUS_TYPE_NAME],[CL_CUS_C_TEL])
     VALUES (N'C00-00001',N'C00-00001',N'มานี',N'มีนา',N'บุคคลทั่วไป',N'ผู้เข้าพัก',N'0890000000');
 INSERT INTO [Customer] ([cusID],[ชื่อผู้เข้าพัก],[ชื่อเอเจ้น],[c_tel]) VALUES (N'C00-00001',N'มานี',N'มีนา',N'0890000000');
--- Her row in custom and bok0, whose numbers SAVE_CUST (FrmCheckIn_EditOnly.6.vb) continues for a new guest.
+-- Her row in custom and bok0, whose numbers SAVE_CUST (FrmCheckIn_EditOnly.SumAndSaveCustomer.vb) continues for a new guest.
 INSERT INTO [custom] ([cusID],[cus_no],[cus_name],[cus_name2]) VALUES (1,N'C00-00001',N'มานี',N'มีนา');
 INSERT INTO [bok0] ([cusID]) VALUES (1);
 INSERT INTO [HOTEL_CHECK_IN_PRICE_DAY] ([CL_EDIT_ID],[CL_CIPD_DATE_IN],[CL_CIPD_DATE_OUT],[CL_CIPD_ROOM_NO],[CL_CIPD_ROOM_CATE],[CL_CIPD_RESERVE_STATUS],
@@ -32,7 +32,7 @@ INSERT INTO [Tb_customer] ([C_ID],[c_no],[c_name],[c_blood1],[C_class],[c_mainle
     VALUES (N'CU0101',N'CU0101',N'สมหญิง',N'รักดี',N'ลูกค้าทั่วไป',N'ลูกค้าทั่วไป',N'0822222222',N'0','2024-01-01');
 INSERT INTO [tb_customers] ([c_id],[c_name],[c_name2],[tel]) VALUES (N'CU0101',N'สมหญิง',N'รักดี',N'0822222222');
 
--- A guest FrmCheckIn's ID look-up (ButtonX5, frmCheckIn.14.vb) finds by national ID.
+-- A guest FrmCheckIn's ID look-up (ButtonX5, FrmCheckIn.IdCardLookup.vb) finds by national ID.
 INSERT INTO [customer] ([cus_id],[name1],[name2],[card_id],[tel]) VALUES (N'CU0102',N'สมศรี',N'มีสุข',N'3100100123456',N'0833333333');
 -- A bill FrmCheckIn opens (EDIT_ID = BL-0001, LoadBill) and checks in (SAVE_EDIT): room 301 at 800.
 INSERT INTO [ACC_hd] ([id],[BILL_CN],[doc_ac],[doc_cus]) VALUES (1,N'BILL',N'BL-0001',N'CU0101');
@@ -43,7 +43,7 @@ INSERT INTO [SHOWHISTORY] ([invoicenumber],[works],[stid],[productid]) VALUES (N
 -- FrmCheckIn's new guest (FrmCheckInSupper.vb SAVE_CUST) writes the workplace name (Tw) too.
 ALTER TABLE [customer] ADD [name_w] NVARCHAR(255) NOT NULL DEFAULT N'';
 GO
--- The document numbers the check-in saves store (BOOK.book_no), which GET_DOC (FrmCheckIn.4.vb) reads on.
+-- The document numbers the check-in saves store (BOOK.book_no), which GET_DOC (FrmCheckIn.FormLoad.vb) reads on.
 CREATE VIEW [INVs] AS SELECT [book_no] AS [INV_ID] FROM [BOOK];
 GO
 -- A room's state (the room map, SAVE_ADD's check, FormSearchRoomsCin2): taken (จอง) while a saved stay

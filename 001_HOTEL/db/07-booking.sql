@@ -1,6 +1,6 @@
 -- Booking and room pop-up rows (ClickBook, ClickClean, FrmBookRooms, FrmBookMain2, FrmAddReg).
 
--- The room-power relay is a device; its stand-in (Power_set / Power_Status, Module1.4.vb) records
+-- The room-power relay is a device; its stand-in (Power_set / Power_Status, Module1.RoomStatus.vb) records
 -- each switching here (new: no table of the first commit holds a room's power state).
 CREATE TABLE [RoomPower] (
     [ID] INT IDENTITY(1,1) NOT NULL,
@@ -19,7 +19,7 @@ INSERT INTO [DATA_CONN] ([CONN_DATA],[CONN_TYPE],[CONN_CD]) VALUES (N'1',N'3',2)
 INSERT INTO [TMP_BOOKING_INFO] ([BOOKING_NO],[STATUS]) VALUES (N'1',N'จอง');
 INSERT INTO [TMP_BOOKING_INFO_DETAIL] ([BOOKING_NO],[STATUS]) VALUES (N'1',N'จอง');
 INSERT INTO [TMP_PRICE] ([BOOKING_NO],[STATUS]) VALUES (N'1',N'จอง');
--- The check-in from it (FrmCheckIn.12.vb CheckIN_From_Booking): guest, room 102 at 800 a night.
+-- The check-in from it (FrmCheckIn.CheckInFromBooking.vb CheckIN_From_Booking): guest, room 102 at 800 a night.
 INSERT INTO [book_room] ([book_no],[cus_NAME],[group_name],[tel]) VALUES (1,N'สมชาย',N'ใจดี',N'0812345678');
 INSERT INTO [book_room_detail] ([book_no],[room_id]) VALUES (1,102);
 INSERT INTO [tb_room_type] ([roomType_id],[pro_id],[br_detail_id]) VALUES (102,1,1);

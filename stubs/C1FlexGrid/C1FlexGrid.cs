@@ -273,5 +273,5 @@ namespace C1.Win.C1FlexGrid
     }
 }
 
-// Namespace 001_HOTEL only imports (FrmCheckIn.11.vb); a placeholder so the Imports resolves.
+// Namespace 001_HOTEL only imports (FrmCheckIn.ListAndPrintButtons.vb); a placeholder so the Imports resolves.
 namespace C1.Win.C1FlexGrid.Classic { public class ClassicPlaceholder { } }

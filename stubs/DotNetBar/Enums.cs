@@ -21,6 +21,6 @@ namespace DevComponents.DotNetBar.Validator
     public enum eHighlightColor { None, Red }
 }
 
-// Namespaces 001_HOTEL only imports (FrmCheckIn.15.vb); one placeholder each so the Imports resolve.
+// Namespaces 001_HOTEL only imports (FrmCheckIn.IdCardReader.vb); one placeholder each so the Imports resolve.
 namespace DevComponents.DotNetBar.Metro { public class MetroPlaceholder { } }
 namespace DevComponents.Collections { public class CollectionsPlaceholder { } }

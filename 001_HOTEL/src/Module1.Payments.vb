@@ -1,6 +1,6 @@
 ' Module1's check-in members: the settings FrmCheckIn and FrmCheckIn_EditOnly read, the routines
 ' their saves call (receipt numbers, payment lines, customer credit, coupons, bill round, card reader)
-' and the hidden ObjectsLanguage texts of FrmCheckIn_EditOnly.8.vb.
+' and the hidden ObjectsLanguage texts of FrmCheckIn_EditOnly.SaveEdit.vb.
 Partial Module Module1
 #Region "Check-in settings"
     ' A check-in up to this time of day (HHmm) counts the night before.
@@ -73,7 +73,7 @@ Partial Module Module1
         Next
     End Sub
 
-#Region "Hidden texts of FrmCheckIn_EditOnly.8.vb: placeholders made from their keys"
+#Region "Hidden texts of FrmCheckIn_EditOnly.SaveEdit.vb: placeholders made from their keys"
     Public ReadOnly ObjectsLanguage10 As String = HiddenString.GetString(10)
     Public ReadOnly ObjectsLanguage2664 As String = HiddenString.GetString(2664)
     Public ReadOnly ObjectsLanguage2666 As String = HiddenString.GetString(2666)
