@@ -17,37 +17,35 @@ namespace ZENRARA
         /// </summary>
         public void Refresh_Dep_auto_total()
         {
-            decimal tover_ = Conversions.ToDecimal(Tover.Text);
-            decimal b2 = 0;
+            decimal deposit = Conversions.ToDecimal(Tover.Text);
+            decimal charges = 0;
             // Row 0 is the header, so counting starts at 1; rows with an empty column 1 are
             // skipped.
-            for (int r = 1, loopTo = Grid1.Rows.Count - 1; r <= loopTo; r++)
+            for (int r = 1; r < Grid1.Rows.Count; r++)
             {
-                int r2 = r;
-                if (Operators.CompareString(Conversions.ToString(Grid1[r2, 1]), "", false) != 0)
-                    b2 += Conversions.ToDecimal(Grid1[r2, 11]);
+                if (Operators.CompareString(Conversions.ToString(Grid1[r, 1]), "", false) != 0)
+                    charges += Conversions.ToDecimal(Grid1[r, 11]);
             }
 
-            for (int r = 1, loopTo1 = Grid2.Rows.Count - 1; r <= loopTo1; r++)
+            for (int r = 1; r < Grid2.Rows.Count; r++)
             {
-                int r2 = r;
-                if (Operators.CompareString(Conversions.ToString(Grid2[r2, 1]), "", false) != 0)
-                    b2 += Conversions.ToDecimal(Grid2[r2, 14]);
+                if (Operators.CompareString(Conversions.ToString(Grid2[r, 1]), "", false) != 0)
+                    charges += Conversions.ToDecimal(Grid2[r, 14]);
             }
 
-            // Tover is parsed again here, so text that is not a number throws before any label
-            // changes. A zero or negative deposit hides the balance and stores 0.
-            if (decimal.Compare(Conversions.ToDecimal(Tover.Text), decimal.Zero) > 0)
+            // Text in Tover that is not a number throws before any label changes. A zero or
+            // negative deposit hides the balance and stores 0.
+            if (deposit > 0)
             {
                 LOver.Visible = true;
                 POver.Visible = true;
-                POver.Text = Conversions.ToString(tover_ - b2);
+                POver.Text = Conversions.ToString(deposit - charges);
             }
             else
             {
                 LOver.Visible = false;
                 POver.Visible = false;
-                POver.Text = Conversions.ToString(0);
+                POver.Text = "0";
             }
         }
 
@@ -86,15 +84,10 @@ namespace ZENRARA
         /// </summary>
         private void Button16_Click(object sender, EventArgs e)
         {
+            for (int y = 1; y < Grid2.Rows.Count; y++)
             {
-                var TMP01_ = 1;
-                int TMP02_ = Grid2.Rows.Count - 1;
-                for (int tmpy_ = TMP01_; tmpy_ <= TMP02_; tmpy_++)
-                {
-                    int y = tmpy_;
-                    if (Operators.CompareString(Conversions.ToString(Grid2[y, 1]), "", false) != 0)
-                        Grid2[y, 11] = Grid2[y, 10];
-                }
+                if (Operators.CompareString(Conversions.ToString(Grid2[y, 1]), "", false) != 0)
+                    Grid2[y, 11] = Grid2[y, 10];
             }
 
             sum();
@@ -105,15 +98,10 @@ namespace ZENRARA
         /// </summary>
         private void Button15_Click(object sender, EventArgs e)
         {
+            for (int y = 1; y < Grid2.Rows.Count; y++)
             {
-                var TMP01_ = 1;
-                int TMP02_ = Grid2.Rows.Count - 1;
-                for (int tmpy_ = TMP01_; tmpy_ <= TMP02_; tmpy_++)
-                {
-                    int y = tmpy_;
-                    if (Operators.CompareString(Conversions.ToString(Grid2[y, 1]), "", false) != 0)
-                        Grid2[y, 11] = 0;
-                }
+                if (Operators.CompareString(Conversions.ToString(Grid2[y, 1]), "", false) != 0)
+                    Grid2[y, 11] = 0;
             }
 
             sum();
