@@ -32,7 +32,7 @@ namespace torviLor
         public override object ReadData(int fieldNO)
         {
             if (reader.IsDBNull(fieldNO)) return null;
-            return MySQL.Narrow(reader.GetValue(fieldNO));
+            return SQL.Narrow(reader.GetValue(fieldNO));
         }
 
         public override void CloseReader()
@@ -48,12 +48,6 @@ namespace torviLor
     {
         string connection_string;
         MySqlConnection DB_Con;
-
-        internal static object Narrow(object obj)
-        {
-            if (obj is long && (long)obj >= int.MinValue && (long)obj <= int.MaxValue) return (int)(long)obj;
-            return obj;
-        }
 
         protected override bool _ConnectDB(string db_name, string username, string ip, string password, out string ExceptionString)
         {

@@ -31,6 +31,16 @@ namespace torviLor
         /// This value is in milliseconds and is also the lower bound for every wait.
         /// </summary>
         private int DefaultTimeout = 10000;
+
+        /// <summary>
+        /// 64-bit integers are narrowed to int when they fit; values outside the int range stay long.
+        /// </summary>
+        internal static object Narrow(object obj)
+        {
+            if (obj is long && (long)obj >= int.MinValue && (long)obj <= int.MaxValue) return (int)(long)obj;
+            return obj;
+        }
+
         /// <summary>
         /// This never shortens a wait below DefaultTimeout. For example, 3000 becomes 10000, while
         /// 300000 stays 300000. Zero and negative values, including -1 meaning infinite, also

@@ -58,12 +58,7 @@ namespace torviLor
             {
                 // 64-bit integers are narrowed to int when they fit. Values outside the int range
                 // are returned as long.
-                long value = reader.GetInt64(fieldNO);
-                if (value >= int.MinValue && value <= int.MaxValue)
-                {
-                    return (int)value;
-                }
-                return value;
+                return SQL.Narrow(reader.GetInt64(fieldNO));
             }
             else if (dataType == typeof(double))
             {
@@ -167,16 +162,9 @@ namespace torviLor
                     return null;
                 }
 
-                System.Type dataType = obj.GetType();
-
                 // SQLite returns integers as long. They are narrowed to int when they fit; values
                 // outside the int range are returned as long.
-                if (dataType == typeof(long) && (long)obj >= int.MinValue && (long)obj <= int.MaxValue)
-                {
-                    return (int)(long)obj;
-                }
-
-                return obj;
+                return Narrow(obj);
             }
             catch (System.Exception ex)
             {
