@@ -34,9 +34,9 @@ Public Class FormSearchChechInVAT
                 .Items.Add(i + 1)
                 .Items(i).SubItems.Add(Format(L.Tables(0).Rows(i).Item("RoomNo"), ""))
                 .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("inhouseNO"))
-                .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("Address1"))
-                .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("cusName"))
-                .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("taxNo"))
+                .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("Address1").ToString())
+                .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("cusName").ToString())
+                .Items(i).SubItems.Add(L.Tables(0).Rows(i).Item("taxNo").ToString())
                 .Items(i).SubItems.Add(Format(L.Tables(0).Rows(i).Item("Address2"), "@5"))
             End With
         Next
