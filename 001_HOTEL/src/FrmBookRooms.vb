@@ -304,7 +304,7 @@ Public Class FrmBookRooms
         str &= ")"
         Connect(str)
 
-        idAdd = get_id("_log_rooms", "id")
+        idAdd = get_id("___booking", "id")
         For i As Integer = 0 To (ListView1.Items.Count - 1)
 
 
@@ -381,7 +381,7 @@ Public Class FrmBookRooms
         ' dropped from the booking are freed, and kept nights are not doubled.
         Connect("delete from ""_booking"" Where DocNumERP='" & SqlText(TdocNum.Text) & "'")
 
-        IDparent = get_id("_log_rooms", "id")
+        IDparent = get_id("___booking", "id")
         For i As Integer = 0 To (ListView1.Items.Count - 1)
 
 
