@@ -57,9 +57,8 @@ Partial Public Class FrmCheckIn
             Dim dbread As DataSet = connect("SELECT * FROM SHOWHISTORY WHERE invoicenumber='" & SqlText(EDIT_ID) & "'")
 
             For percus As Integer = 0 To dbread.Tables(0).Rows.Count - 1
-                ' This delete matches only stid and productid from each row read, so any other
-                ' SHOWHISTORY row sharing both values is removed too.
-                connect("DELETE FROM SHOWHISTORY WHERE stid='" & SqlText(dbread.Tables(0).Rows(percus)("stid")) & "' AND productid='" & SqlText(dbread.Tables(0).Rows(percus)("productid")) & "'")
+                ' This delete matches stid and productid from each row read, within this invoice only.
+                connect("DELETE FROM SHOWHISTORY WHERE stid='" & SqlText(dbread.Tables(0).Rows(percus)("stid")) & "' AND productid='" & SqlText(dbread.Tables(0).Rows(percus)("productid")) & "' AND invoicenumber='" & SqlText(EDIT_ID) & "'")
 
             Next
 
@@ -217,15 +216,14 @@ Partial Public Class FrmCheckIn
                                 date2 = date2.AddDays(-1)
                             End If
                             Dim date3 As Date = date2.AddMonths(1)
-                            ' The date is built as a "M/1/yyyy" string. CDate reads it by the
-                            ' current culture, so the month/day order depends on the machine
-                            ' settings.
-                            Dim datelast As Date = CDate(date3.Month & "/1/" & date2.Year)
+                            ' The date is built from year, month and day 1 directly, so it does
+                            ' not depend on the machine settings.
+                            Dim datelast As Date = New Date(date2.Year, date3.Month, 1)
 
                             ' In December, date3.Month is 1 but date2.Year is unchanged. The
                             ' target is therefore moved to 1 January of the next year.
                             If date2.Month = 12 Then
-                                datelast = CDate("1/1/" & date2.AddYears(1).Year)
+                                datelast = New Date(date2.AddYears(1).Year, 1, 1)
 
                             End If
 
@@ -339,9 +337,9 @@ Partial Public Class FrmCheckIn
                     Exit For
                 End If
 
-                ' The price update matches productid only, so every SHOWHISTORY row with that
-                ' productid gets the new price.
-                connect("UPDATE SHOWHISTORY SET price='" & CDec(Grid2(percus, 6)) & "' WHERE productid='" & SqlText(Grid2(percus, 13)) & "'")
+                ' The price update matches productid within this invoice, so only its SHOWHISTORY
+                ' rows with that productid get the new price.
+                connect("UPDATE SHOWHISTORY SET price='" & CDec(Grid2(percus, 6)) & "' WHERE productid='" & SqlText(Grid2(percus, 13)) & "' AND invoicenumber='" & SqlText(TdocNum.Text) & "'")
             Next
 
             ' Rows for this document are cleared first so that reinserting from ListView2 does not
