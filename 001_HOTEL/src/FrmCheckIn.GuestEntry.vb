@@ -29,11 +29,11 @@ Partial Public Class FrmCheckIn
                         DAY = 1
                     ElseIf CDate(Grid1.Item(ROW, 4)).Date <> CDate(Grid1.Item(ROW, 5)).Date Then
 
-                        ' "hh" is a 12-hour hour, so 14:30 reads as 2.30. A check-in at or before
-                        ' CHK_IN_Before on an earlier day adds one night. Example: with
-                        ' CHK_IN_Before = 6, in at 05:30 on the 1st and out on the 3rd gives 2 + 1
+                        ' "HHmm" is the 24-hour time as a number, so 14:30 reads as 1430. A check-in
+                        ' at or before CHK_IN_Before on an earlier day adds one night. Example: with
+                        ' CHK_IN_Before = 600, in at 05:30 on the 1st and out on the 3rd gives 2 + 1
                         ' = 3.
-                        If CDec(Format(Grid1.Item(ROW, 4), "hh.mm")) >= 0 And CDec(Format(Grid1.Item(ROW, 4), "hh.mm")) <= CHK_IN_Before Then
+                        If CDec(Format(Grid1.Item(ROW, 4), "HHmm")) >= 0 And CDec(Format(Grid1.Item(ROW, 4), "HHmm")) <= CHK_IN_Before Then
                             DAY = DAY + 1
                         End If
 
