@@ -21,6 +21,7 @@ Partial Public Class FrmCheckIn
         ' WaitForExit blocks the UI thread until the reader tool exits, so the card files are
         ' complete before they are read below.
         proc.WaitForExit()
+        proc.Dispose()
 
         If System.IO.File.Exists(PathF & "\Cardid.txt") Then
 
