@@ -85,6 +85,7 @@ Partial Public Class FrmCheckIn
 
             Else
                 Grid1.Item(i, 11) = 0
+                Grid1.Item(i, 13) = CDec(Grid1.Item(i, 10)) - CDec(Grid1.Item(i, 12))
             End If
         Next
 
@@ -98,7 +99,7 @@ Partial Public Class FrmCheckIn
                 Dim rowover As Decimal = 0
                 If st1 > 0 Then
                     ' The amount still owed is column 10 minus column 12. A negative amount skips
-                    ' the row, so its column 11 stays 0 and column 13 is not rewritten.
+                    ' the row, so its column 11 stays 0 and column 13 keeps the clearing-pass value.
                     Dim Dowp As Decimal = CDec(Grid1.Item(i, 10)) - CDec(Grid1.Item(i, 12))
                     If Dowp < 0 Then
                         GoTo break
@@ -118,7 +119,7 @@ Partial Public Class FrmCheckIn
                     End If
 
                     ' Once st1 reaches 0, later rows keep the 0 from the clearing pass and their
-                    ' column 13 is left as it was.
+                    ' column 13 keeps the full amount owed set there.
                     Grid1.Item(i, 11) = rowover
                     Grid1.Item(i, 13) = (CDec(Grid1.Item(i, 10)) - rowover) - CDec(Grid1.Item(i, 12))
                 End If
@@ -131,6 +132,7 @@ break:
 
             Else
                 Grid2.Item(i, 14) = 0
+                Grid2.Item(i, 10) = CDec(Grid2.Item(i, 8)) - CDec(Grid2.Item(i, 9))
 
             End If
 
