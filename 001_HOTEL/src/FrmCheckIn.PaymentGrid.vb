@@ -73,13 +73,17 @@ Partial Public Class FrmCheckIn
 
 
 
-            Dim I As Integer = 1
+            Dim I As Integer = -1
             For i1 As Integer = 0 To Grid2.Rows.Count - 1
                 If CStr(Grid2.Item(i1, 1)) = "" Then
                     I = i1
                     Exit For
                 End If
             Next
+            If I = -1 Then
+                Grid2.AddItem(1)
+                I = Grid2.Rows.Count - 1
+            End If
 
             ' A nonblank col 1 is what marks a live line for sum and renumbering.
             Grid2.Item(I, 1) = I
@@ -92,10 +96,10 @@ Partial Public Class FrmCheckIn
             Grid2.Item(I, 6) = oPro
             ' This pattern rounds to whole units and adds group separators, which CDec parses back
             ' later.
-            Grid2.Item(I, 7) = Format(oPromotion, "#,###,###,###")
-            Grid2.Item(I, 8) = Format(oPromotion * oPro, "#,###,###,###")
+            Grid2.Item(I, 7) = Format(oPromotion, "#,###,###,##0")
+            Grid2.Item(I, 8) = Format(oPromotion * oPro, "#,###,###,##0")
             Grid2.Item(I, 9) = "0"
-            Grid2.Item(I, 10) = Format(oPromotion * oPro, "#,###,###,###")
+            Grid2.Item(I, 10) = Format(oPromotion * oPro, "#,###,###,##0")
             Grid2.Item(I, 11) = "0"
             Grid2.Item(I, 12) = ""
             Grid2.Item(I, 13) = Da1.Tables(0).Rows(0)("PromotionID")
@@ -233,7 +237,7 @@ Partial Public Class FrmCheckIn
             Next
             Call sum()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -258,7 +262,7 @@ Partial Public Class FrmCheckIn
             Call sum()
             Refresh_Dep_auto_total()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
