@@ -120,10 +120,12 @@ Partial Public Class FrmCheckIn
         Tc_tel.Text = TCusSearch.Text.Replace("-", "") _
                          .Replace(",", "")
         ' if over bill
-        If CType(Tpay.Text, Decimal) > CType(LabelDebt.Text, Decimal) Then
+        Dim payAmt As Decimal = If(Tpay.Text.Trim() = "", 0D, CType(Tpay.Text, Decimal))
+        Dim debtAmt As Decimal = If(LabelDebt.Text.Trim() = "", 0D, CType(LabelDebt.Text, Decimal))
+        If payAmt > debtAmt Then
             'confirm  twice
 
-            FormConfirmOverBill.LabelName.Text = Format$(CType(Tpay.Text, Decimal) - CType(LabelDebt.Text, Decimal), "#,##0.00")
+            FormConfirmOverBill.LabelName.Text = Format$(payAmt - debtAmt, "#,##0.00")
             ' ShowDialog blocks until the dialog closes, so ISOK is read only after the user
             ' answers. The amount shown is payment minus debt: 1500 paid on 1200 owed shows
             ' "300.00".
