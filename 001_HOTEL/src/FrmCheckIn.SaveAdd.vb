@@ -249,7 +249,7 @@ Partial Public Class FrmCheckIn
                 Else
                     Exit For
                 End If
-                Call connect("Update GEN_CUPON SET price_other=" & CDec(Grid2(i, 6)) & " where room_no='" & QuoteSqlText(Grid2(i, 13)) & "'")
+                Call connect("Update GEN_CUPON SET price_other=" & CDec(Grid2(i, 6)) & " where room_no='" & QuoteSqlText(Grid2(i, 13)) & "' and book_no='" & QuoteSqlText(TbookNo.Text) & "'")
 
 
             Next
