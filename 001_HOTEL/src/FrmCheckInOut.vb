@@ -76,7 +76,7 @@ Partial Public Class FrmCheckIn
 
     Sub ShowScan(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim fm As New FrmShowเอกสารMain
-        fm.showID = sender.Id
+        fm.showID = sender.Name
         fm.ShowDialog()
         ' Reloads the buttons after the viewer closes, so any changes there are shown.
         RefreshScan()
@@ -113,7 +113,7 @@ Partial Public Class FrmCheckIn
                 b.Image = My.Resources.vcard
             End If
             b.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
-            ' The button keeps the row's idx. ShowScan reads the sender's Id through late binding.
+            ' The button keeps the row's idx. ShowScan reads the sender's Name through late binding.
             b.Name = dt.Tables(0).Rows(i).Item("idx")
             b.Text = dt.Tables(0).Rows(i).Item("doctype_short") & vbCrLf & Format(dt.Tables(0).Rows(i).Item("doc_no"), "") & Chr(13) & Chr(10)
             AddHandler b.Click, AddressOf ShowScan
