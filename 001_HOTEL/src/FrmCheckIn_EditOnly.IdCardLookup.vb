@@ -10,7 +10,7 @@ Partial Public Class FrmCheckIn_EditOnly
         End If
         Dim r = InputBox("ระบุ เลขที่บัตรประชาชน หรือ เลขที่หนังสือเดินทาง", "ระบุ เลขที่บัตรประชาชน หรือ เลขที่หนังสือเดินทาง")
         If r <> "" Then
-            r = Trim(r).Replace("'", "").Replace("*", "").Replace("""", "")
+            r = Trim(r).Replace("'", "").Replace("*", "").Replace("""", "").Replace(" ", "").Replace("-", "").Replace(".", "")
             Dim ds As DataSet = connect("SELECT TOP 1 * FROM Customers WHERE  replace(replace(replace(isnull(TCusCardID,'.'),' ',''),'-',''),'.','') LIKE '%" & r & "%' and TCusCardID<>' ' ")
             If ds.Tables(0).Rows.Count <> 0 Then
                 MessageBox.Show("หมายเลขที่ท่านระบุ: " & r & vbNewLine & "เป็นของ : " & ds.Tables(0).Rows(0).Item("TcusName") & "'" & ds.Tables(0).Rows(0).Item("TCusName2"), "ไม่พบรายชื่อ", MessageBoxButtons.OK)
