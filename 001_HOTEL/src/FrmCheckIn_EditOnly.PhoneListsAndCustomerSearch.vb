@@ -72,7 +72,7 @@ Partial Public Class FrmCheckIn_EditOnly
 
             If Tw_tel.Text = "" Then uu = True
             If uu = False Then Tw_tel.Items.Add(Tw_tel.Text)
-            Tc_fax.Focus()
+            Tw_fax.Focus()
         End If
         If Tw_tel.Items.Count = 0 Then Exit Sub
         If e.KeyData = Keys.Delete Then
