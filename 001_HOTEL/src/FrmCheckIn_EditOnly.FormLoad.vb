@@ -124,11 +124,13 @@ Partial Public Class FrmCheckIn_EditOnly
             Return "H" & Format(Date.Now, "yyyyMM") & Format(1, "0000")
         Else
             ' The part after the first hyphen is taken as the counter. Without a hyphen,
-            ' everything after the removed "H" is parsed. For example, "H<year>-0041" yields 41,
+            ' the part after the removed "H" and the yyyyMM prefix is parsed. For example, "H<year>-0041" yields 41,
             ' so the next number is "H" + yyyyMM + "0042".
             Dim temp_count As String = ds.Tables(0).Rows(0)("billid").ToString.Replace("H", "")
             If temp_count.IndexOf("-") <> -1 Then
                 temp_count = temp_count.Substring(temp_count.IndexOf("-") + 1)
+            Else
+                temp_count = temp_count.Substring(6)
             End If
             ' CInt throws if the extracted part is not numeric. Format "0000" pads to at least
             ' four digits but never truncates.
