@@ -92,7 +92,7 @@ Partial Public Class FrmCheckIn_EditOnly
         If e.Col = 14 Then
             ' An empty payment is prefilled with the positive outstanding balance when editing
             ' starts.
-            If CDec(Grid1(e.Row, 14)) = 0 Then
+            If CStr(Grid1(e.Row, 2)) <> "" AndAlso CDec(Grid1(e.Row, 14)) = 0 Then
                 If CDec(Grid1(e.Row, 13)) > 0 Then
                     Grid1(e.Row, 14) = Grid1(e.Row, 13)
 
@@ -163,7 +163,7 @@ Partial Public Class FrmCheckIn_EditOnly
                     Rec = "(ค่าไฟ " & FormSETelec.TextBox1.Text & " ถึง " & FormSETelec.TextBox2.Text & ")"
                 End If
 
-                Dim j As Integer = 1
+                Dim j As Integer = -1
                 ' The first row with an empty number column receives the new charge.
                 For i As Integer = 0 To Grid2.Rows.Count - 1
                     If CStr(Grid2(i, 1)) = "" Then
@@ -171,6 +171,10 @@ Partial Public Class FrmCheckIn_EditOnly
                         Exit For
                     End If
                 Next
+                If j = -1 Then
+                    Grid2.Rows.Add(1)
+                    j = Grid2.Rows.Count - 1
+                End If
 
                 Grid2(j, 1) = j
                 Grid2(j, 2) = TselectRoom.Text
