@@ -75,6 +75,7 @@ Partial Public Class FrmCheckIn_EditOnly
             Next
             sum()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Button11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
@@ -101,6 +102,7 @@ Partial Public Class FrmCheckIn_EditOnly
 
             sum()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -116,7 +118,7 @@ Partial Public Class FrmCheckIn_EditOnly
     ''' </summary>
     Public Function SAVE_CUST() As String
         SAVE_CUST = ""
-        Dim r5 As DataSet = connect("SELECT * FROM custom ORDER BY cus_name ASC")
+        Dim r5 As DataSet = connect("SELECT * FROM custom ORDER BY cusID DESC")
         If r5.Tables(0).Rows.Count = 0 Then
             SAVE_CUST = "C00-" & Format(1, "00000")
         Else
