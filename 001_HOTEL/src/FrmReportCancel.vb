@@ -11,7 +11,7 @@ Public Class FrmReportCancel
 
         sql = "select roomterm.*,projectname,roomprice.pricename from " & vbCrLf & _
               "(select roomterm.roomtermID,btimein,roomterm.btimeout ,roomterm.dtimein,roomterm.dtimeout,roomterm.roomID,roomterm.dbook,roomterm.remark,roomterm.roompriceID from roomterm " & vbCrLf
-        sql &= " where dbook between '" & DateTimePicker1.Value & "' and '" & DateTimePicker2.Value & "' "
+        sql &= " where dbook between '" & DateTimePicker1.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "' and '" & DateTimePicker2.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "' "
         sql &= ")roomterm " & _
                " LEFT join room On room.roomID=roomterm.roomID" & vbCrLf & _
                " left join project On room.projectID = project.projectID" & vbCrLf & _
@@ -29,9 +29,9 @@ Public Class FrmReportCancel
                 ' also the index of the item just added.
                 .Items.Add(mit + 1)
 
-                .Items(mit).SubItems.Add(ds.Tables(0).Rows(i)("roomTermId"))
                 .Items(mit).SubItems.Add(Format(ds.Tables(0).Rows(i)("dbook"), "dd/MM/yyyy"))
-                .Items(mit).SubItems.Add(ds.Tables(0).Rows(i)("projectname"))
+                .Items(mit).SubItems.Add(ds.Tables(0).Rows(i)("roomTermId"))
+                .Items(mit).SubItems.Add(ds.Tables(0).Rows(i)("projectname").ToString)
                 ' ToString turns a null remark into empty text.
                 .Items(mit).SubItems.Add(ds.Tables(0).Rows(i)("remark").ToString)
 

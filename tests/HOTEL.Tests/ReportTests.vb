@@ -68,7 +68,7 @@ Public Class ReportTests
     Public Sub FrmReportCancel_And_FrmReportCancelSale_ListTheDaysCancellations()
         Ui.Run(Sub()
                    Dim c = HOTEL.My.MyProject.Forms.FrmReportCancel
-                   Assert.Equal({"1", "31", "15/02/2567", "อาคาร B", "ยกเลิกการจอง"}, Texts(Assert.Single(Search(c, c.ListView1, c.DateTimePicker1, c.DateTimePicker2, c.Button3))))
+                   Assert.Equal({"1", "15/02/2567", "31", "อาคาร B", "ยกเลิกการจอง"}, Texts(Assert.Single(Search(c, c.ListView1, c.DateTimePicker1, c.DateTimePicker2, c.Button3))))
                    c.Close()
                    Dim s = HOTEL.My.MyProject.Forms.FrmReportCancelSale
                    Assert.Equal({"1", "ORD-01", "B-0001", "15/02/2567", "บริษัท ก", "ขายหน้าร้าน"}, Texts(Assert.Single(Search(s, s.ListView1, s.DateTimePicker1, s.DateTimePicker2, s.Button3))))
