@@ -12,7 +12,7 @@ Public Class FrmReportCancelSale
 
         ' BETWEEN includes both ends, and DateTimePicker2's time of day caps the last day, so keep
         ' it at 23:59:59.
-        strsql &= " AND salecancel_date between '" & DateTimePicker1.Value & "' and '" & DateTimePicker2.Value & "'"
+        strsql &= " AND salecancel_date between '" & DateTimePicker1.Value.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' and '" & DateTimePicker2.Value.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
         strsql &= " Order By salecancel_key"
 
         Dim MyDataSet As DataSet
