@@ -9,7 +9,7 @@ Public Class FrmReportMudjumRec
         ' Both ends take only the date part, so the 08:00 and 17:00 set at load do not affect the
         ' query.
         Sql &= " WHERE (Mudjum_RequestBuy_Total.Mudjum_RequestBuy  = 'ใบขอเบิกของ') " & _
-        " AND DeliveryDate BETWEEN '" & DateTimePicker1.Value.Date & "' AND '" & DateTimePicker2.Value.Date & "'"
+        " AND DeliveryDate BETWEEN '" & DateTimePicker1.Value.Date.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' AND '" & DateTimePicker2.Value.Date.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'"
         Sql &= " Order by DeliveryDate Asc,Layer2 Asc "
 
         ListView1.Items.Clear()
@@ -22,7 +22,7 @@ Public Class FrmReportMudjumRec
             ListView1.Items(No).SubItems.Add(da.Tables(0).Rows(i)("Layer2").ToString)
             ListView1.Items(No).SubItems.Add(Format(da.Tables(0).Rows(i)("DeliveryDate"), "dd/MM/yy"))
             ListView1.Items(No).SubItems.Add(da.Tables(0).Rows(i)("Layer3").ToString)
-            ListView1.Items(No).SubItems.Add(da.Tables(0).Rows(i)("Description"))
+            ListView1.Items(No).SubItems.Add(da.Tables(0).Rows(i)("Description").ToString)
             ListView1.Items(No).SubItems.Add(Format(da.Tables(0).Rows(i)("ValueTotal"), "#,##0.00"))
             ListView1.Items(No).SubItems.Add(da.Tables(0).Rows(i)("ApproveTotalName"))
             ' Only these two exact status texts get a colour; any other status keeps the default
