@@ -44,11 +44,11 @@ Public Class FrmReportrepair
 
             ' The row number is the count before adding, so rows are numbered from 1.
             ListView1.Items.Add(ListView1.Items.Count + 1)
-            ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(rs.Tables(0).Rows(i)("pname"))
 
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Format(rs.Tables(0).Rows(i)("DateR"), "dd/MM/yyyy"))
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(rs.Tables(0).Rows(i)("NameStock"))
             ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(rs.Tables(0).Rows(i)("room").ToString)
+            ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(rs.Tables(0).Rows(i)("pname"))
 
         Next
 
