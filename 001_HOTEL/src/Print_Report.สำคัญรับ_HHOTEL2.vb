@@ -29,7 +29,7 @@ Partial Module Print_Report
             Else
                 Dim Str As String = ""
                 Dim Str4 As String = ""
-                Dim rs As DataSet = connect("SELECT Hname,add1,add2,add3,tel FROM  [User1] ")
+                Dim rs As DataSet = connect("SELECT Hname,add1,add2,add3,tel,BILL_VAT FROM  [User1] ")
                 Dim ie As Object
                 ' The logo is written to disk and read back so Bill_H can hold it as a byte array;
                 ' each call overwrites the same file.
@@ -132,6 +132,7 @@ Partial Module Print_Report
                             reportDoc4.PrintOptions.PrinterName = PrintSet.PrinterSettings.PrinterName
                             reportDoc4.PrintToPrinter(copy_ใบสำคัญรับ, True, PrintSet.PrinterSettings.FromPage, PrintSet.PrinterSettings.ToPage)
                         Else
+                            reportDoc4.Dispose()
                             Exit Sub
                         End If
                     Else
