@@ -78,7 +78,7 @@ dt_bill.Tables(0).Rows(0)("fax").ToString, binData)
                 Dim report As New sale_credit
                 report.SetDataSource(localdata)
                 report.PrintOptions.PrinterName = FrmSettings.print6.Text
-                report.PrintOptions.PaperSize = getPaperSize(Paper_receipt, PrintSet.PrinterSettings.PrinterName)
+                report.PrintOptions.PaperSize = getPaperSize(Paper_receipt, FrmSettings.print6.Text)
                 ' Page range 0, 0 prints all pages.
                 report.PrintToPrinter(copy_ใบฝากเก็บ, True, 0, 0)
                 report.Dispose()
@@ -149,7 +149,7 @@ Service_charge, Format(vat, Numformat), Format(roomno, Numformat), ThaiBahtText(
 
                 ' Padding rows take date_folio from the first room-service row and use the final
                 ' total and split.
-                localdata.ReportFolio1.AddReportFolio1Row(dt.Tables(0).Rows(0).Item("date_folio").ToString, "", "", "", "", "", "", "", "", "", Format(sum_roomno, Numformat), "", _
+                localdata.ReportFolio1.AddReportFolio1Row(If(dt.Tables(0).Rows.Count > 0, dt.Tables(0).Rows(0).Item("date_folio").ToString, ""), "", "", "", "", "", "", "", "", "", Format(sum_roomno, Numformat), "", _
 Service_charge, Format(vat, Numformat), Format(roomno, Numformat), ThaiBahtText(CDbl(sum_roomno)))
             Next
         End If
