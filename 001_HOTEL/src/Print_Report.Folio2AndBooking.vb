@@ -130,12 +130,12 @@ Partial Module Print_Report
                                             ds.Tables(0).Rows(0).Item(B_name.fax).ToString, _
                                             ds.Tables(0).Rows(0).Item(B_name.tax_no).ToString, PICTURE_MEMBER)
 
-        ' LIKE '%…%' matches any booking number containing the input. Only row 0 is used for the
+        ' Rows are selected for exactly this booking number. Only row 0 is used for the
         ' customer fields, so at least one match is required.
-        ds1 = connect("select H.* from Booking_H H left join Booking_D S on H.No=S.BookingNo where H.No like '%" & Replace(booking_NO, "'", "''") & "%' order by No")
+        ds1 = connect("select H.* from Booking_H H left join Booking_D S on H.No=S.BookingNo where H.No = '" & Replace(booking_NO, "'", "''") & "' order by No")
 
-        ds_D = connect("select * from booking_RoomList where BookingNo like '%" & Replace(booking_NO, "'", "''") & "%' order by startdate")
-        ds_B = connect("select * from Booking_cut where No like '%" & Replace(booking_NO, "'", "''") & "%' order by no")
+        ds_D = connect("select * from booking_RoomList where BookingNo = '" & Replace(booking_NO, "'", "''") & "' order by startdate")
+        ds_B = connect("select * from Booking_cut where No = '" & Replace(booking_NO, "'", "''") & "' order by no")
 
 
         Dim total As Decimal = 0
