@@ -142,7 +142,7 @@ Partial Module Print_Report
 
                     Rdocument.SetDataSource(localdata)
                     Rdocument.PrintOptions.PrinterName = FrmSettings.Print2.Text
-                    Rdocument.PrintOptions.PaperSize = getPaperSize(Paper_print, PrintSet.PrinterSettings.PrinterName)
+                    Rdocument.PrintOptions.PaperSize = getPaperSize(Paper_print, FrmSettings.Print2.Text)
                     Rdocument.PrintToPrinter(copy_ใบมัดจำ, True, 0, 0)
                     Rdocument.Dispose()
                 ElseIf Deposit_Report = "ใบมัดจำ 2" Then
@@ -154,7 +154,7 @@ Partial Module Print_Report
                     End If
                     Rdocument2.SetDataSource(localdata)
                     Rdocument2.PrintOptions.PrinterName = FrmSettings.Print2.Text
-                    Rdocument2.PrintOptions.PaperSize = getPaperSize(Paper_print, PrintSet.PrinterSettings.PrinterName)
+                    Rdocument2.PrintOptions.PaperSize = getPaperSize(Paper_print, FrmSettings.Print2.Text)
                     Rdocument2.PrintToPrinter(copy_ใบมัดจำ, True, 0, 0)
                     Rdocument2.Dispose()
                 ElseIf Deposit_Report = "ใบมัดจำ 1" Then
@@ -166,7 +166,7 @@ Partial Module Print_Report
                     End If
                     Rdocument1.SetDataSource(localdata)
                     Rdocument1.PrintOptions.PrinterName = FrmSettings.Print2.Text
-                    Rdocument1.PrintOptions.PaperSize = getPaperSize(Paper_print, PrintSet.PrinterSettings.PrinterName)
+                    Rdocument1.PrintOptions.PaperSize = getPaperSize(Paper_print, FrmSettings.Print2.Text)
                     Rdocument1.PrintToPrinter(copy_ใบมัดจำ, True, 0, 0)
                     Rdocument1.Dispose()
                 End If
