@@ -40,7 +40,7 @@ Partial Module Print_Report
                 localdata.ReportDep.AddReportDepRow(dataset.Tables(0).Rows(i)("TR_Dep_name") & _
                                                        " " & dataset.Tables(0).Rows(i)("TR_Dep_lname"), _
                                                        Format(dataset.Tables(0).Rows(i)("TR_Dep_day_in"), _
-                                                              "1"), dataset.Tables(0).Rows(i)("TR_Dep_name") & _
+                                                              "dd/MM/yyyy"), dataset.Tables(0).Rows(i)("TR_Dep_name") & _
                                                        " " & dataset.Tables(0).Rows(i)("TR_Dep_lname"), _
                                                        dataset.Tables(0).Rows(i)("TR_Dep_lname"), dataset.Tables(0).Rows(i)("TR_Dep_room"), _
                                                        dataset.Tables(0).Rows(i)("TR_Dep_price"), DecimalToText_TH.ThaiBahtText(CDbl(CDec(dataset.Tables(0).Rows(i)("TR_Dep_price")))))
