@@ -238,7 +238,7 @@ Partial Module Print_Report
                 rpt.SetDataSource(localdata)
                 With rpt.PrintOptions
                     .PrinterName = FrmSettings.Print1.Text
-                    .PaperSize = getPaperSize("Cash", PrintSet.PrinterSettings.PrinterName)
+                    .PaperSize = getPaperSize("Cash", FrmSettings.Print1.Text)
                 End With
                 ' A start and end page of 0 prints every page.
                 rpt.PrintToPrinter(copy_ใบสำคัญรับ, True, 0, 0)
@@ -279,7 +279,7 @@ Partial Module Print_Report
                 rpt1.SetDataSource(localdata)
                 With rpt1.PrintOptions
                     .PrinterName = FrmSettings.Print1.Text
-                    .PaperSize = getPaperSize("Cash", PrintSet.PrinterSettings.PrinterName)
+                    .PaperSize = getPaperSize("Cash", FrmSettings.Print1.Text)
                 End With
                 rpt1.PrintToPrinter(copy_ใบสำคัญรับ, True, 0, 0)
                 rpt1.Dispose()
