@@ -88,10 +88,10 @@ Partial Module Print_Report
                                                           ds.Tables(0).Rows(i)("name").ToString, ds.Tables(0).Rows(i)("name1").ToString.Replace("ผลไม้และกลูเท่น", "").Replace("ผลไม้", "").Replace("และกลูเท่น", "").Replace("และไม่สึบเชือก", "").Replace(" (สั่งต้นจาก Obtara.example)", "").Replace(" (สั่งต้นจาก partner-shop.example)", ""), _
                                                           i + 1, name2i, "", "", Format(ds.Tables(0).Rows(i)("amount1"), "#,###,##0.00"), Format(ds.Tables(0).Rows(i)("amount1"), "#,###,##0.00"), Format(ds.Tables(0).Rows(i)("qty") + ds.Tables(0).Rows(i)("sugar") + ds.Tables(0).Rows(i)("vegetable"), "#,###,##0.00"), _
                                                           "", "", Format(ds.Tables(0).Rows(i)("amount1"), "#,###,##0.00"), "THB", "THB", DecimalToText_TH.ThaiBahtText(Format(ds.Tables(0).Rows(i)("qty") + ds.Tables(0).Rows(i)("sugar") + ds.Tables(0).Rows(i)("vegetable"), "#,###,##0.0000")), Nothing, "", "", "", "")
-            ' Pages are numbered from 1, and p moves on after every max-th item. With max 9, items
-            ' 1 to 9 are on page 1 and item 10 is on page 2. With exactly 9 items, p is already 2
-            ' when the loop ends.
-            If (i + 1) = (max * p) Then
+            ' Pages are numbered from 1, and p moves on after every max-th item that is not the last.
+            ' With max 9, items 1 to 9 are on page 1 and item 10 is on page 2. With exactly 9 items,
+            ' p is still 1 when the loop ends.
+            If (i + 1) = (max * p) AndAlso (i + 1) < ds.Tables(0).Rows.Count Then
                 p = p + 1
             End If
             rowtotal = i + 1
@@ -101,7 +101,7 @@ Partial Module Print_Report
         If POS_Report = "sale" Or POS_Report = "bill-58" Or POS_Report = "bill-82" Then
             ' Filler rows repeat row 0's header values with blank item columns, so the last page
             ' ends with exactly max rows. With 12 items and max 9, p is 2 and rows 12 to 17 are
-            ' added, giving 18. With exactly 9 items, nine filler rows form page 2.
+            ' added, giving 18. With exactly 9 items, no filler rows are added.
             For p2z As Integer = rowtotal To ((max * p) - 1)
 
                 localdata.ReportBillCash.AddReportBillCashRow(p, Format(ds.Tables(0).Rows(0)("name_time"), "dd/MM/yyyy HH:mm:ss"), ds.Tables(0).Rows(0)("sale_no"), ds.Tables(0).Rows(0)("interpreter"), _
@@ -212,7 +212,7 @@ Partial Module Print_Report
                 ''เลือกเครื่องพิมพ์ที่จะสั่ง
                 cryRpt.PrintOptions.PrinterName = FrmSettings.print7.Text
                 ''กำหนดขนาดกระดาษ
-                cryRpt.PrintOptions.PaperSize = getPaperSize("A4", PrintSet.PrinterSettings.PrinterName)
+                cryRpt.PrintOptions.PaperSize = getPaperSize("A4", FrmSettings.print7.Text)
                 ''สั่งพิมพ์
                 cryRpt.PrintToPrinter(copy_POS, True, 0, 0)
                 cryRpt.Dispose()
@@ -251,7 +251,7 @@ Partial Module Print_Report
                 ''เลือกเครื่องพิมพ์ที่จะสั่ง
                 cryRpt.PrintOptions.PrinterName = FrmSettings.print7.Text
                 ''กำหนดขนาดกระดาษ
-                cryRpt.PrintOptions.PaperSize = getPaperSize("A4", PrintSet.PrinterSettings.PrinterName)
+                cryRpt.PrintOptions.PaperSize = getPaperSize("A4", FrmSettings.print7.Text)
                 ''สั่งพิมพ์
                 cryRpt.PrintToPrinter(copy_POS, True, 0, 0)
                 cryRpt.Dispose()
