@@ -21,7 +21,7 @@ Partial Module Print_Report
         Dim int1 As Integer = 7
 
         ' Every later read uses Rows(0), so the bill id must exist or the first access throws.
-        user_data = connect("SELECT Bill_Header2.*,Company.ทะเบียนภาษี FROM Bill_Header2 left join  Company on Bill_Header2.รหัสบริษัท=Company.รหัส Where รหัส=" & id)
+        user_data = connect("SELECT Bill_Header2.*,Company.ทะเบียนภาษี FROM Bill_Header2 left join  Company on Bill_Header2.รหัสบริษัท=Company.รหัส Where Bill_Header2.รหัส=" & id)
         menu_data = connect("SELECT BillDetail.ชื่อสินค้า AS ชื่อห้อง,BillDetail.จำนวน,BillDetail.หน่วย,BillDetail.ราคาต่อหน่วย as ราคา,BillDetail.checkinดู,BillDetail.checkoutดู,BillDetail.จำนวนคืน,BillDetail.checkin,BillDetail.checkout,BillDetail.ยอดสุทธิ as ยอดสุทธิ FROM BillDetail Where BillDetail.รหัสBillHeader=" & id & " order by BillDetail.รหัส")
         Dim dtv As DataSet = connect("SELECT Company.* FROM Company")
 
@@ -299,7 +299,7 @@ Partial Module Print_Report
                             ' prints all pages.
                             crpt.PrintOptions.PrinterName = remark3
                             ' This branch sets the paper size whatever int1 is.
-                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                             crpt.PrintToPrinter(copies, True, 0, 0)
                             crpt.Dispose()
                         Else
