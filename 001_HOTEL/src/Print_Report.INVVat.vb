@@ -46,7 +46,7 @@ Partial Module Print_Report
            bill.Tables(0).Rows(i).Item("ITEM"), bill.Tables(0).Rows(i).Item("Name"), bill.Tables(0).Rows(i).Item("Unit_Name"),
            Format(bill.Tables(0).Rows(i).Item("Amount"), "#,##0.00"),
            Format(bill.Tables(0).Rows(i).Item("Price"), "#,##0.00"),
-            Format(DoctorCash.Tables(0).Rows(0).Item("Sub_Total"), ""),
+            Format(DoctorCash.Tables(0).Rows(0).Item("Sub_Total"), "#,##0.00"),
                                                            DoctorCash.Tables(0).Rows(0).Item("Vat"),
            Format(DoctorCash.Tables(0).Rows(0).Item("Before_Vat"), "#,##0.00"),
                                                            Format(DoctorCash.Tables(0).Rows(0).Item("Total"), "#,##0.00"),
@@ -128,6 +128,8 @@ Partial Module Print_Report
                     rpt.PrintOptions.PrinterName = PrintSet.PrinterSettings.PrinterName
                     rpt.PrintOptions.PaperSize = getPaperSize("A4", PrintSet.PrinterSettings.PrinterName) ' paper type on printer
                     rpt.PrintToPrinter(copy_ใบฝากเก็บ, True, PrintSet.PrinterSettings.FromPage, PrintSet.PrinterSettings.ToPage)
+                    rpt.Dispose()
+                Else
                     rpt.Dispose()
                 End If
             Else
