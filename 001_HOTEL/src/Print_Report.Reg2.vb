@@ -59,7 +59,7 @@ Partial Module Print_Report
 
         End If
 
-        localdata.ReportReg.AddReportRegRow(ds_reg.Tables(0).Rows(0)("BookDate"), Format(ds_reg.Tables(0).Rows(0)("Cost6"), "dd"), ds_reg.Tables(0).Rows(0)("BookDate"), ds_reg.Tables(0).Rows(0)("StartDate"), ds_reg.Tables(0).Rows(0)("ExpDate"), ds_reg.Tables(0).Rows(0)("PolicyNo"), "", bankname, "", "", ownerage, ds_reg.Tables(0).Rows(0)("CarNo").ToString(), cd, Format(ds_reg.Tables(0).Rows(0)("Cost9"), "dd/MM/yyyy"), Format(ds_reg.Tables(0).Rows(0)("Cost9"), "dd/MM/yyyy"), "", Nothing, ds_reg.Tables(0).Rows(0)("CarCodeType").ToString(), "", "", "")
+        localdata.ReportReg.AddReportRegRow(ds_reg.Tables(0).Rows(0)("BookDate"), Format(ds_reg.Tables(0).Rows(0)("Cost6"), "dd"), ds_reg.Tables(0).Rows(0)("BookDate"), ds_reg.Tables(0).Rows(0)("StartDate"), ds_reg.Tables(0).Rows(0)("ExpDate"), ds_reg.Tables(0).Rows(0)("PolicyNo"), "", bankname, "", "", ownerage, ds_reg.Tables(0).Rows(0)("CarNo").ToString(), cd, Format(ds_reg.Tables(0).Rows(0)("Cost9"), "dd/MM/yyyy"), cy, "", Nothing, ds_reg.Tables(0).Rows(0)("CarCodeType").ToString(), "", "", "")
 
         If inv_preview = "พิมพ์หน้าจอ" Then
             FrmPrint.Close()
