@@ -10,7 +10,7 @@ Partial Module Print_Report
         total_price = 0
         cash = 0
 
-        Dim data As DataSet = connect("SELECT tb_customer.customer_id,tb_customer.customer_name,tb_customer.customer_surname,tb_customer.customer_group,tb_customer.customer_member,tb_settems_item.settems_item_address,tb_settems_item.settems_item_address_cc,tb_settems_item.settems_item_name , tb_settems_item.settems_item_email FROM tb_customer INNER JOIN  tb_settems_item ON tb_customer.customer_id=tb_settems_item.settem_customer_id  Where tb_settems_item.settem_id='" & id.Replace("'", "''") & "'")
+        Dim data As DataSet = connect("SELECT tb_customer.customer_id,tb_customer.customer_name,tb_customer.customer_surname,tb_customer.customer_group,tb_customer.customer_member,tb_customer.customer_address,tb_customer.customer_tax,tb_customer.customer_email,tb_settems_item.settems_item_address,tb_settems_item.settems_item_address_cc,tb_settems_item.settems_item_name , tb_settems_item.settems_item_email,tb_settems_item.settems_item_tax FROM tb_customer INNER JOIN  tb_settems_item ON tb_customer.customer_id=tb_settems_item.settem_customer_id  Where tb_settems_item.settem_id='" & id.Replace("'", "''") & "'")
 
         ' With no matching settlement nothing is built and the viewer is not opened.
         If data.Tables(0).Rows.Count = 0 Then
@@ -28,7 +28,7 @@ Partial Module Print_Report
         ' open tb_Temp rows of that room.
         Bill_DayA = connect("SELECT tb_Temp.temp_id,tb_Temp.room_id,tb_Temp.item,tb_Temp.temp_excerpt ,tb_Temp.total_price,tb_Temp.cash,tb_Temp.temp_price_bf , tb_Temp.start_date,tb_Temp.end_date, SUM(tb_Temp.cash)-SUM(tb_Temp.total_price) as balance FROM tb_Temp  Where tb_Temp.item=" & data.Tables(0).Rows(0).Item("customer_id") & " AND tb_Temp.temp_status=0 GROUP BY tb_Temp.room_id ORDER BY tb_Temp.start_date ASC ")
         ' One line per invoice_no, and balance is the summed amount minus the summed discount.
-        Bill_DayB = connect("SELECT tb_debt.invoice_id,tb_debt.invoice_no,tb_debt.invoice_time,SUM(tb_debt.amount)-SUM(tb_debt.discount)  as balance,tb_debt.description FROM tb_debt  Where tb_debt.customer_id=" & data.Tables(0).Rows(0).Item("customer_id") & "  AND  tb_debt.debt_status='0'  GROUP BY tb_debt.invoice_no")
+        Bill_DayB = connect("SELECT tb_debt.invoice_id,tb_debt.invoice_no,tb_debt.invoice_time,tb_debt.room_id,tb_debt.price,tb_debt.amount,tb_debt.discount,SUM(tb_debt.amount)-SUM(tb_debt.discount)  as balance,tb_debt.description FROM tb_debt  Where tb_debt.customer_id=" & data.Tables(0).Rows(0).Item("customer_id") & "  AND  tb_debt.debt_status='0'  GROUP BY tb_debt.invoice_no")
 
         Dim docNo As String = ""
         settem = connect("SELECT * FROM tb_settems WHERE settem_id='" & id.Replace("'", "''") & "'")
