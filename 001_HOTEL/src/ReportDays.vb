@@ -63,7 +63,7 @@ Public Class ReportDays
         Dim com As DataSet = connect("select dbo.Constant.YerOfDays from dbo.Constant")
         Dim ye1 As Object = Format(CInt(com.Tables(0).Rows(0).Item("YerOfDays")), "00")
         Dim YEAR As Object = Format(CInt(com.Tables(0).Rows(0).Item("YerOfDays")), "00")
-        Label2.Text = "من " & ye1 & "" & Format(DateTimePicker1.Value.AddDays(1), "yyyyMMdd") & "" & YEAR & ""
+        Label2.Text = "من " & Format(DateTimePicker1.Value, "yyyyMMdd") & ye1 & "" & Format(DateTimePicker1.Value.AddDays(1), "yyyyMMdd") & "" & YEAR & ""
     End Sub
 
     Private Sub ReportDays_Load(ByVal sender As System.Object, _
