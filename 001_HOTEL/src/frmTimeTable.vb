@@ -57,7 +57,7 @@ Public Class frmTimeTable
         Next
         Dim db, db2 As DataSet
         db = connect("SELECT id_hall, [date] FROM hAlls  ORDER BY id_hall")
-        db2 = connect("SELECT title FROM hAlls  ORDER BY id_hall")
+        db2 = connect("SELECT id_hall, title FROM hAlls  ORDER BY id_hall")
         Dim p As Object
         For j As Integer = 0 To db2.Tables(0).Rows.Count - 1
             p = New DevComponents.DotNetBar.PanelEx
@@ -90,7 +90,7 @@ Public Class frmTimeTable
                     ' Both dates are turned into the same "ddd dd/MM/yyyy" text as the header, so
                     ' the time of day is ignored. A match here overrides the past-day marker, so a
                     ' booked past day shows red. Duplicate matches give the same result.
-                    If db.Tables(0).Rows(k).Item("id_hall") = db2.Tables(0).Rows(j).Item("title") And Format(db.Tables(0).Rows(k).Item("date"), "ddd dd/MM/yyyy") = Format(Now.AddDays(I - 7), "ddd dd/MM/yyyy") Then
+                    If db.Tables(0).Rows(k).Item("id_hall") = db2.Tables(0).Rows(j).Item("id_hall") And Format(db.Tables(0).Rows(k).Item("date"), "ddd dd/MM/yyyy") = Format(Now.AddDays(I - 7), "ddd dd/MM/yyyy") Then
                         xy = "7gzwz"
                     End If
                 Next
