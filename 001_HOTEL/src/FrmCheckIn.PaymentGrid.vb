@@ -6,7 +6,7 @@ Partial Public Class FrmCheckIn
         ' When a cash cell (col 11) still holds 0, editing starts from the outstanding amount in
         ' col 10, so full payment needs no typing.
         If e.Col = 11 Then
-            If CDec(Grid2.Item(e.Row, 11)) = 0 Then
+            If CStr(Grid2.Item(e.Row, 2)) <> "" AndAlso CDec(Grid2.Item(e.Row, 11)) = 0 Then
                 Grid2.Item(e.Row, 11) = Grid2.Item(e.Row, 10)
                 Call sum()
             End If

@@ -239,7 +239,7 @@ Partial Public Class FrmCheckIn
     Private Sub Grid1_StartEdit(ByVal sender As System.Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles Grid1.StartEdit
         If e.Col = 14 Then
             ' Entering an empty paid cell fills it with the outstanding balance.
-            If CDec(Grid1(e.Row, 14)) = 0 Then
+            If CStr(Grid1(e.Row, 2)) <> "" AndAlso CDec(Grid1(e.Row, 14)) = 0 Then
 
                 If CDec(Grid1(e.Row, 13)) > 0 Then
                     Grid1(e.Row, 14) = Grid1(e.Row, 13)

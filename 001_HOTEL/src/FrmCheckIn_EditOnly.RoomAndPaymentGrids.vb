@@ -104,7 +104,7 @@ Partial Public Class FrmCheckIn_EditOnly
     Private Sub Grid2_StartEdit(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles Grid2.StartEdit
         If e.Col = 11 Then
             ' An empty payment is prefilled with the net amount when editing starts.
-            If CDec(Grid2(e.Row, 11)) = 0 Then
+            If CStr(Grid2(e.Row, 2)) <> "" AndAlso CDec(Grid2(e.Row, 11)) = 0 Then
                 Grid2(e.Row, 11) = Grid2(e.Row, 10)
                 Call sum()
             End If
