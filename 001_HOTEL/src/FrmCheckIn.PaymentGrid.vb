@@ -134,10 +134,10 @@ Partial Public Class FrmCheckIn
                     Grid2.Item(e.Row, 7) = "0"
                 End If
 
-                Grid2.Item(e.Row, 8) = Format(CDec(Grid2.Item(e.Row, 6)) * CDec(Grid2.Item(e.Row, 7)), "#,###,###,###")
+                Grid2.Item(e.Row, 8) = Format(CDec(Grid2.Item(e.Row, 6)) * CDec(Grid2.Item(e.Row, 7)), "#,###,###,##0")
                 ' Outstanding is the amount less paid (col 9) and col 14; with qty 3 and unit 500,
                 ' amount 1,500, paid 200 and col 14 at 0, it is 1,300.
-                Grid2.Item(e.Row, 10) = Format(CDec(Grid2.Item(e.Row, 8) - CDec(Grid2.Item(e.Row, 9)) - CDec(Grid2.Item(e.Row, 14))), "#,###,###,###")
+                Grid2.Item(e.Row, 10) = Format(CDec(Grid2.Item(e.Row, 8) - CDec(Grid2.Item(e.Row, 9)) - CDec(Grid2.Item(e.Row, 14))), "#,###,###,##0")
                 ' Cash resets to 0 after a quantity or price change so the next cash edit prefills
                 ' from the new outstanding.
                 Grid2.Item(e.Row, 11) = "0"
