@@ -75,7 +75,7 @@ Partial Public Class FrmCheckIn
             If d = False Then
                 Tw_tel.Items.Add(Tw_tel.Text)
             End If
-            Me.Tc_fax.Focus()
+            Me.Tw_fax.Focus()
         End If
 
 
