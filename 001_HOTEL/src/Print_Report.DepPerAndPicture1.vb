@@ -151,7 +151,7 @@ Partial Module Print_Report
                     Dim cr15 As New ReportDep
                     cr15.SetDataSource(localdata)
                     cr15.PrintOptions.PrinterName = FrmSettings.Print2.Text
-                    cr15.PrintOptions.PaperSize = getPaperSize("A5", PrintSet.PrinterSettings.PrinterName)
+                    cr15.PrintOptions.PaperSize = getPaperSize("A5", FrmSettings.Print2.Text)
                     cr15.PrintToPrinter(copy_ใบมัดจำ, True, PrintSet.PrinterSettings.FromPage, PrintSet.PrinterSettings.ToPage)
                     cr15.Dispose()
 

@@ -134,7 +134,7 @@ Partial Module Print_Report
                 End If
             Else
                 rpt.PrintOptions.PrinterName = FrmSettings.Print3.Text
-                rpt.PrintOptions.PaperSize = getPaperSize("A4", PrintSet.PrinterSettings.PrinterName) ' paper type on printer
+                rpt.PrintOptions.PaperSize = getPaperSize("A4", FrmSettings.Print3.Text) ' paper type on printer
                 ' A page range of 0 to 0 prints every page.
                 rpt.PrintToPrinter(copy_ใบฝากเก็บ, True, 0, 0)
                 rpt.Dispose()

@@ -211,7 +211,7 @@ Partial Module Print_Report
 
 
                 rptDoc.PrintOptions.PrinterName = FrmSettings.Print4.Text
-                rptDoc.PrintOptions.PaperSize = getPaperSize("letter", PrintSet.PrinterSettings.PrinterName)
+                rptDoc.PrintOptions.PaperSize = getPaperSize("letter", FrmSettings.Print4.Text)
 
                 ' In Crystal Reports, a start page and end page of 0 print every page.
                 rptDoc.PrintToPrinter(copy_ใบลงทะเบียน, True, 0, 0)
@@ -229,7 +229,7 @@ Partial Module Print_Report
                 rptDoc.SetDataSource(localdata)
 
                 rptDoc.PrintOptions.PrinterName = FrmSettings.Print4.Text
-                rptDoc.PrintOptions.PaperSize = getPaperSize("letter", PrintSet.PrinterSettings.PrinterName)
+                rptDoc.PrintOptions.PaperSize = getPaperSize("letter", FrmSettings.Print4.Text)
 
                 rptDoc.PrintToPrinter(copy_ใบลงทะเบียน, True, 0, 0)
                 rptDoc.Dispose()
@@ -246,7 +246,7 @@ Partial Module Print_Report
                 rptDoc.SetDataSource(localdata)
                 rptDoc.PrintOptions.PrinterName = FrmSettings.Print4.Text
 
-                rptDoc.PrintOptions.PaperSize = getPaperSize("A4", PrintSet.PrinterSettings.PrinterName)
+                rptDoc.PrintOptions.PaperSize = getPaperSize("A4", FrmSettings.Print4.Text)
 
                 rptDoc.PrintToPrinter(copy_ใบลงทะเบียน, True, 0, 0)
                 rptDoc.Dispose()

@@ -323,7 +323,7 @@ Partial Module Print_Report
                         crpt.SetDataSource(localdata)
                         crpt.PrintOptions.PrinterName = remark3
                         If int1 <= 7 Then
-                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                         End If
                         crpt.PrintToPrinter(copies, True, 0, 0)
                         crpt.Dispose()
@@ -336,7 +336,7 @@ Partial Module Print_Report
                         crpt.SetDataSource(localdata)
                         crpt.PrintOptions.PrinterName = remark3
                         If int1 <= 7 Then
-                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                         End If
                         crpt.PrintToPrinter(copies, True, 0, 0)
                         crpt.Dispose()
@@ -352,7 +352,7 @@ Partial Module Print_Report
                             crpt.SetDataSource(localdata)
                             crpt.PrintOptions.PrinterName = remark3
                             If int1 <= 7 Then
-                                crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                                crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                             End If
                             crpt.PrintToPrinter(copies, True, 0, 0)
                             crpt.Dispose()
@@ -365,7 +365,7 @@ Partial Module Print_Report
                             crpt.SetDataSource(localdata)
                             crpt.PrintOptions.PrinterName = remark3
                             If int1 <= 7 Then
-                                crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                                crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                             End If
                             crpt.PrintToPrinter(copies, True, 0, 0)
                             crpt.Dispose()
@@ -379,7 +379,7 @@ Partial Module Print_Report
                         crpt.SetDataSource(localdata)
                         crpt.PrintOptions.PrinterName = remark3
                         If int1 <= 7 Then
-                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                         End If
                         crpt.PrintToPrinter(copies, True, 0, 0)
                         crpt.Dispose()
@@ -392,7 +392,7 @@ Partial Module Print_Report
                         crpt.SetDataSource(localdata)
                         crpt.PrintOptions.PrinterName = remark3
                         If int1 <= 7 Then
-                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", PrintSet.PrinterSettings.PrinterName)
+                            crpt.PrintOptions.PaperSize = getPaperSize("CrystalReport", remark3)
                         End If
                         crpt.PrintToPrinter(copies, True, 0, 0)
                         crpt.Dispose()
