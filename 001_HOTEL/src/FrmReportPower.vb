@@ -8,7 +8,7 @@ Public Class FrmReportPower
         Dim sql As Object
 
         sql = "select * from pow_details where dt_tb_time between "
-        sql &= "'" & DateTimePicker1.Value & "' and '" & DateTimePicker2.Value & "'"
+        sql &= "'" & DateTimePicker1.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "' and '" & DateTimePicker2.Value.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "'"
         ' The first ComboBox2 entry, added by list_room, means no room filter.
         If ComboBox2.Text <> "เลือกทั้งหมด" Then
             sql &= " and room_code = '" & Replace(ComboBox2.Text, "'", "''") & "'"
