@@ -227,14 +227,12 @@ namespace DevComponents.DotNetBar
     public class ButtonItem : BaseItem
     {
         private object tag;
-        private string id;
 
         public event EventHandler Click;
         public eButtonStyle ButtonStyle { get; set; }
         public Image Image { get; set; }
         public eImagePosition ImagePosition { get; set; }
-        // The callers store the record id in Name and read it back as Id / Tag from the sender.
-        public string Id { get => id ?? Name; set => id = value; }
+        // The callers store the record id in Name and read it back as Name / Tag from the sender.
         public object Tag { get => tag ?? Name; set => tag = value; }
 
         public void PerformClick() => Click?.Invoke(this, EventArgs.Empty);
