@@ -63,6 +63,9 @@ Public Class CheckInJobTests
         Ui.Run(Sub()
                    Dim f = Open("CheckIn", "201", Today.AddDays(40))
                    CheckInTests.PickGuest(f, "0822222222")
+                   ' Back to full days from hourly, the afternoon check-in is still one night.
+                   f.ButtonT2.PerformClick() : f.ButtonT1.PerformClick()
+                   Assert.Equal(1, CInt(f.Grid1(1, 9)))
                    Assert.Equal(Saved, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                    Assert.Equal(Today.AddDays(40), CDate(connect("SELECT MIN(Chk_date) FROM BOOK_LISTROOM WHERE book_no = @p0", f.TdocNum.Text).Tables(0).Rows(0)(0)))
                End Sub)
