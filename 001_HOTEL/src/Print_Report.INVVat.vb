@@ -9,7 +9,7 @@ Partial Module Print_Report
 
     Sub Print_INVVat(ByVal id As Integer, ByVal preview As Boolean)
         preview = True
-        Dim DoctorCash As DataSet = connect("Select * From BILL_H " & _
+        Dim billHeader As DataSet = connect("Select * From BILL_H " & _
            " WHERE  BILL_H.ID_BILL = " & id)
         Dim bill As DataSet = connect("Select * From BILL_D " & _
            " WHERE  BILL_D.ID_BILL ='" & id & "' order by Number")
@@ -39,22 +39,22 @@ Partial Module Print_Report
         ' blank rows.
         For i As Integer = 0 To bill.Tables(0).Rows.Count - 1
             localdata.ReportBillCash.AddReportBillCashRow( _
-                                                           CTV, Format(DoctorCash.Tables(0).Rows(0).Item("Date_Regis"), "dd-MM-yyyy"),
-           DoctorCash.Tables(0).Rows(0).Item("ID_CUSTUMER"), "",
-           DoctorCash.Tables(0).Rows(0).Item("customer"),
-           DoctorCash.Tables(0).Rows(0).Item("ID_BILL"), (i + 1),
+                                                           CTV, Format(billHeader.Tables(0).Rows(0).Item("Date_Regis"), "dd-MM-yyyy"),
+           billHeader.Tables(0).Rows(0).Item("ID_CUSTUMER"), "",
+           billHeader.Tables(0).Rows(0).Item("customer"),
+           billHeader.Tables(0).Rows(0).Item("ID_BILL"), (i + 1),
            bill.Tables(0).Rows(i).Item("ITEM"), bill.Tables(0).Rows(i).Item("Name"), bill.Tables(0).Rows(i).Item("Unit_Name"),
            Format(bill.Tables(0).Rows(i).Item("Amount"), "#,##0.00"),
            Format(bill.Tables(0).Rows(i).Item("Price"), "#,##0.00"),
-            Format(DoctorCash.Tables(0).Rows(0).Item("Sub_Total"), "#,##0.00"),
-                                                           DoctorCash.Tables(0).Rows(0).Item("Vat"),
-           Format(DoctorCash.Tables(0).Rows(0).Item("Before_Vat"), "#,##0.00"),
-                                                           Format(DoctorCash.Tables(0).Rows(0).Item("Total"), "#,##0.00"),
-                                                           "-", DoctorCash.Tables(0).Rows(0).Item("Pay_Type").ToString,
-                                                          DecimalToText_TH.ThaiBahtText(Format(DoctorCash.Tables(0).Rows(0).Item("Total"), "0.00")), Nothing,
+            Format(billHeader.Tables(0).Rows(0).Item("Sub_Total"), "#,##0.00"),
+                                                           billHeader.Tables(0).Rows(0).Item("Vat"),
+           Format(billHeader.Tables(0).Rows(0).Item("Before_Vat"), "#,##0.00"),
+                                                           Format(billHeader.Tables(0).Rows(0).Item("Total"), "#,##0.00"),
+                                                           "-", billHeader.Tables(0).Rows(0).Item("Pay_Type").ToString,
+                                                          DecimalToText_TH.ThaiBahtText(Format(billHeader.Tables(0).Rows(0).Item("Total"), "0.00")), Nothing,
                                                             Format(bill.Tables(0).Rows(i).Item("Total"), "#,##0.00"),
-                                                           Format(DoctorCash.Tables(0).Rows(0).Item("discount"), "#,##0.00"),
-                                                           co_name.Tables(0).Rows(0).Item("co_namethai").ToString, DoctorCash.Tables(0).Rows(0).Item("Note").ToString)
+                                                           Format(billHeader.Tables(0).Rows(0).Item("discount"), "#,##0.00"),
+                                                           co_name.Tables(0).Rows(0).Item("co_namethai").ToString, billHeader.Tables(0).Rows(0).Item("Note").ToString)
             ' When a line fills a page (the 7th, 14th and so on), later rows go to the next page.
             If i + 1 = count1 * CTV Then
                 CTV = CTV + 1
@@ -68,26 +68,26 @@ Partial Module Print_Report
             ' count trails i, so this is true only for the last slot on the page; the remark, if
             ' any, goes in that row's item column.
             If count = (count1 * CTV) - 1 Then
-                If Not DoctorCash.Tables(0).Rows(0).Item("remark").ToString = "" Then
-                    Note_VAT = DoctorCash.Tables(0).Rows(0).Item("remark").ToString
+                If Not billHeader.Tables(0).Rows(0).Item("remark").ToString = "" Then
+                    Note_VAT = billHeader.Tables(0).Rows(0).Item("remark").ToString
                 End If
             End If
             localdata.ReportBillCash.AddReportBillCashRow( _
-                                                        CTV, Format(DoctorCash.Tables(0).Rows(0).Item("Date_Regis"), "dd-MM-yyyy"),
-           DoctorCash.Tables(0).Rows(0).Item("ID_CUSTUMER"), "",
-           DoctorCash.Tables(0).Rows(0).Item("customer"),
-           DoctorCash.Tables(0).Rows(0).Item("ID_BILL"), "", Note_VAT, "", "",
+                                                        CTV, Format(billHeader.Tables(0).Rows(0).Item("Date_Regis"), "dd-MM-yyyy"),
+           billHeader.Tables(0).Rows(0).Item("ID_CUSTUMER"), "",
+           billHeader.Tables(0).Rows(0).Item("customer"),
+           billHeader.Tables(0).Rows(0).Item("ID_BILL"), "", Note_VAT, "", "",
                                                           "",
                                                         "",
-                                                         Format(DoctorCash.Tables(0).Rows(0).Item("Sub_Total"), "#,##0.00"),
-                                                           DoctorCash.Tables(0).Rows(0).Item("Vat"),
-                                                          Format(DoctorCash.Tables(0).Rows(0).Item("Before_Vat"), "#,##0.00"),
-                                                        Format(DoctorCash.Tables(0).Rows(0).Item("Total"), "#,##0.00"),
-                                                           "-", DoctorCash.Tables(0).Rows(0).Item("Pay_Type").ToString,
-                                                          DecimalToText_TH.ThaiBahtText(Format(DoctorCash.Tables(0).Rows(0).Item("Total"), "0.00")), Nothing,
+                                                         Format(billHeader.Tables(0).Rows(0).Item("Sub_Total"), "#,##0.00"),
+                                                           billHeader.Tables(0).Rows(0).Item("Vat"),
+                                                          Format(billHeader.Tables(0).Rows(0).Item("Before_Vat"), "#,##0.00"),
+                                                        Format(billHeader.Tables(0).Rows(0).Item("Total"), "#,##0.00"),
+                                                           "-", billHeader.Tables(0).Rows(0).Item("Pay_Type").ToString,
+                                                          DecimalToText_TH.ThaiBahtText(Format(billHeader.Tables(0).Rows(0).Item("Total"), "0.00")), Nothing,
                                                             "",
-                                                           Format(DoctorCash.Tables(0).Rows(0).Item("discount"), "#,##0.00"),
-                                                           co_name.Tables(0).Rows(0).Item("co_namethai").ToString, DoctorCash.Tables(0).Rows(0).Item("Note").ToString)
+                                                           Format(billHeader.Tables(0).Rows(0).Item("discount"), "#,##0.00"),
+                                                           co_name.Tables(0).Rows(0).Item("co_namethai").ToString, billHeader.Tables(0).Rows(0).Item("Note").ToString)
             count = i + 1
         Next
 
@@ -97,7 +97,7 @@ Partial Module Print_Report
 
         ' A zero VAT picks REPORT_BH_VAT and any other value picks REPORT_BH_INDI; either falls
         ' back to REPORT_BH_VAT_CY when its file is missing.
-        If DoctorCash.Tables(0).Rows(0).Item("Vat") = 0 Then
+        If billHeader.Tables(0).Rows(0).Item("Vat") = 0 Then
 
             If System.IO.File.Exists(Path_Program & "\BILL\REPORT_BH_VAT.rpt") = True Then
                 rpt.Load(Path_Program & "\BILL\REPORT_BH_VAT.rpt")
