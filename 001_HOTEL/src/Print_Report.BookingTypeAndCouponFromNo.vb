@@ -3,15 +3,15 @@ Partial Module Print_Report
     Sub print_booking_type(ByVal booking_NO As String)
         Dim localdata2 As DataSet = connect("สีตัวบน") 'ตั้งค่า
         '////////////////////////////////////////////////////////////////////////////////////////////////////////
-        Dim imageeeee As Object
+        Dim imageReader As Object
         ' The logo is written to a file under PathF and read back as bytes for the Bill_H row. The
         ' file is overwritten on every call.
         login.ReflectionImage1.Image.Save(PathF & "ติดตั้ง") 'รูป
 
         Dim MemStream As New IO.FileStream(PathF & "ติดตั้ง", IO.FileMode.Open)
-        imageeeee = New IO.BinaryReader(MemStream)
+        imageReader = New IO.BinaryReader(MemStream)
         ' CInt throws OverflowException if the file is longer than Integer.MaxValue bytes.
-        Dim img() As Byte = imageeeee.ReadBytes(CInt(imageeeee.BaseStream.Length))
+        Dim img() As Byte = imageReader.ReadBytes(CInt(imageReader.BaseStream.Length))
         ' Closing the stream releases the file so the next Save to the same path can overwrite it.
         MemStream.Close()
         '//////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -56,11 +56,11 @@ Partial Module Print_Report
         Dim coupon As DataSet
 
         '////////////////////////////////////////////////////////////////////////////////////////////////////////
-        Dim imageeeee As Object
+        Dim imageReader As Object
         login.ReflectionImage1.Image.Save(PathF & "ติดตั้ง") 'รูป
         Dim MemStream As New IO.FileStream(PathF & "ติดตั้ง", IO.FileMode.Open)
-        imageeeee = New IO.BinaryReader(MemStream)
-        Dim img() As Byte = imageeeee.ReadBytes(CInt(imageeeee.BaseStream.Length))
+        imageReader = New IO.BinaryReader(MemStream)
+        Dim img() As Byte = imageReader.ReadBytes(CInt(imageReader.BaseStream.Length))
         MemStream.Close()
 
         '//////////////////////////////////////////////////////////////////////////////////////////////////////////
