@@ -24,9 +24,9 @@ Partial Public Class FrmCheckIn_EditOnly
                 TCusID1 = SAVE_CUST()
 
             End If
-            Dim ds2696 As DataSet = connect("select * from Book_Room where book_no='" & EDIT_ID & "';")
-            For i As Integer = 0 To ds2696.Tables(0).Rows.Count - 1
-                connect("Insert into HisCheckRoom(Roomnum,roomprice,Roompro,book_no,UserName) values(" & "'" & ds2696.Tables(0).Rows(i).Item("Room") & "','" & ds2696.Tables(0).Rows(i).Item("roomPrice") & "','" & ds2696.Tables(0).Rows(i).Item("roompricepro") & "','" & EDIT_ID & "','" & loginName & "');")
+            Dim bookRooms As DataSet = connect("select * from Book_Room where book_no='" & EDIT_ID & "';")
+            For i As Integer = 0 To bookRooms.Tables(0).Rows.Count - 1
+                connect("Insert into HisCheckRoom(Roomnum,roomprice,Roompro,book_no,UserName) values(" & "'" & bookRooms.Tables(0).Rows(i).Item("Room") & "','" & bookRooms.Tables(0).Rows(i).Item("roomPrice") & "','" & bookRooms.Tables(0).Rows(i).Item("roompricepro") & "','" & EDIT_ID & "','" & loginName & "');")
             Next
 
             Dim thisdate As Date = System.DateTime.Now
