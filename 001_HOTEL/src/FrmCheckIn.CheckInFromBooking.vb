@@ -91,9 +91,9 @@ Partial Public Class FrmCheckIn
             For i11 = 0 To rs2.Tables(0).Rows.Count - 1
                 Dim t1 As DataSet = connect("select * from tb_room_type where tb_room_type.roomType_id = " & rs2.Tables(0).Rows(i11)("room_id") & "")
                 If t1.Tables(0).Rows.Count <> 0 Then
-                    Dim food As DataSet = connect("select * from tb_promotion where tb_promotion.pro_id = " & t1.Tables(0).Rows(0)("pro_id"))
-                    If food.Tables(0).Rows.Count = 0 Then Continue For
-                    Dim rsRate As DataSet = connect("select * from book_date where book_date.book_no =" & food.Tables(0).Rows(0)("pro_code") & " and pro_room = " & food.Tables(0).Rows(0)("pro_room") & "")
+                    Dim promotion As DataSet = connect("select * from tb_promotion where tb_promotion.pro_id = " & t1.Tables(0).Rows(0)("pro_id"))
+                    If promotion.Tables(0).Rows.Count = 0 Then Continue For
+                    Dim rsRate As DataSet = connect("select * from book_date where book_date.book_no =" & promotion.Tables(0).Rows(0)("pro_code") & " and pro_room = " & promotion.Tables(0).Rows(0)("pro_room") & "")
                     ' A missing rate stops the whole load, and rooms already added stay in Grid1.
                     If rsRate.Tables(0).Rows.Count = 0 Then
                         MessageBox.Show("ไม่พบราคาห้องพักของโปรโมชั่นนี้")
