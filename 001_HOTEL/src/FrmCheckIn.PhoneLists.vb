@@ -8,17 +8,17 @@ Partial Public Class FrmCheckIn
     Private Sub ComboBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tc_tel.KeyDown
         If e.KeyData = Keys.Enter Then
             Tc_tel.DroppedDown = False
-            Dim d As Boolean = False
+            Dim listed As Boolean = False
             ' An entry matching an existing item exactly is not added again, so each number
             ' appears once.
             For i As Integer = 0 To Tc_tel.Items.Count - 1
                 If Tc_tel.Items(i) = Tc_tel.Text Then
-                    d = True
+                    listed = True
                 End If
             Next
             ' Empty text is never added as a number.
-            If Tc_tel.Text = "" Then d = True
-            If d = False Then
+            If Tc_tel.Text = "" Then listed = True
+            If listed = False Then
                 Tc_tel.Items.Add(Tc_tel.Text)
             End If
             ' Enter moves focus on to the fax box once the number is stored.
@@ -65,14 +65,14 @@ Partial Public Class FrmCheckIn
     Private Sub ComboBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tw_tel.KeyDown
         If e.KeyData = Keys.Enter Then
             Tw_tel.DroppedDown = False
-            Dim d As Boolean = False
+            Dim listed As Boolean = False
             For i As Integer = 0 To Tw_tel.Items.Count - 1
                 If Tw_tel.Items(i) = Tw_tel.Text Then
-                    d = True
+                    listed = True
                 End If
             Next
-            If Tw_tel.Text = "" Then d = True
-            If d = False Then
+            If Tw_tel.Text = "" Then listed = True
+            If listed = False Then
                 Tw_tel.Items.Add(Tw_tel.Text)
             End If
             Me.Tw_fax.Focus()

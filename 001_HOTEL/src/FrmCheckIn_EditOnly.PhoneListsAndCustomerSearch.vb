@@ -8,17 +8,17 @@ Partial Public Class FrmCheckIn_EditOnly
     Private Sub ComboBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tc_tel.KeyDown
         If e.KeyData = Keys.Enter Then
             Tc_tel.DroppedDown = False
-            Dim uu As Boolean = False
+            Dim listed As Boolean = False
             For i = 0 To Tc_tel.Items.Count - 1
                 ' Items are compared with the typed text by exact match. A number already in the
                 ' list is not added a second time.
-                If Tc_tel.Items(i) = Tc_tel.Text Then uu = True
+                If Tc_tel.Items(i) = Tc_tel.Text Then listed = True
             Next
 
 
             ' Empty text counts as already present, so Enter on a blank box adds nothing.
-            If Tc_tel.Text = "" Then uu = True
-            If uu = False Then Tc_tel.Items.Add(Tc_tel.Text)
+            If Tc_tel.Text = "" Then listed = True
+            If listed = False Then Tc_tel.Items.Add(Tc_tel.Text)
             Tc_fax.Focus()
         End If
         ' With no numbers there is nothing to delete, so the Delete key is ignored.
@@ -64,14 +64,14 @@ Partial Public Class FrmCheckIn_EditOnly
         ' This applies the same add rules as the home phone list, to the work numbers.
         If e.KeyData = Keys.Enter Then
             Tw_tel.DroppedDown = False
-            Dim uu As Boolean = False
+            Dim listed As Boolean = False
             For i = 0 To Tw_tel.Items.Count - 1
-                If Tw_tel.Items(i) = Tw_tel.Text Then uu = True
+                If Tw_tel.Items(i) = Tw_tel.Text Then listed = True
             Next
 
 
-            If Tw_tel.Text = "" Then uu = True
-            If uu = False Then Tw_tel.Items.Add(Tw_tel.Text)
+            If Tw_tel.Text = "" Then listed = True
+            If listed = False Then Tw_tel.Items.Add(Tw_tel.Text)
             Tw_fax.Focus()
         End If
         If Tw_tel.Items.Count = 0 Then Exit Sub
