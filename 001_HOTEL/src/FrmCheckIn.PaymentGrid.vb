@@ -229,11 +229,11 @@ Partial Public Class FrmCheckIn
             ' renumbered up to the first blank.
             Grid2.RemoveItem(Grid2.RowSel)
             Grid2.AddItem(1)
-            Dim I1 = 0
+            Dim lastRow = 0
             For i As Integer = 1 To Grid2.Rows.Count - 1
                 If CStr(Grid2.Item(i, 1)) = "" Then Exit For
                 Grid2.Item(i, 1) = i
-                I1 = i
+                lastRow = i
             Next
             Call sum()
         Catch ex As Exception
@@ -248,14 +248,14 @@ Partial Public Class FrmCheckIn
 
             Grid1.RemoveItem(Grid1.RowSel)
             Grid1.AddItem(1)
-            Dim I1 = 0
+            Dim lastRow = 0
             For i As Integer = 1 To Grid1.Rows.Count - 1
                 If CStr(Grid1.Item(i, 1)) = "" Then Exit For
                 Grid1.Item(i, 1) = i
-                I1 = i
+                lastRow = i
             Next
-            ' I1 stays 0 only when no room rows remain, so the stay dates become editable again.
-            If I1 = 0 Then
+            ' lastRow stays 0 only when no room rows remain, so the stay dates become editable again.
+            If lastRow = 0 Then
                 Tstart.Enabled = True
                 Tend.Enabled = True
             End If

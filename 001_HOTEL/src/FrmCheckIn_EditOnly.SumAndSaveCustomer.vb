@@ -60,7 +60,7 @@ Partial Public Class FrmCheckIn_EditOnly
             ' Removing a row and then adding one keeps the grid's row count the same.
             Grid2.RemoveItem(Grid2.RowSel)
             Grid2.AddItem(1)
-            Dim ckck As Integer = 0
+            Dim lastRow As Integer = 0
             ' Renumbers column 1 as 1, 2, 3… and stops at the first blank row. Rows after a blank
             ' keep their old numbers.
             For k As Integer = 1 To Grid2.Rows.Count - 1
@@ -68,7 +68,7 @@ Partial Public Class FrmCheckIn_EditOnly
                     Exit For
                 Else
                     Grid2(k, 1) = k
-                    ckck = k
+                    lastRow = k
                 End If
 
 
@@ -82,20 +82,20 @@ Partial Public Class FrmCheckIn_EditOnly
         Try
             Grid1.RemoveItem(Grid1.RowSel)
             Grid1.AddItem(1)
-            Dim ckck As Integer = 0
+            Dim lastRow As Integer = 0
             For k As Integer = 1 To Grid1.Rows.Count - 1
                 If CStr(Grid1(k, 1)) = "" Then
                     Exit For
                 Else
                     Grid1(k, 1) = k
-                    ckck = k
+                    lastRow = k
                 End If
 
 
             Next
-            ' ckck stays 0 only when no numbered room row is left, so the stay dates become
+            ' lastRow stays 0 only when no numbered room row is left, so the stay dates become
             ' editable again.
-            If ckck = 0 Then
+            If lastRow = 0 Then
                 Tstart.Enabled = True
                 Tend.Enabled = True
             End If
