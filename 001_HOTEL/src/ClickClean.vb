@@ -119,10 +119,10 @@ Public Class ClickClean
             ISOK = True
             Me.Close()
         Else
-            Dim uuu = InputBox("請輸入要更換的房號" & vbCrLf & " ", "會員房卡/編號", "")
+            Dim cardNo = InputBox("請輸入要更換的房號" & vbCrLf & " ", "會員房卡/編號", "")
             ' An empty or cancelled entry ends the click and leaves the dialog open.
-            If uuu = "" Then Exit Sub
-            Dim o As DataSet = connect("SELECT * FROM [Membership] WHERE (([Valid] = 'True') and ([ID] = '" & SqlText(uuu) & "'))")
+            If cardNo = "" Then Exit Sub
+            Dim o As DataSet = connect("SELECT * FROM [Membership] WHERE (([Valid] = 'True') and ([ID] = '" & SqlText(cardNo) & "'))")
             ' An unknown or invalid card shows a message and keeps the dialog open, so nothing is
             ' written.
             If o.Tables(0).Rows.Count = 0 Then
@@ -222,9 +222,9 @@ Public Class ClickClean
             ISOK = True
             Me.Close()
         Else
-            Dim uuu = InputBox("請輸入要更換的房號" & vbCrLf & " ", "會員房卡/編號", "")
-            If uuu = "" Then Exit Sub
-            Dim o As DataSet = connect("SELECT * FROM [Membership] WHERE (([Valid] = 'True') and ([ID] = '" & SqlText(uuu) & "'))")
+            Dim cardNo = InputBox("請輸入要更換的房號" & vbCrLf & " ", "會員房卡/編號", "")
+            If cardNo = "" Then Exit Sub
+            Dim o As DataSet = connect("SELECT * FROM [Membership] WHERE (([Valid] = 'True') and ([ID] = '" & SqlText(cardNo) & "'))")
             If o.Tables(0).Rows.Count = 0 Then
                 MessageBox.Show("無此會員身分")
                 Exit Sub
