@@ -15,7 +15,7 @@ Public Class CheckInJobTests
 
     Private Shared ReadOnly Saved As String() = {"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}
 
-    ' CI-15: a typed name with no match is saved as a new customer, each field in its column, and
+    ' A typed name with no match is saved as a new customer, each field in its column, and
     ' the stay names that customer.
     <Fact>
     Public Sub NewGuest_IsSavedWithItsFieldsInTheirColumns()
@@ -30,7 +30,7 @@ Public Class CheckInJobTests
                End Sub)
     End Sub
 
-    ' CI-3: ButtonX5 with a known national ID fills the guest.
+    ' ButtonX5 with a known national ID fills the guest.
     <Fact>
     Public Sub IdLookUp_FillsTheGuest()
         Ui.Run(Sub()
@@ -43,7 +43,7 @@ Public Class CheckInJobTests
                End Sub)
     End Sub
 
-    ' CI-16: a loaded bill (BL-0001) is checked in without SQL errors.
+    ' A loaded bill (BL-0001) is checked in without SQL errors.
     <Fact>
     Public Sub LoadedBill_IsCheckedIn()
         Ui.Run(Sub()
@@ -57,7 +57,7 @@ Public Class CheckInJobTests
                End Sub)
     End Sub
 
-    ' CI-15: the nights of a stay checked in at 14:00 start on its day, not the day before.
+    ' The nights of a stay checked in at 14:00 start on its day, not the day before.
     <Fact>
     Public Sub CheckIn_TheNightsStartOnItsDay()
         Ui.Run(Sub()
@@ -106,7 +106,7 @@ Public Class CheckInJobTests
                End Sub)
     End Sub
 
-    ' CI-18: ClickBook's check-in hands the room's booking (number 1) to FrmCheckIn, which loads it.
+    ' ClickBook's check-in hands the room's booking (number 1) to FrmCheckIn, which loads it.
     <Fact>
     Public Sub BookingFromClickBook_LoadsIntoTheCheckIn()
         Ui.Run(Sub()
