@@ -123,9 +123,9 @@ Partial Public Class FrmCheckIn_EditOnly
             ' With no bill yet this year, numbering starts at 0001.
             Return "H" & Format(Date.Now, "yyyyMM") & Format(1, "0000")
         Else
-            ' The part after the first hyphen is taken as the counter. Without a hyphen,
-            ' the part after the removed "H" and the yyyyMM prefix is parsed. For example, "H<year>-0041" yields 41,
-            ' so the next number is "H" + yyyyMM + "0042".
+            ' The part after the first hyphen is taken as the counter. Without a hyphen, the part
+            ' after the removed "H" and the yyyyMM prefix is parsed. For example, "H<year>-0041"
+            ' yields 41, so the next number is "H" + yyyyMM + "0042".
             Dim temp_count As String = ds.Tables(0).Rows(0)("billid").ToString.Replace("H", "")
             If temp_count.IndexOf("-") <> -1 Then
                 temp_count = temp_count.Substring(temp_count.IndexOf("-") + 1)
