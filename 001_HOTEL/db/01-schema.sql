@@ -170,11 +170,6 @@ CREATE TABLE [_booking] (
     [DocNumERP] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
--- _log_rooms: FrmBookRooms.vb:307 (get_id only)
-CREATE TABLE [_log_rooms] (
-    [id] INT NOT NULL DEFAULT 0
-);
-
 -- ==============================================================================================
 -- E. FrmCheckIn* / FrmCheckIn_EditOnly* (check-in form; each partial file uses its own tables)
 -- ==============================================================================================
