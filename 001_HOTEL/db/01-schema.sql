@@ -106,6 +106,7 @@ CREATE TABLE [RoomTimeState] (
 
 -- FREE_RoomState: ClickClean.vb:197
 CREATE TABLE [FREE_RoomState] (
+    [ID] INT NOT NULL DEFAULT 0,
     [RcvMoney] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 

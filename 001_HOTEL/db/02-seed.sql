@@ -43,7 +43,7 @@ INSERT INTO [TMP_ROOM] ([CODE],[STATUS]) VALUES (N'1',N'จอง'),(N'2',N'ย�
 INSERT INTO [RoomState] ([ID],[RoomNo],[Money]) VALUES (1,N'101',100);
 INSERT INTO [RoomTimeState] ([ID],[RoomType],[Type],[RcvMoney],[Remark1],[OUTDATE]) VALUES (1,N'101',N'',0,N'',NULL);
 INSERT INTO [Membership] ([ID],[MName],[MNo],[MUID],[Valid]) VALUES (N'M01',N'101',N'7',N'amy','True');
-INSERT INTO [FREE_RoomState] ([RcvMoney]) VALUES (0);
+INSERT INTO [FREE_RoomState] ([ID],[RcvMoney]) VALUES (1,0);
 
 -- One header row per print layout (Rows(0) is read without a count check).
 INSERT INTO [T_Patient] ([txname],[address],[txtele],[taxid],[branch]) VALUES (N'โรงแรมทดสอบ',N'กรุงเทพฯ',N'021234567',N'0105500000000',N'สำนักงานใหญ่');

@@ -179,7 +179,7 @@ Public Class ClickClean
     End Sub
 
     ''' <summary>
-    ''' This reports a repair. The room's Money goes to FREE_RoomState, and the note gets a
+    ''' This reports a repair. The room's Money goes to its FREE_RoomState row, and the note gets a
     ''' "REPAIR!" mark before the typed text.
     ''' </summary>
     Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
@@ -194,7 +194,7 @@ Public Class ClickClean
                     mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                 End If
 
-                connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                 connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(loginName) & "/" & SqlText(RoomNo) & "/" & Date.Now & "/REPAIR!" & _
                         SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
@@ -212,7 +212,7 @@ Public Class ClickClean
                         mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                     End If
 
-                    connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                    connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                     connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(loginName) & "/" & SqlText(RoomArr(i)) & "/" & Date.Now & "/REPAIR!" & _
                             SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
@@ -239,7 +239,7 @@ Public Class ClickClean
                     mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                 End If
 
-                connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                 connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(o.Tables(0).Rows(0).Item("MUID")) & "/" & SqlText(RoomNo) & "/" & Date.Now & "/REPAIR!" & _
                         SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 
@@ -255,7 +255,7 @@ Public Class ClickClean
                         mem_no = mem_data.Tables(0).Rows(0).Item("MNo")
                     End If
 
-                    connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money"))
+                    connect("UPDATE [FREE_RoomState] SET RcvMoney = RcvMoney + " & ds.Tables(0).Rows(0).Item("Money") & " WHERE [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
                     connect("UPDATE [RoomTimeState] SET Remark1 = Remark1+'/" & SqlText(o.Tables(0).Rows(0).Item("MUID")) & "/" & SqlText(RoomArr(i)) & "/" & Date.Now & "/REPAIR!" & _
                             SqlText(RichTextBox1.Text) & "|" & SqlText(mem_ID) & "|" & SqlText(mem_no) & "|' WHERE (OUTDATE Is NULL) AND [ID] = " & ds.Tables(0).Rows(0).Item("ID"))
 

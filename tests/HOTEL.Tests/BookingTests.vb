@@ -129,6 +129,8 @@ Public Class BookingTests
     Public Sub ClickClean_ReportsARepair()
         Ui.Run(Sub()
                    connect("UPDATE [FREE_RoomState] SET [RcvMoney]=0")
+                   connect("DELETE FROM [FREE_RoomState] WHERE [ID]=2")
+                   connect("INSERT INTO [FREE_RoomState] ([ID],[RcvMoney]) VALUES (2,0)")
                    connect("UPDATE [RoomTimeState] SET [Remark1]=''")
                    Dim f As New HOTEL.ClickClean
                    f.RoomNo = "101"
@@ -137,7 +139,8 @@ Public Class BookingTests
                                                                        f.ButtonX6.PerformClick()
                                                                    End Sub))
                    Assert.True(f.ISOK)
-                   Assert.Equal({"100.00"}, Rows("SELECT [RcvMoney] FROM [FREE_RoomState]"))
+                   ' Only the room's own row gets its money.
+                   Assert.Equal({"1|100.00", "2|0.00"}, Rows("SELECT [ID],[RcvMoney] FROM [FREE_RoomState] ORDER BY [ID]"))
                    Assert.EndsWith("/REPAIR!leak|M01|7|", Rows("SELECT [Remark1] FROM [RoomTimeState]")(0))
                    Assert.Equal(loginName & "|101|leak", Rows("SELECT [User_Repair],[Room],[Detile] FROM [REPAIR] ORDER BY [ID] DESC").First())
                End Sub)
