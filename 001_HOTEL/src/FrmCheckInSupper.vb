@@ -2,20 +2,20 @@ Partial Public Class FrmCheckIn
     Inherits DevComponents.DotNetBar.Office2007Form
 
     ''' <summary>
-    ''' Saves the customer typed on this form and returns its new code, built from the customer
-    ''' count plus one and padded to four digits, so 41 existing customers give CU0042.
+    ''' Saves the customer typed on this form and returns its new code, built from the highest
+    ''' code_cus plus one and padded to four digits, so a highest code_cus of 41 gives CU0042.
     ''' </summary>
     Public Function SAVE_CUST() As String
         SAVE_CUST = ""
-        ' The code comes from how many rows exist now, so this count must be read before the
-        ' insert below adds this customer.
-        Dim dsc = connect("SELECT  COUNT(code_cus) as code_cus FROM [customer]")
+        ' The code comes from the highest code_cus now, so it must be read before the insert
+        ' below adds this customer.
+        Dim dsc = connect("SELECT  COALESCE(MAX(code_cus), 0) as code_cus FROM [customer]")
         If dsc.Tables(0).Rows.Count = 0 Then
-            ' COUNT returns 0 on an empty table, which leads to CU0001 as well.
+            ' An empty table gives 0, which leads to CU0001 as well.
             SAVE_CUST = "CU" & Format(1, "0000")
         Else
 
-            ' The "0000" format only pads and never cuts, so a count of 9999 gives CU10000.
+            ' The "0000" format only pads and never cuts, so a highest code_cus of 9999 gives CU10000.
             SAVE_CUST = "CU" & Format(dsc.Tables(0).Rows(0).Item("code_cus") + 1, "0000")
         End If
         ' This value is joined into the statement without quotes, so it goes in as a bare literal

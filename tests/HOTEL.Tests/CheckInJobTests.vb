@@ -16,15 +16,18 @@ Public Class CheckInJobTests
     Private Shared ReadOnly Saved As String() = {"ยืนยันการบันทึกข้อมูลการเข้าพัก ?", "FormShowDEP", "บันทึกข้อมูลเรียบร้อยแล้ว"}
 
     ' A typed name with no match is saved as a new customer, each field in its column, and
-    ' the stay names that customer.
+    ' the stay names that customer, under a code no other customer has (an older one was deleted).
     <Fact>
     Public Sub NewGuest_IsSavedWithItsFieldsInTheirColumns()
         Ui.Run(Sub()
+                   Dim next1 = CInt(connect("SELECT COUNT(*) FROM customer").Tables(0).Rows(0)(0)) + 2
+                   connect("INSERT INTO customer (code_cus, cus_id, name_cus) VALUES (@p0, @p1, N'สมพร')", next1, "CU" & Format(next1, "0000"))
                    Dim f = Open("Book", "201", Today.AddDays(30))
                    f.TcusName.Text = "สมปอง" : f.Tc_moo.Text = "5" : f.Tc_road.Text = "สุขุมวิท" : f.Tw.Text = "บริษัท ก" : f.TwTax.Text = "0105555555555"
                    Assert.Equal(Saved, CheckInTests.Answering(Sub() f.Button7.PerformClick()))
                    Dim c = connect("SELECT c.cus_id, c.moo_c, c.road_c, c.name_w, c.tax_in_w, c.adddate FROM customer c JOIN BOOK b ON b.Cus_id = c.cus_id WHERE b.book_no = @p0 AND c.name_cus = N'สมปอง'", f.TdocNum.Text).Tables(0).Rows(0)
                    Assert.StartsWith("CU", CStr(c("cus_id")))
+                   Assert.Equal(1, connect("SELECT COUNT(*) FROM customer WHERE cus_id = @p0", c("cus_id")).Tables(0).Rows(0)(0))
                    Assert.Equal({"5", "สุขุมวิท", "บริษัท ก", "0105555555555"}, {c("moo_c"), c("road_c"), c("name_w"), c("tax_in_w")})
                    Assert.Equal(Today, CDate(c("adddate")))
                End Sub)
