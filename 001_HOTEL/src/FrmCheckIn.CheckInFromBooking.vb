@@ -93,7 +93,7 @@ Partial Public Class FrmCheckIn
                 If t1.Tables(0).Rows.Count <> 0 Then
                     Dim promotion As DataSet = connect("select * from tb_promotion where tb_promotion.pro_id = " & t1.Tables(0).Rows(0)("pro_id"))
                     If promotion.Tables(0).Rows.Count = 0 Then Continue For
-                    Dim rsRate As DataSet = connect("select * from book_date where book_date.book_no =" & promotion.Tables(0).Rows(0)("pro_code") & " and pro_room = " & promotion.Tables(0).Rows(0)("pro_room") & "")
+                    Dim rsRate As DataSet = connect("select * from book_date where book_date.book_no =" & bookNoText & " and pro_room = " & promotion.Tables(0).Rows(0)("pro_room") & "")
                     ' A missing rate stops the whole load, and rooms already added stay in Grid1.
                     If rsRate.Tables(0).Rows.Count = 0 Then
                         MessageBox.Show("ไม่พบราคาห้องพักของโปรโมชั่นนี้")

@@ -109,10 +109,12 @@ Public Class CheckInJobTests
                End Sub)
     End Sub
 
-    ' ClickBook's check-in hands the room's booking (number 1) to FrmCheckIn, which loads it.
+    ' ClickBook's check-in hands the room's booking (number 1) to FrmCheckIn, which loads it at the
+    ' booking's own rate, whatever the code of the room type's promotion.
     <Fact>
     Public Sub BookingFromClickBook_LoadsIntoTheCheckIn()
         Ui.Run(Sub()
+                   connect("UPDATE tb_promotion SET pro_code = 7 WHERE pro_id = 1")
                    Dim book As New ClickBook With {.RoomNo = "102"}
                    Dim before = Application.OpenForms.Cast(Of Form).ToList()
                    Dim steps As New Dictionary(Of String, Action(Of Form)) From {{"ClickBook", Sub(w) book.ButtonX2.PerformClick()}}
