@@ -75,6 +75,17 @@ Public Class EditOnlyTests
                    Dim cus = connect("SELECT cus_no, c_privince FROM custom WHERE cus_name = 'สมศักดิ์'").Tables(0)
                    Assert.Equal({"C00-00002", "ปทุมธานี"}, {cus.Rows(0)("cus_no"), cus.Rows(0)("c_privince")})
                    Assert.Equal(1, connect("SELECT COUNT(*) FROM Book WHERE book_no = 'H2030-0001' AND cust_num = 'C00-00002'").Tables(0).Rows(0)(0))
+                   f.Close()
+
+                   ' The card of a stored guest (Customer_Type) fills the form from that row.
+                   connect("INSERT INTO Customer_Type (TypeID, ID_Card, cus_per, cus_name, cus_lastname, tel, Cus_HomeProvince) VALUES ('C00-00009', 'สมศักดิ์', 'ทดสอบ', 'สมศักดิ์', 'ทดสอบ', '0899999999', 'ปทุมธานี')")
+                   f = New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
+                   CheckInTests.Answering(Sub() f.Show())
+                   Dim read = CheckInTests.Answering(Sub() f.ButtonX7.PerformClick())
+                   connect("DELETE FROM Customer_Type WHERE TypeID = 'C00-00009'")
+                   Assert.Empty(read)
+                   Assert.Equal({"C00-00009", "สมศักดิ์", "0899999999"}, {f.TCusID.Text, f.TcusName.Text, f.Tc_tel.Text})
+                   f.Close()
                End Sub)
     End Sub
 
