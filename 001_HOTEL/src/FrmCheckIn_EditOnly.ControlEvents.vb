@@ -148,7 +148,7 @@ Partial Public Class FrmCheckIn_EditOnly
 
     Public Sub ShowScan(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim fm As New FrmShowเอกสารMain
-        fm.showID = sender.Tag
+        fm.showID = sender.Name
         fm.ShowDialog()
         ' Reload after viewing, because the viewer may change the document list.
         RefreshScan()

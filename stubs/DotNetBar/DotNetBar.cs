@@ -226,14 +226,11 @@ namespace DevComponents.DotNetBar
 
     public class ButtonItem : BaseItem
     {
-        private object tag;
-
         public event EventHandler Click;
         public eButtonStyle ButtonStyle { get; set; }
         public Image Image { get; set; }
         public eImagePosition ImagePosition { get; set; }
-        // The callers store the record id in Name and read it back as Name / Tag from the sender.
-        public object Tag { get => tag ?? Name; set => tag = value; }
+        public object Tag { get; set; }
 
         public void PerformClick() => Click?.Invoke(this, EventArgs.Empty);
 

@@ -51,7 +51,15 @@ Public Class EditOnlyTests
                                             CType(d, FrmAddSaveImage).ButtonSave.PerformClick()
                                         End Sub}})
                    Assert.Equal({"FrmAddSaveImage"}, msgs)
-                   Assert.Contains(f.ItemPanel1.Items.Cast(Of DevComponents.DotNetBar.BaseItem), Function(b) b.Text.StartsWith("passport,"))
+                   Dim item = f.ItemPanel1.Items.Cast(Of DevComponents.DotNetBar.ButtonItem).Single(Function(b) b.Text.StartsWith("passport,"))
+                   ' A click on it shows that document.
+                   Dim shown As String = Nothing
+                   CheckInTests.Answering(Sub() item.PerformClick(), steps:=New Dictionary(Of String, Action(Of Form)) From {{"FrmShowเอกสารMain",
+                                        Sub(d)
+                                            shown = CType(d, FrmShowเอกสารMain).showID
+                                            d.Close()
+                                        End Sub}})
+                   Assert.Equal(item.Name, shown)
                    f.Close()
                End Sub)
     End Sub
