@@ -1173,6 +1173,7 @@ CREATE TABLE [ProCus] (
 
 -- TypeOfCustomer: FrmCheckIn_EditOnly.RoomAndPaymentGrids.vb:145-149
 CREATE TABLE [TypeOfCustomer] (
+    [Cus_Type_ID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [Price] DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 

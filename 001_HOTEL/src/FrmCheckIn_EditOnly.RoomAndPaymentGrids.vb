@@ -142,7 +142,7 @@ Partial Public Class FrmCheckIn_EditOnly
                 Exit Sub
             Else
                 Dim PriceDay As Decimal = 0
-                Dim ds1 As DataSet = connect("select * from Customer,TypeOfCustomer where Customer.Cus_ID= '" & Replace(ds.Tables(0).Rows(0)("Cus_ID").ToString(), "'", "''") & "' and Customer.Cus_Type_ID= '" & Replace(TCusType.Text, "'", "''") & "'")
+                Dim ds1 As DataSet = connect("select * from Customer,TypeOfCustomer where Customer.Cus_ID= '" & Replace(ds.Tables(0).Rows(0)("Cus_ID").ToString(), "'", "''") & "' and Customer.Cus_Type_ID= '" & Replace(TCusType.Text, "'", "''") & "' and TypeOfCustomer.Cus_Type_ID = Customer.Cus_Type_ID")
                 ' With no matching customer type, the room price stays 0.
                 If ds1.Tables(0).Rows.Count = 0 Then
                 Else

@@ -39,6 +39,29 @@ Public Class EditOnlyTests
                End Sub)
     End Sub
 
+    ' Button5 adds the charge picked in FormSearchPro (its ProCus row) at the price of the guest's customer type.
+    <Fact>
+    Public Sub Button5_AddsTheCharge_AtTheCustomerTypesPrice()
+        Ui.Run(Sub()
+                   Dim f As New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
+                   CheckInTests.Answering(Sub() f.Show())
+                   connect("INSERT INTO ProCus (Num_Stock, Cus_ID, Cus_Name, Cus_Type_Name) VALUES ('101', 'P9', N'ค่าซักรีด', N'บริการ')")
+                   connect("INSERT INTO Customer (cus_id, Cus_Type_ID) VALUES ('P9', @p0)", f.TCusType.Text)
+                   connect("INSERT INTO TypeOfCustomer (Cus_Type_ID, Price) VALUES (N'อื่น', 100), (@p0, 250)", f.TCusType.Text)
+                   f.TselectRoom.Text = "103"
+                   Dim msgs = CheckInTests.Answering(Sub() f.Button5.PerformClick(), steps:=New Dictionary(Of String, Action(Of Form)) From {{"FormSearchPro",
+                                        Sub(d)
+                                            Dim list = CType(d.Controls.Find("ListView1", True)(0), ListView)
+                                            list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "101").Selected = True
+                                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
+                                        End Sub}})
+                   Assert.Equal({"FormSearchPro"}, msgs)
+                   Dim row = Enumerable.Range(1, f.Grid2.Rows.Count - 1).Single(Function(r) CStr(f.Grid2(r, 4)) = "ค่าซักรีด")
+                   Assert.Equal("250.00", CStr(f.Grid2(row, 7)))
+                   f.Close()
+               End Sub)
+    End Sub
+
     ' A document recorded through ButtonX1 (FrmAddSaveImage) shows as a button of the stay.
     <Fact>
     Public Sub ButtonX1_AttachedDocument_ShowsItsButton()
