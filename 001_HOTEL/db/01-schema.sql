@@ -1808,6 +1808,7 @@ CREATE TABLE [Bill_Folio] (
 
 -- Bill_Folio_D: Print_Report.Folio2AndBooking.vb:36
 CREATE TABLE [Bill_Folio_D] (
+    [id] INT NOT NULL DEFAULT 0,
     [bill_no] NVARCHAR(255) NOT NULL DEFAULT N'',
     [description] NVARCHAR(MAX) NOT NULL DEFAULT N''
 );

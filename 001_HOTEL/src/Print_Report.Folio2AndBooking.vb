@@ -30,10 +30,10 @@ Partial Module Print_Report
                                           ds.Tables(0).Rows(0).Item(B_name.tax_no).ToString, PICTURE_MEMBER)
         'ข้อมูลห้อง 
         localdata.ReportFolio2.Rows.Clear()
-        ' The left join yields one row per Bill_Folio_D description, ordered by id. Continuation
-        ' rows must follow the line they extend. Quotes are doubled so the bill number stays
-        ' inside the string literal.
-        ds1 = connect("select bill.*,bill_F.description from Bill_Folio Bill left outer join Bill_Folio_D Bill_f on bill.bill_no=bill_f.bill_no where bill.bill_no='" & Replace(CIN_NO, "'", "''") & "' order by id asc")
+        ' The left join yields each bill line once, with its Bill_Folio_D description, ordered by
+        ' id. Continuation rows must follow the line they extend. Quotes are doubled so the bill
+        ' number stays inside the string literal.
+        ds1 = connect("select bill.*,bill_F.description from Bill_Folio Bill left outer join Bill_Folio_D Bill_f on bill.bill_no=bill_f.bill_no and bill.id=bill_f.id where bill.bill_no='" & Replace(CIN_NO, "'", "''") & "' order by bill.id asc")
 
         Dim No As Integer = 0
         Dim No_distance As String = ""
