@@ -40,7 +40,7 @@ Public Class FrmAddReg
         sql &= refTG
         ' The number is recomputed at save time, so it may differ from the one shown in Ano.
         sql &= ",'" & GetSIR() & "'"
-        sql &= ",'" & Adate.Value & "'"
+        sql &= ",@p0"
         ' Doubling single quotes keeps them inside the SQL string literal.
         sql &= ",'" & Replace(Aroom.Text, "'", "''") & "'"
         sql &= ",'" & Replace(AName.Text, "'", "''") & "'"
@@ -52,7 +52,7 @@ Public Class FrmAddReg
         sql &= ",'" & Replace(Acardno.Text, "'", "''") & "'"
         sql &= ",'" & Replace(Tref.Text, "'", "''") & "'"
         sql &= ")"
-        connect(sql)
+        connect(sql, Adate.Value)
         ' Printing happens only after the insert, using the same Guest_id.
         If pp = True Then
             Print_Report.Print_Reg(refTG, False)
@@ -80,7 +80,7 @@ Public Class FrmAddReg
         Dim sql As Object
         sql = "update Reg set "
 
-        sql &= "TDATE='" & Adate.Value & "'"
+        sql &= "TDATE=@p0"
         sql &= ",TROOM='" & Replace(Aroom.Text, "'", "''") & "'"
         sql &= ",TNAME='" & Replace(AName.Text, "'", "''") & "'"
         sql &= ",TADD='" & Replace(Aaddress.Text, "'", "''") & "'"
@@ -93,7 +93,7 @@ Public Class FrmAddReg
 
         ' TREFNO is left unchanged, so an edited record keeps its original number.
         sql &= " where Guest_id=" & refTG
-        connect(sql)
+        connect(sql, Adate.Value)
         If pp = True Then
             Print_Report.Print_Reg(refTG, False)
         End If
