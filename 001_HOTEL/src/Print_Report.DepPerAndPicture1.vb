@@ -26,8 +26,8 @@ Partial Module Print_Report
         ' Only the first Company row is used, and it must exist or Rows(0) throws. Bill_H always
         ' holds exactly one header row.
         localdata.Bill_H.AddBill_HRow(ds9.Tables(0).Rows(0)("company_name").ToString, _
-                                      ds9.Tables(0).Rows(0)("company_tax_id").ToString, ds9.Tables(0).Rows(0)("company_branch").ToString, _
-                                      ds9.Tables(0).Rows(0)("company_address").ToString, ds9.Tables(0).Rows(0)("company_phone").ToString, imggg)
+                                      ds9.Tables(0).Rows(0)("company_address").ToString, ds9.Tables(0).Rows(0)("company_phone").ToString, _
+                                      ds9.Tables(0).Rows(0)("company_tax_id").ToString, ds9.Tables(0).Rows(0)("company_branch").ToString, imggg)
 
         For i = 0 To dataset.Tables(0).Rows.Count - 1
 
