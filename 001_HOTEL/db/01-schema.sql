@@ -1326,13 +1326,11 @@ CREATE TABLE [TransactionHotel] (
 );
 
 -- sellproduct: FormReportAll2.vb:236-253
--- note: TransactionHotelDate is referenced unqualified in the JOIN query (line 250), so one of the two tables must have it.
 CREATE TABLE [sellproduct] (
     [ShopID] NVARCHAR(255) NOT NULL DEFAULT N'',
     [ShopInsertNumber] NVARCHAR(255) NOT NULL DEFAULT N'',
     [ProductSellPrice] DECIMAL(18,2) NOT NULL DEFAULT 0,
-    [ProductSellDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
-    [TransactionHotelDate] DATE NOT NULL DEFAULT CURRENT_TIMESTAMP
+    [ProductSellDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
 -- sellshop: FormReportAll2.vb:250

@@ -233,7 +233,7 @@ Public Class FormReportAll2
     Sub Search_Products()
         ปรับ()
         Dim ds_shop_member, ds_shop_company, ds_shop_debt, ds_shop_debt_company As DataSet
-        Dim ds As DataSet = connect("SELECT * FROM sellproduct GROUP BY ShopID")
+        Dim ds As DataSet = connect("SELECT ShopID FROM sellproduct GROUP BY ShopID")
         ds_shop_member = Nothing
         ds_shop_company = Nothing
         ds_shop_debt = Nothing
@@ -247,14 +247,14 @@ Public Class FormReportAll2
             ' from carrying into the next.
             sum_shop_member = Nothing : sum_shop_company = Nothing : sum_shop_debt_member = Nothing : sum_shop_debt_company = Nothing
             sum_shop_member_ปรับ = Nothing : sum_shop_company_ปรับ = Nothing : sum_shop_debt_member_ปรับ = Nothing : sum_shop_debt_company_ปรับ = Nothing
-            ds_shop_member = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice,ShopInsertNumber FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & DateTimePicker1.Value.Date & "' AND TransactionHotelDate<='" & DateTimePicker2.Value.Date & "'")
-            ds_shop_company = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice,ShopInsertNumber FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & Format(DateTimePicker1.Value, "yyyy-MM-1") & "' AND TransactionHotelDate<='" & Format(DateTimePicker1.Value, "yyyy-MM-" & DateTime.DaysInMonth(DateTimePicker1.Value.Year, DateTimePicker1.Value.Month) & "") & "'")
-            ds_shop_debt = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice,ShopInsertNumber FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & Format(DateTimePicker1.Value, "yyyy-MM-1") & "' AND TransactionHotelDate<='" & Format(DateTimePicker1.Value, "yyyy-MM-dd") & "'")
-            ds_shop_debt_company = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice,ShopInsertNumber FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & Format(DateTimePicker1.Value.AddYears(-1), "yyyy-MM-1") & "' AND TransactionHotelDate<='" & Format(DateTimePicker1.Value.AddYears(-1), "yyyy-MM-dd") & "'")
+            ds_shop_member = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & DateTimePicker1.Value.Date & "' AND ProductSellDate<='" & DateTimePicker2.Value.Date & "'")
+            ds_shop_company = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & Format(DateTimePicker1.Value, "yyyy-MM-1") & "' AND ProductSellDate<='" & Format(DateTimePicker1.Value, "yyyy-MM-" & DateTime.DaysInMonth(DateTimePicker1.Value.Year, DateTimePicker1.Value.Month) & "") & "'")
+            ds_shop_debt = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & Format(DateTimePicker1.Value, "yyyy-MM-1") & "' AND ProductSellDate<='" & Format(DateTimePicker1.Value, "yyyy-MM-dd") & "'")
+            ds_shop_debt_company = connect("SELECT SUM(ProductSellPrice) as ProductSellPrice FROM sellproduct INNER JOIN sellshop ON sellproduct.ShopInsertNumber=sellshop.ShopInsertID where ShopID='" & ds.Tables(0).Rows(i)("ShopID") & "' AND ProductSellDate>='" & Format(DateTimePicker1.Value.AddYears(-1), "yyyy-MM-1") & "' AND ProductSellDate<='" & Format(DateTimePicker1.Value.AddYears(-1), "yyyy-MM-dd") & "'")
 
             'ขายปกติ
-            sum_shop_member += ds_shop_member.Tables(0).Rows(0)("TransactionHotelPrice") : sum_shop_company += ds_shop_company.Tables(0).Rows(0)("TransactionHotelPrice")
-            sum_shop_debt_member += ds_shop_debt.Tables(0).Rows(0)("TransactionHotelPrice") : sum_shop_debt_company += ds_shop_debt_company.Tables(0).Rows(0)("TransactionHotelPrice")
+            sum_shop_member += ds_shop_member.Tables(0).Rows(0)("ProductSellPrice") : sum_shop_company += ds_shop_company.Tables(0).Rows(0)("ProductSellPrice")
+            sum_shop_debt_member += ds_shop_debt.Tables(0).Rows(0)("ProductSellPrice") : sum_shop_debt_company += ds_shop_debt_company.Tables(0).Rows(0)("ProductSellPrice")
             'ขายที่ปรับ
             sum_shop_member_ปรับ += ds_shop_member.Tables(0).Rows(0)("") : sum_shop_company_ปรับ += ds_shop_company.Tables(0).Rows(0)("")
             sum_shop_debt_member_ปรับ += ds_shop_debt.Tables(0).Rows(0)("") : sum_shop_debt_company_ปรับ += ds_shop_debt_company.Tables(0).Rows(0)("")
