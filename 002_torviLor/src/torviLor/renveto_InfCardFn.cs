@@ -54,8 +54,10 @@ namespace torviLor
             {
                 if (dev.AuthenCardWithKey(MifareDev.Keys.Key_A, GlobalData.start_write_page, new byte[] { 0x00, 0x00, 0x00, 0x00, 0x00, 0x00 }) == 0)
                 {
+                    dev.CloseDev();
                     return ErrorMessage["02"];
                 }
+                dev.CloseDev();
                 return ErrorToString(retLen);
             }
             card_data.Add(r1);
@@ -72,9 +74,11 @@ namespace torviLor
             }
             else
             {
+                dev.CloseDev();
                 return ErrorMessage["07"];
             }
 
+            dev.CloseDev();
             return detect_function(card_data);
         }
 
@@ -305,6 +309,7 @@ namespace torviLor
                  dev.SetKeyA(GlobalData.start_write_page, Utility.HexStringToByteArray(GlobalData.KeyA)) |
                  dev.WritePageBlock(GlobalData.start_write_page, 0, room_data.HexValue())) != 0)
             {
+                dev.CloseDev();
                 return false;
             }
 
@@ -488,6 +493,7 @@ namespace torviLor
 
             if (dev.FreePage(GlobalData.start_write_page) != 0)
             {
+                dev.CloseDev();
                 return ErrorMessage["06"];
             }
 
@@ -495,6 +501,7 @@ namespace torviLor
             dev.FreePage(GlobalData.fake_write_page_03);
             dev.FreePage(GlobalData.fake_write_page_04);
             dev.FreePage(GlobalData.fake_write_page_15);
+            dev.CloseDev();
             return "OK";
         }
 
