@@ -18,7 +18,7 @@ Partial Module Print_Report
         If NOTIN <> "" Then
             NOTIN = "Kt uqt≈" & NOTIN & ")"
         End If
-        connectdata = connect("SELECT * from t$tnP r WHERE t$DEPId=" & id & " And  t$Dprice <>0 " & NOTIN)
+        connectdata = connect("SELECT * from t$tnP r WHERE t$DEPId=@p0 And  t$Dprice <>0 " & NOTIN, id)
         preferencedata = connect("SELECT * from t$config")
         Login.ReflectionImage1.Image.Save(PathF + "logo.jpg")
         fs = New FileStream(PathF & "logo.jpg", FileMode.Open)
