@@ -177,8 +177,8 @@ Partial Public Class FrmCheckIn_EditOnly
             ds = ds & ObjectsLanguage2804 & CDec(Labelroompro.Text)
             ds = ds & ObjectsLanguage2804 & CDec(LabelPayed.Text)
             ds = ds & ObjectsLanguage2804 & (CDec(Labelroompro.Text) - CDec(LabelPayed.Text))
-            ds = ds & ObjectsLanguage2802 & TCarType.Text & ObjectsLanguage2782
-            ds = ds & ObjectsLanguage2802 & TCarID.Text & ObjectsLanguage2782
+            ds = ds & ObjectsLanguage2802 & Replace(TCarType.Text, "'", "''") & ObjectsLanguage2782
+            ds = ds & ObjectsLanguage2802 & Replace(TCarID.Text, "'", "''") & ObjectsLanguage2782
             ds = ds & ObjectsLanguage2802 & result & ObjectsLanguage2782
             ds = ds & ObjectsLanguage2802 & Tstart.Value & ObjectsLanguage2782
             ds = ds & ObjectsLanguage2802 & Tend.Value & ObjectsLanguage2782
