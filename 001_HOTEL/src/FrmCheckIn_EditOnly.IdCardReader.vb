@@ -84,7 +84,7 @@ Partial Public Class FrmCheckIn_EditOnly
             Next
 
 
-            Dim ds As DataSet = connect("SELECT * FROM Customer_Type where ID_Card='" & Replace(Trim(f3), "'", "''") & "' and  cus_per='" & Replace(Trim(f4), "'", "''") & "'")
+            Dim ds As DataSet = connect("SELECT * FROM Customer_Type where ID_Card='" & Replace(Trim(f1), "'", "''") & "' and  cus_per='" & Replace(Trim(f2), "'", "''") & "'")
             If ds.Tables(0).Rows.Count <> 0 And Labelจอง.Visible = False Then
                 TCusSearch.Text = ""
                 TCusID.Text = ds.Tables(0).Rows(0).Item("TypeID")

@@ -109,7 +109,7 @@ Public Class EditOnlyTests
                    f.Close()
 
                    ' The card of a stored guest (Customer_Type) fills the form from that row.
-                   connect("INSERT INTO Customer_Type (TypeID, ID_Card, cus_per, cus_name, cus_lastname, tel, Cus_HomeProvince) VALUES ('C00-00009', 'สมศักดิ์', 'ทดสอบ', 'สมศักดิ์', 'ทดสอบ', '0899999999', 'ปทุมธานี')")
+                   connect("INSERT INTO Customer_Type (TypeID, ID_Card, cus_per, cus_name, cus_lastname, tel, Cus_HomeProvince) VALUES ('C00-00009', '1101700203451', 'นาย', 'สมศักดิ์', 'ทดสอบ', '0899999999', 'ปทุมธานี')")
                    f = New FrmCheckIn_EditOnly With {.EDIT_ID = "H2030-0001"}
                    CheckInTests.Answering(Sub() f.Show())
                    Dim read = CheckInTests.Answering(Sub() f.ButtonX7.PerformClick())
