@@ -121,7 +121,7 @@ Partial Public Class FrmCheckIn_EditOnly
                     Exit For
 
                 End If
-                Connect("Update Book_Room Set  roompricepro=" & "'" & CDec(Grid2.Item(bri, 6)) & "',roomDiscount='" & CStr(Grid2.Item(bri, 13)) & "'")
+                Connect("Update Book_Room Set  roompricepro=" & "'" & CDec(Grid2.Item(bri, 6)) & "',roomDiscount='" & CStr(Grid2.Item(bri, 13)) & "' where book_no=@p0 and Room=@p1", TdocNum.Text, CStr(Grid2.Item(bri, 2)))
 
             Next
 

@@ -99,7 +99,11 @@ Public Class EditOnlyTests
                    Assert.Equal({"", "สมศักดิ์", "ทดสอบ", "ปทุมธานี"}, {f.TCusID.Text, f.TcusName.Text, f.TCusName2.Text, f.Tc_province.Text})
                    Assert.Equal(1, connect("SELECT COUNT(*) FROM ptu_pic WHERE cus_id = @p0", f.tmp_no).Tables(0).Rows(0)(0))
 
+                   ' A room line of the stay reprices only the stay's own Book_Room row, not another booking's.
+                   connect("INSERT INTO Book_Room (book_no, Room, roompricepro) VALUES (2, '105', 700)")
+                   f.Grid2(1, 1) = "1" : f.Grid2(1, 2) = "102" : f.Grid2(1, 6) = 900D
                    Dim msgs = CheckInTests.Answering(Sub() f.Button7.PerformClick())
+                   Assert.Equal(700D, CDec(connect("SELECT roompricepro FROM Book_Room WHERE book_no = 2").Tables(0).Rows(0)(0)))
                    Assert.Equal(HiddenString.GetString(2664), msgs.First())
                    Assert.Equal(HiddenString.GetString(2792), msgs.Last())
                    Assert.All(msgs.Skip(1).Take(msgs.Count - 2), Sub(m) Assert.Contains("{", m)) ' only the hidden statements fail
