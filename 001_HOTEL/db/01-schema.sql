@@ -2189,8 +2189,7 @@ CREATE TABLE [pro_type] (
 -- pro: FrmSETProType.vb:96-132
 CREATE TABLE [pro] (
     [pro_id] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [pro_type_id] NVARCHAR(255) NOT NULL DEFAULT N'',
-    [Proj_id] NVARCHAR(255) NOT NULL DEFAULT N''
+    [pro_type_id] NVARCHAR(255) NOT NULL DEFAULT N''
 );
 
 -- pro_nlist: FrmSETProType.vb:102-105

@@ -129,7 +129,7 @@ Public Class FrmSETProType
             If MessageBox.Show(" คุณต้องการลบ " & ListView1.SelectedItems(0).SubItems(2).Text & " หรือไม่ ", "คำเตือน", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
 
                 ' Any matching row in pro stops the delete before pro_type is touched.
-                Dim d As DataSet = connect("SELECT * FROM pro WHERE Proj_id = '" & SqlText(ListView1.SelectedItems(0).SubItems(1).Text) & "' ")
+                Dim d As DataSet = connect("SELECT * FROM pro WHERE pro_type_id = '" & SqlText(ListView1.SelectedItems(0).SubItems(1).Text) & "' ")
 
                 If d.Tables(0).Rows.Count <> 0 Then
 

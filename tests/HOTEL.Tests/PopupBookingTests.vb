@@ -40,6 +40,9 @@ Partial Public Class BookingTests
                    Ui.Pump()
                    Dim pick = Sub(code As String) f.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = code).Selected = True
                    pick("W1")
+                   ' A type that a row of pro uses is not deleted.
+                   Assert.Equal({" คุณต้องการลบ ซักรีด หรือไม่ ", "มีข้อมูลลูกข่ายไม่สามารถลบได้"}, Modal(Sub() f.ลบToolStripMenuItem.PerformClick(), NoWindows()))
+                   Assert.Single(Rows("SELECT * FROM [pro_type] WHERE [Pro_type_code]='W1'"))
                    f.แกไขToolStripMenuItem.PerformClick()
                    Assert.Equal({"W1", "ซักรีด", "แก้ไข"}, {f.TextBox1.Text, f.TextBox2.Text, f.Button1.Text})
                    f.TextBox1.Text = "W2"
