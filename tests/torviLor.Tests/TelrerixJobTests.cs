@@ -77,6 +77,7 @@ namespace torviLor.Tests
             Assert.Equal("ERROR : Not room in database", t.Run("createroomcard", Telrerix.CreateArg(Telrerix.Key, room: "99")));
             t.Reader = false;
             Assert.Equal("ERROR : Cannot Write Card", t.Run("createroomcard", Telrerix.CreateArg(Telrerix.Key)));
+            Assert.Equal("idle", t.Scalar("select RoomStatus from room where ID=1;"));
             t.Exec("update renveto_config set SiteName='' where ID=1;");
             Assert.Equal("ERROR : Hotel Door Lock not config\n", t.Run("createroomcard", Telrerix.CreateArg(Telrerix.Key)));
 

@@ -212,19 +212,18 @@ namespace torviLor
                 return ErrorMessage["99"];
             }
 
-            if (cardCount == "1")     //update room status -- 20150102
-            {
-                data = new Dictionary<string, object>();
-                data.Add("RoomStatus", "inused");
-                data.Add("CheckInTime", checkIn);
-                data.Add("CheckOutTime", checkOut);
-                Database.UpdateData("room", data, int.Parse(roomID));
-            }
-            
             bool result = write_room_card(roomcardindex, cardCount, floorNo, buildingNo, checkIn, checkOut, "0", out hexStr);
 
             if (result)
             {
+                if (cardCount == "1")     //update room status -- 20150102
+                {
+                    data = new Dictionary<string, object>();
+                    data.Add("RoomStatus", "inused");
+                    data.Add("CheckInTime", checkIn);
+                    data.Add("CheckOutTime", checkOut);
+                    Database.UpdateData("room", data, int.Parse(roomID));
+                }
                 data = new Dictionary<string, object>();
                 data.Add("CardType", "Room");
                 data.Add("CardIndex", cardIndex);
