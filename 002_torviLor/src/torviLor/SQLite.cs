@@ -7,10 +7,13 @@ namespace torviLor
     {
         System.Data.SQLite.SQLiteDataReader reader;
         int field_count;
+        // The connection's lock: rows are fetched and the reader closed under it, as commands run.
+        object sync;
 
-        public SQLite_Reader(System.Data.SQLite.SQLiteDataReader db_reader)
+        public SQLite_Reader(System.Data.SQLite.SQLiteDataReader db_reader, object db_lock)
         {
             reader = db_reader;
+            sync = db_lock;
             // The field count is cached at construction, so it still works after the reader has
             // been closed.
             field_count = reader.FieldCount;
@@ -23,16 +26,19 @@ namespace torviLor
 
         public override bool GetNextRow()
         {
-            if (reader.Read())
+            lock (sync)
             {
-                return true;
-            }
-            else
-            {
-                // Reaching the end closes the reader. Calling this again after it has returned
-                // false depends on how the closed reader behaves.
-                reader.Close();
-                return false;
+                if (reader.Read())
+                {
+                    return true;
+                }
+                else
+                {
+                    // Reaching the end closes the reader. Calling this again after it has returned
+                    // false depends on how the closed reader behaves.
+                    reader.Close();
+                    return false;
+                }
             }
         }
 
@@ -81,7 +87,10 @@ namespace torviLor
 
         public override void CloseReader()
         {
-            reader.Close();
+            lock (sync)
+            {
+                reader.Close();
+            }
         }
     }
 
@@ -181,13 +190,11 @@ namespace torviLor
                 {
                     using (System.Data.SQLite.SQLiteCommand cmd = new System.Data.SQLite.SQLiteCommand(command, DB_Con))
                     {
-                        // The lock covers only the call to ExecuteReader. Rows are fetched later,
-                        // outside the lock, by whoever holds the SQLite_Reader.
                         reader = cmd.ExecuteReader();
                     }
                 }
                 ExceptionString = string.Empty;
-                return new SQLite_Reader(reader);
+                return new SQLite_Reader(reader, DB_Con);
             }
             catch (System.Exception ex)
             {
