@@ -84,8 +84,8 @@ Partial Module Print_Report
 
             ' These are running totals, so each added row carries the totals up to itself and
             ' the last row holds the figures for the whole invoice.
-            total_price = total_price + Bill_DayA.Tables(0).Rows(i).Item("cash")
-            cash = cash + Bill_DayA.Tables(0).Rows(i).Item("total_price")
+            total_price = total_price + Bill_DayA.Tables(0).Rows(i).Item("total_price")
+            cash = cash + Bill_DayA.Tables(0).Rows(i).Item("cash")
 
             names = data.Tables(0).Rows(0).Item("customer_name").ToString
             address = Address_Rcplace(data.Tables(0).Rows(0).Item("customer_address").ToString)
