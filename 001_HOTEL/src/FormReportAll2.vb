@@ -167,10 +167,10 @@ Public Class FormReportAll2
         ' SubItems(0) to (4) as they are.
         With ListView1
             .Items.Add("ยอดโรงแรม")
-            .Items(.Items.Count - 1).SubItems.Add(ds_com.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_company.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_debt.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_debt_company.Tables(0).Rows(0)("TransactionHotelPrice"))
+            .Items(.Items.Count - 1).SubItems.Add(ds_com.Tables(0).Rows(0)("TransactionHotelPrice").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_company.Tables(0).Rows(0)("TransactionHotelPrice").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_debt.Tables(0).Rows(0)("TransactionHotelPrice").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_debt_company.Tables(0).Rows(0)("TransactionHotelPrice").ToString)
         End With
 
         ds_com = connect("SELECT SUM(TransactionHotelPrice) as TransactionHotelPrice,SUM(TransactionHotelPriceActual) as TransactionHotelPriceActual,SUM(TransactionHotelPriceActual-TransactionHotelPrice) as TransactionHotelCom FROM TransactionHotel where TransactionHotelDate>='" & DateTimePicker1.Value.Date & "' AND TransactionHotelDate<='" & DateTimePicker2.Value.Date & "'")
@@ -180,10 +180,10 @@ Public Class FormReportAll2
 
         With ListView1
             .Items.Add("ยอดค่าต๋งโรงแรม")
-            .Items(.Items.Count - 1).SubItems.Add(ds_com.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_company.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_debt.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_debt_company.Tables(0).Rows(0)("TransactionHotelPrice"))
+            .Items(.Items.Count - 1).SubItems.Add(ds_com.Tables(0).Rows(0)("TransactionHotelCom").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_company.Tables(0).Rows(0)("TransactionHotelCom").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_debt.Tables(0).Rows(0)("TransactionHotelCom").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_debt_company.Tables(0).Rows(0)("TransactionHotelCom").ToString)
         End With
 
         ds_com = connect("SELECT SUM(TransactionHotelPrice) as TransactionHotelPrice,SUM(TransactionHotelPriceActual) as TransactionHotelPriceActual FROM TransactionHotel where TransactionHotelDate>='" & DateTimePicker1.Value.Date & "' AND TransactionHotelDate<='" & DateTimePicker2.Value.Date & "'")
@@ -193,10 +193,10 @@ Public Class FormReportAll2
 
         With ListView1
             .Items.Add("ยอดค่าคอมมิชชั่น")
-            .Items(.Items.Count - 1).SubItems.Add(ds_com.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_company.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_debt.Tables(0).Rows(0)("TransactionHotelPrice"))
-            .Items(.Items.Count - 1).SubItems.Add(ds_debt_company.Tables(0).Rows(0)("TransactionHotelPrice"))
+            .Items(.Items.Count - 1).SubItems.Add(ds_com.Tables(0).Rows(0)("TransactionHotelPriceActual").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_company.Tables(0).Rows(0)("TransactionHotelPriceActual").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_debt.Tables(0).Rows(0)("TransactionHotelPriceActual").ToString)
+            .Items(.Items.Count - 1).SubItems.Add(ds_debt_company.Tables(0).Rows(0)("TransactionHotelPriceActual").ToString)
         End With
 
         ds_com = connect("" & DateTimePicker1.Value.Date & "' AND TransactionHotelDate<='" & DateTimePicker2.Value.Date & "'")
