@@ -7,20 +7,12 @@ Partial Public Class FrmCheckIn
     ''' </summary>
     Public Function SAVE_CUST() As String
         SAVE_CUST = ""
-        ' The code comes from the highest code_cus now, so it must be read before the insert
-        ' below adds this customer.
-        Dim dsc = connect("SELECT  COALESCE(MAX(code_cus), 0) as code_cus FROM [customer]")
-        If dsc.Tables(0).Rows.Count = 0 Then
-            ' An empty table gives 0, which leads to CU0001 as well.
-            SAVE_CUST = "CU" & Format(1, "0000")
-        Else
-
-            ' The "0000" format only pads and never cuts, so a highest code_cus of 9999 gives CU10000.
-            SAVE_CUST = "CU" & Format(dsc.Tables(0).Rows(0).Item("code_cus") + 1, "0000")
-        End If
         ' This value is joined into the statement without quotes, so it goes in as a bare literal
-        ' and not as text.
+        ' and not as text. It is the highest code_cus plus one (1 on an empty table), read before
+        ' the insert below adds this customer.
         Dim nwId = get_id("customer", "code_cus")
+        ' The code follows it. The "0000" format only pads and never cuts, so 10000 gives CU10000.
+        SAVE_CUST = "CU" & Format(nwId, "0000")
         Dim Sql
         ' Every form value goes through SqlQuote before it sits between single quotes, so an
         ' apostrophe in a name does not end the string early. The date is today at midnight,
