@@ -39,7 +39,7 @@ Public Class BookingTests
     End Function
 
     ' Picks the row whose first column is text, as the user double-clicks it.
-    Private Shared Sub Pick(ByVal list As ListView, ByVal text As String)
+    Friend Shared Sub Pick(ByVal list As ListView, ByVal text As String)
         list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = text).Selected = True
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
     End Sub

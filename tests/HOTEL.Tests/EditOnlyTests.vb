@@ -50,11 +50,7 @@ Public Class EditOnlyTests
                    connect("INSERT INTO TypeOfCustomer (Cus_Type_ID, Price) VALUES (N'อื่น', 100), (@p0, 250)", f.TCusType.Text)
                    f.TselectRoom.Text = "103"
                    Dim msgs = CheckInTests.Answering(Sub() f.Button5.PerformClick(), steps:=New Dictionary(Of String, Action(Of Form)) From {{"FormSearchPro",
-                                        Sub(d)
-                                            Dim list = CType(d.Controls.Find("ListView1", True)(0), ListView)
-                                            list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "101").Selected = True
-                                            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
-                                        End Sub}})
+                                        Sub(d) BookingTests.Pick(CType(d.Controls.Find("ListView1", True)(0), ListView), "101")}})
                    Assert.Equal({"FormSearchPro"}, msgs)
                    Dim row = Enumerable.Range(1, f.Grid2.Rows.Count - 1).Single(Function(r) CStr(f.Grid2(r, 4)) = "ค่าซักรีด")
                    Assert.Equal("250.00", CStr(f.Grid2(row, 7)))
